@@ -2,59 +2,7 @@ namespace Spin {
     using System;
     using System.Runtime.InteropServices;
     using System.Runtime.InteropServices.ComTypes;
-    /// <summary>
-    /// The control calls through IDispatch, so events are matched by DispId, not by method order.
-    /// </summary>
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.GuidAttribute("C2538365-DB01-101B-85B2-00AA004CBE81")]
-    public interface ISpinCtrlEvents {
-        
-        /// <summary>
-        /// DispId 1 must stay SpinDown and 2 SpinUp, or the clicks are routed to the wrong handler.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(1)]
-        void SpinDown([System.Runtime.InteropServices.ComAliasNameAttribute("Spin.long")] long Position);
-        
-        [System.Runtime.InteropServices.DispIdAttribute(2)]
-        void SpinUp([System.Runtime.InteropServices.ComAliasNameAttribute("Spin.long")] long Position);
-    }
-
-    /// <summary>ISpinCtrlEvents_SpinDownEventHandler</summary>
-    public delegate void ISpinCtrlEvents_SpinDownEventHandler(long Position);
-
-    /// <summary>ISpinCtrlEvents_SpinUpEventHandler</summary>
-    public delegate void ISpinCtrlEvents_SpinUpEventHandler(long Position);
-
-    [ClassInterface(ClassInterfaceType.None)]
-    internal class ISpinCtrlEvents_SinkHelper : ISpinCtrlEvents {
-        
-        /// <summary>
-        /// Each helper carries exactly one delegate and the other stays null. A helper added for
-        /// SpinDown ignores SpinUp and the reverse, and every listener gets its own Advise
-        /// connection.
-        /// </summary>
-        public ISpinCtrlEvents_SpinDownEventHandler m_SpinDownDelegate;
-        
-        public ISpinCtrlEvents_SpinUpEventHandler m_SpinUpDelegate;
-        
-        /// <summary>
-        /// The cookie from Advise is the only way to Unadvise this helper later.
-        /// </summary>
-        public int m_dwCookie;
-        
-        public void SpinDown(long Position) {
-            if ((this.m_SpinDownDelegate != null)) {
-                this.m_SpinDownDelegate(Position);
-            }
-        }
-        
-        public void SpinUp(long Position) {
-            if ((this.m_SpinUpDelegate != null)) {
-                this.m_SpinUpDelegate(Position);
-            }
-        }
-    }
-
+    [ComEventInterface(typeof(ISpinCtrlEvents), typeof(ISpinCtrlEvents_EventProvider))]
     public interface ISpinCtrlEvents_Event {
         
         // Adds a new event listener
@@ -261,7 +209,7 @@ namespace Spin {
 
         public void Dispose()
         {
-            Finalize();
+            Unadvise();
             // Stops the garbage collector from running the finalizer after Dispose.
             System.GC.SuppressFinalize(this);
         }

@@ -60,30 +60,20 @@ Declare Function GETDRM Lib "chrnob_32.dll" (ByRef I As Short) As Single
 	Declare Function GETCOR Lib "chrnob_32.dll" (ByRef I As Short, ByRef j As Short, ByRef D As Short) As Single
 	Declare Function GETXEF Lib "chrnob_32.dll" () As Short
 	Declare Sub XEONOF Lib "chrnob_32.dll" (ByRef I As Short)
-	Declare Function GETBYS Lib "chrnob_32.dll" (ByRef I As Short) As Single
 	Declare Function GETISO Lib "chrnob_32.dll" (ByRef I As Short, ByRef j As Short) As Single
 	Declare Function GTTCOR Lib "chrnob_32.dll" () As Short
 	Declare Function SETCND Lib "chrnob_32.dll" (ByRef X As Single, ByRef I As Short) As Short
 	Declare Function IXCLGT Lib "chrnob_32.dll" (ByRef I As Short) As Single
 	Declare Function IXCLST Lib "chrnob_32.dll" (ByRef X As Single, ByRef I As Short) As Short
-	Declare Function HEPAGT Lib "chrnob_32.dll" (ByRef I As Short) As Single
-	Declare Function HEPAST Lib "chrnob_32.dll" (ByRef X As Single, ByRef I As Short) As Short
 	Declare Function GETCNT Lib "chrnob_32.dll" (ByRef I As Short) As Integer
 
 	Declare Function RETDAT Lib "chrnob_32.dll" (ByRef lPARAM As Object, ByRef I As Short) As Short
-	Declare Function GETCND Lib "chrnob_32.dll" (ByRef I As Short) As Single
-	Declare Function GETDAR Lib "chrnob_32.dll" (ByRef X As Single, ByRef I As Short) As Short
 	Declare Function GETTRB Lib "chrnob_32.dll" (ByRef X As Single, ByRef I As Short) As Short
 
     Declare Sub GETSDP Lib "chrnob_32.dll" (ByRef j As Short, ByRef lPARAM As Single, ByRef I As Short)
     Declare Sub GETSDC Lib "chrnob_32.dll" (ByRef j As Short, ByRef lPARAM As Single)
     Declare Sub GETECC Lib "chrnob_32.dll" (ByRef id As Short, ByRef I As Short, ByRef j As Short, ByRef lPARAM As Single)
     Declare Sub ALARST Lib "chrnob_32.dll" (ByRef V As Short, ByRef I As Short)
-    Declare Function ALARMS_COLR Lib "chrnob_32.dll" (ByRef n As Short) As Short
-    Declare Sub ALARMS_GET Lib "chrnob_32.dll" (ByVal lp As String, ByRef n As Short)
-    Declare Sub DOALAR Lib "chrnob_32.dll" ()
-    Declare Function CHNGET Lib "chrnob_32.dll" (ByRef X As Single, ByRef I As Short) As Single
-    Declare Function GETPAR Lib "chrnob_32.dll" (ByRef I As Short) As Short
     ''' <summary>
     ''' The filename is passed by reference as an ANSI BSTR so the engine can return a new string.
     ''' CHECK_4_AVI ends its search when the returned value is negative.

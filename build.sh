@@ -1,0 +1,13 @@
+#!/bin/sh
+# Builds every part (the libraries 001-003, the stand-ins, RXMODEL and the tests) into bin/ and
+# runs the tests with mono under a virtual display.
+set -e
+cd "$(dirname "$0")"
+dotnet build stubs/Stubs.csproj -nologo -v q
+dotnet build tests/RXMODEL.Tests/RXMODEL.Tests.vbproj -nologo -v q
+cd bin/RXMODEL.Tests
+xvfb-run -a mono runner/nunit3-console.exe RXMODEL.Tests.dll --noresult --noheader > test-output.txt || status=$?
+cat test-output.txt
+# The plain closing line: passed and failed counts.
+sed -n 's/.*Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\),.*/\1 passed, \2 failed/p' test-output.txt
+exit ${status:-0}
