@@ -5,6 +5,12 @@ set -e
 cd "$(dirname "$0")"
 dotnet build stubs/Stubs.csproj -nologo -v q
 dotnet build tests/RXMODEL.Tests/RXMODEL.Tests.vbproj -nologo -v q
+# The native stand-ins go beside the program and beside the tests.
+for lib in chrnob_32 Kernel32 user32; do
+    for dir in bin/RXMODEL bin/RXMODEL.Tests; do
+        gcc -shared -fPIC -O2 -o $dir/lib$lib.so stubs/$lib/$lib.c -lm
+    done
+done
 cd bin/RXMODEL.Tests
 xvfb-run -a mono runner/nunit3-console.exe RXMODEL.Tests.dll --noresult --noheader > test-output.txt || status=$?
 cat test-output.txt

@@ -30,7 +30,7 @@ Friend Class MainForm
     ''' CBStatic.STrends.
     ''' </summary>
     Public Shared TrendsStatic As TRENDSv
-    Public Shared STrends As New SDISPLAY
+    Public Shared STrends As SDISPLAY
 
 
     Public model_timer As model_timer 'procini
@@ -122,6 +122,8 @@ Friend Class MainForm
     Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         blnPaidVersion = False
+        ' Made here, not with the field: SDISPLAY takes MainForm as its owner, so MainForm must exist.
+        STrends = New SDISPLAY
 
         GLOBALRX.ALL_OVER_NOW = 0 'server window 
         Dim strFileName As String 'iniitilazation file
@@ -308,6 +310,8 @@ Friend Class MainForm
 
         Show()
         WindowState = FormWindowState.Maximized
+        ' Mono resizes a window only once it is on screen, after Load, so the board is made here.
+        If CBStatic Is Nothing Then MainForm_Resize(Me, EventArgs.Empty)
 
         UNITSMDI.SET_VB_UNITS()
         UNITSMDI.INIT_UNITS()
@@ -395,7 +399,7 @@ data_exc_pt_lbl:
 
         ' Resize can fire before the form is created; skipping it then keeps the control board
         ' from being built before Load has shown the form.
-        If Not Me.Created Then Exit Sub
+        If Not Me.IsHandleCreated Then Exit Sub
         LayoutMdi(MdiLayout.ArrangeIcons)
 
         If CBStatic Is Nothing Then

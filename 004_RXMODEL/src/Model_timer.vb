@@ -313,6 +313,55 @@ Friend Class model_timer
 
         On_top_always(Me, 1)
     End Sub
+    ''' <summary>
+    ''' The main loop. Each tick steps the engine by yitim seconds and reads the fast values; once every
+    ''' maxiterates ticks (one simulated second) it computes the slow values and refreshes the control
+    ''' board, the alarms, every open window and the trends. Nothing runs while GETFILE holds
+    ''' pause_model_timer.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
+        If pause_model_timer Then Exit Sub
+        timsho = timsho + 1
+        REACTRX(yitim)
+        GET_FAST_PARMS()
+        If timsho < maxiterates Then Exit Sub
+
+        CALC_SLOW_PARMS()
+        disp_background_labels()
+        DISP_MAINCP()
+        DISP_ALARMS()
+        If deaer_lc_loaded Then DISP_DA_L()
+        If deaer_pc_loaded Then DISP_DA_P()
+        If deaer_0_loaded Then DISP_DEAER_0()
+        If diagnostics_loaded Then DISP_DIAGNOSTICS()
+        If drain_ctrl_loaded Then DISP_DRAIN_CTRL()
+        If HEPA_FLTR_LOADED Then DISP_HEPA()
+        If HOTW_LEVEL_CTRL_LOADED Then DISP_HOTW_LEVEL()
+        If react_rod_loaded Then DISP_REAC_rod()
+        If reactr_0_loaded Then DISP_REACTR_0()
+        If rx_control_loaded Then disp_rx_control()
+        If scemat_0_loaded Then disp_scemat_0()
+        If sd_cooling_loaded Then DISP_SD_COOLING()
+        If major_sum_loaded Then disp_summary()
+        If turbine_0_loaded Then disp_turb_0()
+        If turb_aux_loaded Then disp_turb_aux()
+        If turb_sc_loaded Then disp_turb_sc()
+        If budget_change_loaded Then disp_budget_change()
+        If bypass_0_loaded Then DISP_BYPASS_0()
+        If cndsr_0_loaded Then DISP_CNDSR_0()
+        If CNDSR_v_loaded Then DISP_CNDSR_v()
+        If COND_MAKEUP_LOADED Then DISP_COND_MAKEUP()
+        If ecc_control_loaded Then DISP_ECC_CTLR()
+        If feed_pmp_loaded Then DISP_FEED_PMP()
+        If FEEDhtr_0_loaded Then DISP_FEEDhtr()
+        If feedsys_0_loaded Then DISP_FEEDSYS_0()
+        If trendsv_loaded And Not trendWorker.IsBusy Then trendWorker.RunWorkerAsync()
+        For Each trends As SDISPLAY In New SDISPLAY() {MainForm.STrends, MainForm.CBStatic.STrends}
+            If trends IsNot Nothing AndAlso trends.Visible Then trends.InitTrends(0)
+        Next
+        timsho = 0
+    End Sub
+
     Private Sub model_timer_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         unload_dll(dll_hndl)
