@@ -29,7 +29,7 @@
 #include <math.h>
 #include <string.h>
 
-#define H 1024
+#define H 2048
 #define N (4 * H)
 #define TAU 5.0f
 
