@@ -12,7 +12,7 @@ for lib in chrnob_32 Kernel32 user32; do
     done
 done
 cd bin/RXMODEL.Tests
-xvfb-run -a mono runner/nunit3-console.exe RXMODEL.Tests.dll --noresult --noheader > test-output.txt || status=$?
+xvfb-run -a mono runner/nunit3-console.exe RXMODEL.Tests.dll --inprocess --workers=0 --noresult --noheader > test-output.txt || status=$?
 cat test-output.txt
 # The plain closing line: passed and failed counts.
 sed -n 's/.*Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\),.*/\1 passed, \2 failed/p' test-output.txt

@@ -1,0 +1,108 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' The program under test, started the way the application starts it: MainForm (the default
+' instance) is shown, and its Load reads the settings and the shipped data from the working folder.
+' Message boxes and file dialogs are answered by a timer that runs inside their modal loop.
+Friend Module Plant
+    ' The engine's table (its header lists the blocks): value i at i, target at H + i.
+    Public Const H As Integer = 2048
+    Public Const N As Integer = 4 * H
+
+    Public ReadOnly Folder As String = IO.Path.GetDirectoryName(GetType(Plant).Assembly.Location)
+    Public ReadOnly Messages As New List(Of String)
+    Private answers As New Queue(Of String)
+
+    Public Function Main() As RXMODEL.MainForm
+        If RXMODEL.My.MyProject.Forms.m_MainForm Is Nothing Then
+            Environment.CurrentDirectory = Folder
+            Dim closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick, AddressOf AnswerDialogs
+            closer.Start()
+            RXMODEL.My.MyProject.Forms.MainForm.Show()
+            Pump(300)
+        End If
+        Return RXMODEL.My.MyProject.Forms.MainForm
+    End Function
+
+    Public Function Board() As RXMODEL.controlboard
+        Return Main().CBStatic
+    End Function
+
+    ''' <summary>Runs the message loop (the timers, the main loop) for about ms milliseconds.</summary>
+    Public Sub Pump(ByVal ms As Integer)
+        Dim until As Date = Date.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Date.Now < until
+    End Sub
+
+    ''' <summary>Runs the main loop until one more simulated second has been shown.</summary>
+    Public Sub Second()
+        Main()
+        Dim seen As Short = RXMODEL.GLOBALRX.timsho
+        Pump(1300)
+    End Sub
+
+    ''' <summary>The next message boxes get these answers ("OK", "Yes", "No", "Cancel", or a file name).</summary>
+    Public Sub Answer(ByVal ParamArray replies() As String)
+        Messages.Clear()
+        For Each r As String In replies
+            answers.Enqueue(r)
+        Next
+    End Sub
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim kind As String = f.GetType().Name
+            If kind = "MessageBoxForm" Then
+                Messages.Add(f.Text & ": " & f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                Dim reply As String = If(answers.Count > 0, answers.Dequeue(), "OK")
+                For Each b As Button In f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                    If b IsNot Nothing AndAlso b.Text.Replace("&", "") = reply Then b.PerformClick()
+                Next
+            ElseIf f.Text = "Open" Or f.Text = "Save As" Then
+                ' The file dialog: its name box takes the answer, then the accept button.
+                Dim name As Control = Find(f, Function(c) TypeOf c Is ComboBox)
+                name.Text = answers.Dequeue()
+                CType(Find(f, Function(c) TypeOf c Is Button AndAlso (c.Text.Replace("&", "") = "Open" Or c.Text.Replace("&", "") = "Save")), Button).PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Function Find(ByVal parent As Control, ByVal match As Func(Of Control, Boolean)) As Control
+        For Each c As Control In parent.Controls
+            If match(c) Then Return c
+            Dim inner As Control = Find(c, match)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A mouse click as the user makes it, raised on the control itself.</summary>
+    Public Sub Click(ByVal target As Control, Optional ByVal button As MouseButtons = MouseButtons.Left)
+        Dim args As New MouseEventArgs(button, 1, 2, 2, 0)
+        For Each name As String In {"OnMouseDown", "OnMouseClick", "OnClick", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {If(name = "OnClick", EventArgs.Empty, args)})
+        Next
+        Pump(50)
+    End Sub
+
+    ''' <summary>The engine's whole table, and a way to load a changed one.</summary>
+    Public Function Table() As Single()
+        Dim t(N - 1) As Single
+        RET_IC_DATA(t(0), N)
+        Return t
+    End Function
+
+    Public Sub Load(ByVal t() As Single)
+        SET_IC_DATA(t(0), N)
+    End Sub
+
+    Private Declare Function RET_IC_DATA Lib "chrnob_32.dll" (ByRef a As Single, ByRef n As Integer) As Integer
+    Private Declare Function SET_IC_DATA Lib "chrnob_32.dll" (ByRef a As Single, ByRef n As Integer) As Integer
+End Module
