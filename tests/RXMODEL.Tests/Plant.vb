@@ -19,6 +19,7 @@ Friend Module Plant
     Public Function Main() As RXMODEL.MainForm
         If RXMODEL.My.MyProject.Forms.m_MainForm Is Nothing Then
             Environment.CurrentDirectory = Folder
+            Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
             Dim closer As New Timer With {.Interval = 50}
             AddHandler closer.Tick, AddressOf AnswerDialogs
             closer.Start()
@@ -87,7 +88,7 @@ Friend Module Plant
     Public Sub Click(ByVal target As Control, Optional ByVal button As MouseButtons = MouseButtons.Left)
         Dim args As New MouseEventArgs(button, 1, 2, 2, 0)
         For Each name As String In {"OnMouseDown", "OnMouseClick", "OnClick", "OnMouseUp"}
-            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {If(name = "OnClick", EventArgs.Empty, args)})
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {args})
         Next
         Pump(50)
     End Sub

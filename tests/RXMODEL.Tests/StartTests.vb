@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.Windows.Forms
 
 ' Job 1, start-up, and job 2, the main loop.
-<TestFixture>
+<TestFixture, Order(0)>
 Public Class StartTests
 
     <Test>
