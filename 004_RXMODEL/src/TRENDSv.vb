@@ -23,7 +23,8 @@ Friend Class TRENDSv
 	End Sub
 	
 	
-	Private Sub TRENDSv_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+	' On closing, not closed: Mono has already disposed an MDI child's pictures when FormClosed comes.
+	Private Sub TRENDSv_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 		' A nonzero TNUM marks where the remaining slots start; DO_TRENDSV1 runs once per slot up
 		' to 9, so TNUM = 7 gives three calls. Zero skips the loop.
 		If TNUM Then

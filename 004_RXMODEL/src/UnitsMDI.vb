@@ -62,6 +62,7 @@ Module UNITSMDI
 		Dim unit As Short
 		
 		unit = GETUNI()
+		UNITS_IN_VB = unit
 		' GETUNI must return 0 or 1, because 1 - unit picks the other menu item to uncheck.
 		model_timer.uni_m_or_a(unit).Checked = True
 		model_timer.uni_m_or_a(1 - unit).Checked = False
@@ -159,6 +160,7 @@ Module UNITSMDI
 		
 		' index must be 0 or 1; the two menu items are kept mutually exclusive.
 		SETUNI(index)
+		UNITS_IN_VB = index
 		model_timer.uni_m_or_a(index).Checked = True
 		model_timer.uni_m_or_a(1 - index).Checked = False
 		Call DISPLAY.LABL_TRENDS(0, 9)

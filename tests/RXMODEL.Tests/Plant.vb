@@ -14,12 +14,13 @@ Friend Module Plant
 
     Public ReadOnly Folder As String = IO.Path.GetDirectoryName(GetType(Plant).Assembly.Location)
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Errors As New List(Of Exception)
     Private answers As New Queue(Of String)
 
     Public Function Main() As RXMODEL.MainForm
         If RXMODEL.My.MyProject.Forms.m_MainForm Is Nothing Then
             Environment.CurrentDirectory = Folder
-            Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+            AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
             Dim closer As New Timer With {.Interval = 50}
             AddHandler closer.Tick, AddressOf AnswerDialogs
             closer.Start()
@@ -40,6 +41,11 @@ Friend Module Plant
             Application.DoEvents()
             Threading.Thread.Sleep(5)
         Loop While Date.Now < until
+        If Errors.Count > 0 Then
+            Dim first As Exception = Errors(0)
+            Errors.Clear()
+            Throw New Exception("The program failed: " & first.ToString())
+        End If
     End Sub
 
     ''' <summary>Runs the main loop until one more simulated second has been shown.</summary>
@@ -62,8 +68,9 @@ Friend Module Plant
             Dim kind As String = f.GetType().Name
             If kind = "MessageBoxForm" Then
                 Messages.Add(f.Text & ": " & f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                Dim reply As String = If(answers.Count > 0, answers.Dequeue(), "OK")
-                For Each b As Button In f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Dim buttons As Button() = f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Dim reply As String = If(answers.Count > 0, answers.Dequeue(), If(buttons.Any(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = "OK"), "OK", "No"))
+                For Each b As Button In buttons
                     If b IsNot Nothing AndAlso b.Text.Replace("&", "") = reply Then b.PerformClick()
                 Next
             ElseIf f.Text = "Open" Or f.Text = "Save As" Then
