@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.Windows.Forms
 
 ' Job 4, the control board, and job 5, the control windows it opens.
-<TestFixture>
+<TestFixture, Order(1)>
 Public Class BoardTests
 
     ' Panel number -> the window it opens, by its *_loaded flag.

@@ -5,7 +5,7 @@ Imports System.Runtime.InteropServices.ComTypes
 
 ' The interop libraries 001-003: their controls can't be hosted here, so the tests drive the
 ' event paths that connect a control to its listeners.
-<TestFixture>
+<TestFixture, Order(2)>
 Public Class InteropLibrariesTests
 
     <Test>

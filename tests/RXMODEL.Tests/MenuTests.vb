@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.Windows.Forms
 
 ' Jobs 6-9: the Displays, Schematics, Window and Help menus of the main window.
-<TestFixture>
+<TestFixture, Order(3)>
 Public Class MenuTests
 
     <Test>

@@ -71,25 +71,17 @@ Friend Module Plant
                 Dim buttons As Button() = f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                 Dim reply As String = If(answers.Count > 0, answers.Dequeue(), If(buttons.Any(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = "OK"), "OK", "No"))
                 For Each b As Button In buttons
-                    If b IsNot Nothing AndAlso b.Text.Replace("&", "") = reply Then b.PerformClick()
+                    If b IsNot Nothing AndAlso b.Text.Replace("&", "") = reply Then f.BeginInvoke(New MethodInvoker(AddressOf b.PerformClick))
                 Next
-            ElseIf f.Text = "Open" Or f.Text = "Save As" Then
-                ' The file dialog: its name box takes the answer, then the accept button.
-                Dim name As Control = Find(f, Function(c) TypeOf c Is ComboBox)
-                name.Text = answers.Dequeue()
-                CType(Find(f, Function(c) TypeOf c Is Button AndAlso (c.Text.Replace("&", "") = "Open" Or c.Text.Replace("&", "") = "Save")), Button).PerformClick()
+            ElseIf kind = "DialogForm" Then
+                ' The file dialog: its name box takes the answer, then its Open or Save button.
+                Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                Dim dialog As Object = f.GetType().GetField("owner", flags).GetValue(f)
+                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = answers.Dequeue()
+                f.BeginInvoke(New MethodInvoker(AddressOf CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick))
             End If
         Next
     End Sub
-
-    Private Function Find(ByVal parent As Control, ByVal match As Func(Of Control, Boolean)) As Control
-        For Each c As Control In parent.Controls
-            If match(c) Then Return c
-            Dim inner As Control = Find(c, match)
-            If inner IsNot Nothing Then Return inner
-        Next
-        Return Nothing
-    End Function
 
     ''' <summary>A mouse click as the user makes it, raised on the control itself.</summary>
     Public Sub Click(ByVal target As Control, Optional ByVal button As MouseButtons = MouseButtons.Left)

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Job 3: the model timer window.
-<TestFixture>
+<TestFixture, Order(6)>
 Public Class TimerWindowTests
 
     <Test>

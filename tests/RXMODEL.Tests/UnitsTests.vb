@@ -3,7 +3,7 @@ Option Explicit On
 
 ' UNITSMDI: every value shown goes through these conversions, in the unit system the timer window
 ' selects (0 METRIC, 1 AMERICAN).
-<TestFixture>
+<TestFixture, Order(7)>
 Public Class UnitsTests
 
     <TearDown>

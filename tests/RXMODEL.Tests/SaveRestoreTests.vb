@@ -1,0 +1,78 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Reflection
+
+' Job 11: save and restore of the plant state. The File menu stays hidden (the purchase check,
+' blnPaidVersion False, stays in force), so the tests call its handlers.
+<TestFixture, Order(5)>
+Public Class SaveRestoreTests
+    Private Const SPT As Integer = 65
+
+    Private folder As String
+
+    <SetUp>
+    Public Sub Pause()
+        Plant.Main()
+        Assert.IsFalse(Plant.Main().blnPaidVersion)
+        Assert.IsFalse(Plant.Main().file_menu.Visible)
+        RXMODEL.GLOBALRX.pause_model_timer = -1
+        folder = IO.Path.Combine(IO.Path.GetTempPath(), "rxmodel-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+    End Sub
+
+    <TearDown>
+    Public Sub Unpause()
+        RXMODEL.GLOBALRX.pause_model_timer = 0
+        IO.Directory.Delete(folder, True)
+    End Sub
+
+    Private Shared Sub Menu(ByVal handler As String)
+        GetType(RXMODEL.MainForm).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Plant.Main(), {Nothing, EventArgs.Empty})
+        Plant.Pump(100)
+    End Sub
+
+    Private Shared Sub SetPoint(ByVal value As Single)
+        Dim t As Single() = Plant.Table()
+        t(SPT) = value
+        Plant.Load(t)
+    End Sub
+
+    <Test>
+    Public Sub SaveThenRestoreGivesBackTheTableAndTheTitle()
+        Dim name As String = IO.Path.Combine(folder, "state")
+        SetPoint(0.625F)
+        Dim saved As Single() = Plant.Table()
+        Plant.Answer(name)
+        Menu("save_it_new_Click")
+        Assert.AreEqual(Plant.N * 4, New IO.FileInfo(name & ".ICD").Length)
+
+        SetPoint(0.3F)
+        Plant.Answer(name & ".ICD")
+        Menu("restore_it_new_Click")
+        Dim restored As Single() = Plant.Table()
+        restored(7) = saved(7) ' the trend window's open flag, which save and restore reset
+        Assert.AreEqual(saved, restored)
+        StringAssert.Contains("state.ICD>", Plant.Main().Text)
+    End Sub
+
+    <Test>
+    Public Sub SavingOverAnExistingFileAsksFirst()
+        Dim name As String = IO.Path.Combine(folder, "state.ICD")
+        IO.File.WriteAllBytes(name, {1, 2, 3})
+        Plant.Answer(IO.Path.Combine(folder, "state"), "Cancel") ' the program adds .ICD
+        Menu("save_it_new_Click")
+        StringAssert.Contains("This file already exists", Plant.Messages(0))
+        Assert.AreEqual(3, New IO.FileInfo(name).Length)
+    End Sub
+
+    <Test>
+    Public Sub AFileOfTheWrongSizeRestoresNothing()
+        Dim name As String = IO.Path.Combine(folder, "short.ICD")
+        IO.File.WriteAllBytes(name, New Byte(99) {})
+        SetPoint(0.55F)
+        Plant.Answer(name)
+        Menu("restore_it_new_Click")
+        Assert.AreEqual(0.55F, Plant.Table()(SPT))
+    End Sub
+End Class
