@@ -264,10 +264,10 @@ void GETPMP(short *state, float *flow)
 void GETVLV(float *v) { memcpy(v, &VAL(VLV), 12 * sizeof(float)); }
 
 /* Emergency core cooling: group id holds 26 values; group 2 is the 5 x 5 seal table, group 4
- * the flows and valves (9 read), group 6 the diesel (4 read). */
+ * the flows and valves (10 read), group 6 the diesel (4 read). */
 void GETECC(short *id, short *i, short *j, float *out)
 {
-    int n = *id == 2 ? 25 : *id == 4 ? 9 : *id == 6 ? 4 : 5;
+    int n = *id == 2 ? 25 : *id == 4 ? 10 : *id == 6 ? 4 : 5;
     (void)i; (void)j;
     if (*id >= 0 && *id < 8)
         memcpy(out, &VAL(ECC + *id * 26), n * sizeof(float));
@@ -423,7 +423,7 @@ static const tvar_t TVAR[30] = {
     { "DRUM LEVEL", "CM", "IN", DRM + 2, 0, 100 },
     { "STEAM FLOW", "KG/S", "KLB/H", DRM + 3, 0, 1500 },
     { "FEED FLOW", "KG/S", "KLB/H", DRM + 4, 0, 1500 },
-    { "TURBINE SPEED", "RPM", "RPM", TRB + 10, 0, 3600 },
+    { "TURBINE STEAM FLOW", "KG/S", "KLB/H", TRB + 10, 0, 1500 },
     { "GENERATOR LOAD", "MW", "MW", TRB + 15, 0, 1200 },
     { "TURBINE VALVE", "%", "%", TRB + 9, 0, 1 },
     { "STEAM DUMP VALVE", "%", "%", BYS + 2, 0, 1 },

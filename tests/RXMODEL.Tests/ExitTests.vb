@@ -18,7 +18,7 @@ Public Class ExitTests
 
         Plant.Answer("Yes")
         main.Close()
-        Plant.Pump(300)
+        ' The application ends its message loop here, so nothing more is pumped.
         Assert.IsTrue(main.IsDisposed)
         Assert.AreEqual(0, Application.OpenForms.OfType(Of Form).Count(Function(f) f.Visible))
     End Sub
