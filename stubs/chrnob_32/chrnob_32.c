@@ -226,10 +226,19 @@ void SETDAR(float *x, short *i)
     else if (*i >= 0 && *i < 48)
         set_target(DAR + *i, *x);
     if (*i == 3)
-        set_target(DAR + 1, *x);
+        VAL(DAR + 1) = *x, set_target(DAR + 1, *x);
 }
 
-short SETCND(float *x, short *i) { if (*i < 0 || *i >= 64) return -1; set_target(CND + *i, *x); return 0; }
+/* SETCND(x, i) switches condenser item i (0 circulating water on, 1 the breaker), whose state is
+ * condensate value 21 + i. */
+short SETCND(float *x, short *i)
+{
+    if (*i < 0 || *i > 10)
+        return -1;
+    VAL(CND + 21 + *i) = *x;
+    set_target(CND + 21 + *i, *x);
+    return 0;
+}
 short HEPAST(float *x, short *i) { if (*i < 0 || *i >= 16) return -1; set_target(HEPA + *i, *x); return 0; }
 
 /* Polishers 1 and 2: 100 in service, 0 out, negative regenerating; 13/14 hold the state and
