@@ -20,15 +20,23 @@ Friend Module Plant
     Public Function Main() As RXMODEL.MainForm
         If RXMODEL.My.MyProject.Forms.m_MainForm Is Nothing Then
             Environment.CurrentDirectory = Folder
-            AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
-            Dim closer As New Timer With {.Interval = 50}
-            AddHandler closer.Tick, AddressOf AnswerDialogs
-            closer.Start()
+            Watch()
             RXMODEL.My.MyProject.Forms.MainForm.Show()
             Pump(300)
         End If
         Return RXMODEL.My.MyProject.Forms.MainForm
     End Function
+
+    ''' <summary>Records the program's failures and answers its dialogs from now on.</summary>
+    Public Sub Watch()
+        If closer IsNot Nothing Then Return
+        AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
+        closer = New Timer With {.Interval = 50}
+        AddHandler closer.Tick, AddressOf AnswerDialogs
+        closer.Start()
+    End Sub
+
+    Private closer As Timer
 
     Public Function Board() As RXMODEL.controlboard
         Return Main().CBStatic
