@@ -201,6 +201,8 @@ Partial Module PROCMDI
         MainForm.CBStatic.DEAER_0.Label1(6).Text = FLOWOUT1(RC)
     End Sub
     Public Sub DISP_DIAGNOSTICS()
+        ' The window that the Diagnostics menu opened, not the default instance.
+        Dim diagnostics As diagnostics = MainForm.CBStatic.diagnostics
         ' When off, Label18 is not updated and keeps its last value.
         If GETXEF() Then
             diagnostics.Label6(4).Text = VB6.Format(XEN, "###0.0")

@@ -392,7 +392,9 @@ void DOALAR(void)
     }
 }
 
-static int lines(void) { int mx = (int)VAL(LISTMAX); return mx < 0 ? 0 : mx > NALARM ? NALARM : mx; }
+/* The list has at most LINES lines; ALARST sets how many are shown. */
+#define LINES 30
+static int lines(void) { int mx = (int)VAL(LISTMAX); return mx < 0 ? 0 : mx > LINES ? LINES : mx; }
 
 /* 0: nonzero while an alarm is unacknowledged; -1: the list's lines; -2: the alarms in;
  * line n (1-based): its colour, 12 red unacknowledged, 14 yellow acknowledged, 0 empty. */

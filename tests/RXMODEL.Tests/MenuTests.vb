@@ -24,6 +24,40 @@ Public Class MenuTests
     End Sub
 
     <Test>
+    Public Sub TheAlarmWindowListsEachAlarmInItsColourUntilAcknowledged()
+        Dim main As RXMODEL.MainForm = Plant.Main()
+        main.alarm_it.PerformClick()
+        Dim t As Single() = Plant.Table()
+        t(448 + 2) = 5 : t(2 * Plant.H + 448 + 2) = 0 ' the drum level, held low
+        Plant.Load(t)
+        Plant.Second()
+        Dim alarms As RXMODEL.ALARMS = main.CBStatic.ALARMS
+        Dim line As Integer = Enumerable.Range(0, 20).First(Function(i) alarms.Label1(i).Text.StartsWith("DRUM LEVEL LOW"))
+        Assert.AreEqual(Drawing.ColorTranslator.FromOle(QBColor(12)), alarms.Label1(line).ForeColor)
+        StringAssert.StartsWith("MAX LIST =  20", alarms.Label2.Text)
+        StringAssert.StartsWith("ALARMS IN = ", alarms.Label3.Text)
+        main.CBStatic.Command1.PerformClick() ' acknowledge
+        Plant.Second()
+        Assert.AreEqual(Drawing.ColorTranslator.FromOle(QBColor(14)), alarms.Label1(line).ForeColor)
+        t = Plant.Table()
+        t(448 + 2) = 50
+        Plant.Load(t)
+        Plant.Second()
+        Assert.IsFalse(Enumerable.Range(0, 20).Any(Function(i) alarms.Label1(i).Text.StartsWith("DRUM LEVEL LOW")))
+    End Sub
+
+    <Test>
+    Public Sub DiagnosticsShowsXenonIodineAndTheStepRatio()
+        Dim main As RXMODEL.MainForm = Plant.Main()
+        Assert.IsFalse(main.diag_it.Visible) ' hidden at start
+        main.diag_it_Click(Nothing, EventArgs.Empty)
+        Plant.Second()
+        Assert.AreEqual(Format(Plant.Table()(64 + 7), "###0.0"), main.CBStatic.diagnostics.Label6(4).Text)
+        Assert.AreEqual("1.00", main.CBStatic.diagnostics.Label18.Text)
+        main.CBStatic.diagnostics.Close()
+    End Sub
+
+    <Test>
     Public Sub SelectTrendsPutsTheChosenVariableOnAPen()
         Dim main As RXMODEL.MainForm = Plant.Main()
         main.select_it.PerformClick()
