@@ -21,6 +21,7 @@ Public Class MenuTests
         Assert.AreNotEqual("", main.CBStatic.major_sum.Label1(1).Text)
         Assert.AreNotEqual(0, RXMODEL.GLOBALRX.trendsv_loaded)
         Assert.IsTrue(main.CBStatic.STrends.Visible)
+        Assert.AreEqual(350, RXMODEL.DISPLAY.ytop_value) ' the trend picture's width
     End Sub
 
     <Test>
