@@ -11,11 +11,11 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
 
     internal static class PathText
     {
-        /// <summary>A path as the program writes it (backslashes) in this machine's form.</summary>
+        /// <summary>A path as the program writes it (backslashes) in this machine's form, resolved
+        /// as the file members resolve it.</summary>
         internal static string Local(string path)
         {
-            string p = (path ?? "").Replace('\\', Path.DirectorySeparatorChar);
-            return p.Length == 0 ? Directory.GetCurrentDirectory() : Path.GetFullPath(p);
+            return string.IsNullOrEmpty(path) ? Directory.GetCurrentDirectory() : Path.GetFullPath(RXMODEL.FileMembers.LocalPath(path));
         }
     }
 

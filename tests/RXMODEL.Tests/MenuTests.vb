@@ -22,6 +22,9 @@ Public Class MenuTests
         Assert.AreNotEqual(0, RXMODEL.GLOBALRX.trendsv_loaded)
         Assert.IsTrue(main.CBStatic.STrends.Visible)
         Assert.AreEqual(350, RXMODEL.DISPLAY.ytop_value) ' the trend picture's width
+        main.CBStatic.STrends.Close()
+        main.SoonerStyleTrendsToolStripMenuItem.PerformClick()
+        Assert.IsTrue(main.CBStatic.STrends.Visible)
     End Sub
 
     <Test>

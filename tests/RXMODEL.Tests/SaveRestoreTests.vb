@@ -57,6 +57,32 @@ Public Class SaveRestoreTests
     End Sub
 
     <Test>
+    Public Sub TheFileWindowSavesAndRestoresInTheSavedFolder()
+        Dim main As RXMODEL.MainForm = Plant.Main()
+        Dim saved As String = IO.Path.Combine(Plant.Folder, "CHRNOBYL", "FILES", "SAVED", "run1.ICD")
+        If IO.File.Exists(saved) Then IO.File.Delete(saved)
+        SetPoint(0.61F)
+        main.save_it_Click(Nothing, EventArgs.Empty)
+        Dim files As RXMODEL.GETFILE = main.CBStatic.GETFILE
+        Assert.AreEqual(-1, RXMODEL.GLOBALRX.pause_model_timer)
+        files.txtSearchSpec.Text = "run1.ICD"
+        files.cmdRest_Save.PerformClick()
+        Assert.AreEqual(Plant.N * 4, New IO.FileInfo(saved).Length)
+        Assert.AreEqual(0, RXMODEL.GLOBALRX.pause_model_timer)
+
+        SetPoint(0.2F)
+        main.restore_it_Click(Nothing, EventArgs.Empty)
+        files = main.CBStatic.GETFILE
+        Assert.Contains("run1.ICD", files.filList.Items)
+        files.txtSearchSpec.Text = "run1.ICD"
+        files.cmdRest_Save.PerformClick()
+        Plant.Pump(100)
+        Assert.AreEqual(0.61F, Plant.Table()(SPT))
+        StringAssert.Contains("<run1.ICD>", main.Text)
+        IO.File.Delete(saved)
+    End Sub
+
+    <Test>
     Public Sub SavingOverAnExistingFileAsksFirst()
         Dim name As String = IO.Path.Combine(folder, "state.ICD")
         IO.File.WriteAllBytes(name, {1, 2, 3})
