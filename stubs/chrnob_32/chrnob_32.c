@@ -273,10 +273,11 @@ void GETPMP(short *state, float *flow)
 void GETVLV(float *v) { memcpy(v, &VAL(VLV), 12 * sizeof(float)); }
 
 /* Emergency core cooling: group id holds 26 values; group 2 is the 5 x 5 seal table, group 4
- * the flows and valves (10 read), group 6 the diesel (4 read). */
+ * the flows and valves (10 read). Group 6 gives one value: one caller passes a single Short for
+ * it, and writing more would overrun that caller's variable. */
 void GETECC(short *id, short *i, short *j, float *out)
 {
-    int n = *id == 2 ? 25 : *id == 4 ? 10 : *id == 6 ? 4 : 5;
+    int n = *id == 2 ? 25 : *id == 4 ? 10 : *id == 6 ? 1 : 5;
     (void)i; (void)j;
     if (*id >= 0 && *id < 8)
         memcpy(out, &VAL(ECC + *id * 26), n * sizeof(float));
