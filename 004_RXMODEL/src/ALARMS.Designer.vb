@@ -112,8 +112,8 @@ Partial Class ALARMS
         '
         'Label2
         '
-        Me.Label2.BackColor = System.Drawing.Color.Black
-        Me.Label2.ForeColor = System.Drawing.Color.Cyan
+        Me.Label2.BackColor = System.Drawing.Color.White
+        Me.Label2.ForeColor = System.Drawing.Color.Black
         Me.Label2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label2, "Label2")
@@ -123,8 +123,8 @@ Partial Class ALARMS
         '
         'Label3
         '
-        Me.Label3.BackColor = System.Drawing.Color.Black
-        Me.Label3.ForeColor = System.Drawing.Color.Cyan
+        Me.Label3.BackColor = System.Drawing.Color.White
+        Me.Label3.ForeColor = System.Drawing.Color.Black
         Me.Label3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label3, "Label3")
@@ -134,8 +134,8 @@ Partial Class ALARMS
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -146,8 +146,8 @@ Partial Class ALARMS
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -158,8 +158,8 @@ Partial Class ALARMS
         '
         '_Label1_2
         '
-        Me._Label1_2.BackColor = System.Drawing.Color.Black
-        Me._Label1_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_2.BackColor = System.Drawing.Color.White
+        Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
@@ -170,8 +170,8 @@ Partial Class ALARMS
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -182,8 +182,8 @@ Partial Class ALARMS
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -194,8 +194,8 @@ Partial Class ALARMS
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -206,8 +206,8 @@ Partial Class ALARMS
         '
         '_Label1_6
         '
-        Me._Label1_6.BackColor = System.Drawing.Color.Black
-        Me._Label1_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_6.BackColor = System.Drawing.Color.White
+        Me._Label1_6.ForeColor = System.Drawing.Color.Black
         Me._Label1_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_6, "Label1(6)")
@@ -218,8 +218,8 @@ Partial Class ALARMS
         '
         '_Label1_7
         '
-        Me._Label1_7.BackColor = System.Drawing.Color.Black
-        Me._Label1_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_7.BackColor = System.Drawing.Color.White
+        Me._Label1_7.ForeColor = System.Drawing.Color.Black
         Me._Label1_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_7, "Label1(7)")
@@ -230,8 +230,8 @@ Partial Class ALARMS
         '
         '_Label1_8
         '
-        Me._Label1_8.BackColor = System.Drawing.Color.Black
-        Me._Label1_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_8.BackColor = System.Drawing.Color.White
+        Me._Label1_8.ForeColor = System.Drawing.Color.Black
         Me._Label1_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_8, "Label1(8)")
@@ -242,8 +242,8 @@ Partial Class ALARMS
         '
         '_Label1_9
         '
-        Me._Label1_9.BackColor = System.Drawing.Color.Black
-        Me._Label1_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_9.BackColor = System.Drawing.Color.White
+        Me._Label1_9.ForeColor = System.Drawing.Color.Black
         Me._Label1_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_9, "Label1(9)")
@@ -254,8 +254,8 @@ Partial Class ALARMS
         '
         '_Label1_10
         '
-        Me._Label1_10.BackColor = System.Drawing.Color.Black
-        Me._Label1_10.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_10.BackColor = System.Drawing.Color.White
+        Me._Label1_10.ForeColor = System.Drawing.Color.Black
         Me._Label1_10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_10.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_10, "Label1(10)")
@@ -266,8 +266,8 @@ Partial Class ALARMS
         '
         '_Label1_11
         '
-        Me._Label1_11.BackColor = System.Drawing.Color.Black
-        Me._Label1_11.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_11.BackColor = System.Drawing.Color.White
+        Me._Label1_11.ForeColor = System.Drawing.Color.Black
         Me._Label1_11.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_11.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_11, "Label1(11)")
@@ -278,8 +278,8 @@ Partial Class ALARMS
         '
         '_Label1_12
         '
-        Me._Label1_12.BackColor = System.Drawing.Color.Black
-        Me._Label1_12.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_12.BackColor = System.Drawing.Color.White
+        Me._Label1_12.ForeColor = System.Drawing.Color.Black
         Me._Label1_12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_12.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_12, "Label1(12)")
@@ -290,8 +290,8 @@ Partial Class ALARMS
         '
         '_Label1_13
         '
-        Me._Label1_13.BackColor = System.Drawing.Color.Black
-        Me._Label1_13.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_13.BackColor = System.Drawing.Color.White
+        Me._Label1_13.ForeColor = System.Drawing.Color.Black
         Me._Label1_13.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_13.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_13, "Label1(13)")
@@ -302,8 +302,8 @@ Partial Class ALARMS
         '
         '_Label1_14
         '
-        Me._Label1_14.BackColor = System.Drawing.Color.Black
-        Me._Label1_14.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_14.BackColor = System.Drawing.Color.White
+        Me._Label1_14.ForeColor = System.Drawing.Color.Black
         Me._Label1_14.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_14.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_14, "Label1(14)")
@@ -314,8 +314,8 @@ Partial Class ALARMS
         '
         '_Label1_15
         '
-        Me._Label1_15.BackColor = System.Drawing.Color.Black
-        Me._Label1_15.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_15.BackColor = System.Drawing.Color.White
+        Me._Label1_15.ForeColor = System.Drawing.Color.Black
         Me._Label1_15.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_15.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_15, "Label1(15)")
@@ -326,8 +326,8 @@ Partial Class ALARMS
         '
         '_Label1_16
         '
-        Me._Label1_16.BackColor = System.Drawing.Color.Black
-        Me._Label1_16.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_16.BackColor = System.Drawing.Color.White
+        Me._Label1_16.ForeColor = System.Drawing.Color.Black
         Me._Label1_16.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_16.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_16, "Label1(16)")
@@ -338,8 +338,8 @@ Partial Class ALARMS
         '
         '_Label1_17
         '
-        Me._Label1_17.BackColor = System.Drawing.Color.Black
-        Me._Label1_17.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_17.BackColor = System.Drawing.Color.White
+        Me._Label1_17.ForeColor = System.Drawing.Color.Black
         Me._Label1_17.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_17.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_17, "Label1(17)")
@@ -350,8 +350,8 @@ Partial Class ALARMS
         '
         '_Label1_18
         '
-        Me._Label1_18.BackColor = System.Drawing.Color.Black
-        Me._Label1_18.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_18.BackColor = System.Drawing.Color.White
+        Me._Label1_18.ForeColor = System.Drawing.Color.Black
         Me._Label1_18.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_18.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_18, "Label1(18)")
@@ -362,8 +362,8 @@ Partial Class ALARMS
         '
         '_Label1_19
         '
-        Me._Label1_19.BackColor = System.Drawing.Color.Black
-        Me._Label1_19.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_19.BackColor = System.Drawing.Color.White
+        Me._Label1_19.ForeColor = System.Drawing.Color.Black
         Me._Label1_19.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_19.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_19, "Label1(19)")
@@ -374,8 +374,8 @@ Partial Class ALARMS
         '
         '_Label1_20
         '
-        Me._Label1_20.BackColor = System.Drawing.Color.Black
-        Me._Label1_20.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_20.BackColor = System.Drawing.Color.White
+        Me._Label1_20.ForeColor = System.Drawing.Color.Black
         Me._Label1_20.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_20.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_20, "Label1(20)")
@@ -386,8 +386,8 @@ Partial Class ALARMS
         '
         '_Label1_21
         '
-        Me._Label1_21.BackColor = System.Drawing.Color.Black
-        Me._Label1_21.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_21.BackColor = System.Drawing.Color.White
+        Me._Label1_21.ForeColor = System.Drawing.Color.Black
         Me._Label1_21.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_21.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_21, "Label1(21)")
@@ -398,8 +398,8 @@ Partial Class ALARMS
         '
         '_Label1_22
         '
-        Me._Label1_22.BackColor = System.Drawing.Color.Black
-        Me._Label1_22.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_22.BackColor = System.Drawing.Color.White
+        Me._Label1_22.ForeColor = System.Drawing.Color.Black
         Me._Label1_22.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_22.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_22, "Label1(22)")
@@ -410,8 +410,8 @@ Partial Class ALARMS
         '
         '_Label1_23
         '
-        Me._Label1_23.BackColor = System.Drawing.Color.Black
-        Me._Label1_23.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_23.BackColor = System.Drawing.Color.White
+        Me._Label1_23.ForeColor = System.Drawing.Color.Black
         Me._Label1_23.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_23.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_23, "Label1(23)")
@@ -422,8 +422,8 @@ Partial Class ALARMS
         '
         '_Label1_24
         '
-        Me._Label1_24.BackColor = System.Drawing.Color.Black
-        Me._Label1_24.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_24.BackColor = System.Drawing.Color.White
+        Me._Label1_24.ForeColor = System.Drawing.Color.Black
         Me._Label1_24.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_24.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_24, "Label1(24)")
@@ -434,8 +434,8 @@ Partial Class ALARMS
         '
         '_Label1_25
         '
-        Me._Label1_25.BackColor = System.Drawing.Color.Black
-        Me._Label1_25.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_25.BackColor = System.Drawing.Color.White
+        Me._Label1_25.ForeColor = System.Drawing.Color.Black
         Me._Label1_25.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_25.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_25, "Label1(25)")
@@ -446,8 +446,8 @@ Partial Class ALARMS
         '
         '_Label1_26
         '
-        Me._Label1_26.BackColor = System.Drawing.Color.Black
-        Me._Label1_26.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_26.BackColor = System.Drawing.Color.White
+        Me._Label1_26.ForeColor = System.Drawing.Color.Black
         Me._Label1_26.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_26.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_26, "Label1(26)")
@@ -458,8 +458,8 @@ Partial Class ALARMS
         '
         '_Label1_27
         '
-        Me._Label1_27.BackColor = System.Drawing.Color.Black
-        Me._Label1_27.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_27.BackColor = System.Drawing.Color.White
+        Me._Label1_27.ForeColor = System.Drawing.Color.Black
         Me._Label1_27.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_27.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_27, "Label1(27)")
@@ -470,8 +470,8 @@ Partial Class ALARMS
         '
         '_Label1_28
         '
-        Me._Label1_28.BackColor = System.Drawing.Color.Black
-        Me._Label1_28.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_28.BackColor = System.Drawing.Color.White
+        Me._Label1_28.ForeColor = System.Drawing.Color.Black
         Me._Label1_28.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_28.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_28, "Label1(28)")
@@ -482,8 +482,8 @@ Partial Class ALARMS
         '
         '_Label1_29
         '
-        Me._Label1_29.BackColor = System.Drawing.Color.Black
-        Me._Label1_29.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_29.BackColor = System.Drawing.Color.White
+        Me._Label1_29.ForeColor = System.Drawing.Color.Black
         Me._Label1_29.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_29.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_29, "Label1(29)")

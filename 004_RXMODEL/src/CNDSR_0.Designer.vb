@@ -58,8 +58,8 @@ Partial Class CNDSR_0
         '
         '_Label3_0
         '
-        Me._Label3_0.BackColor = System.Drawing.Color.Black
-        Me._Label3_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_0.BackColor = System.Drawing.Color.White
+        Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
@@ -70,8 +70,8 @@ Partial Class CNDSR_0
         '
         '_Label4_0
         '
-        Me._Label4_0.BackColor = System.Drawing.Color.Black
-        Me._Label4_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_0.BackColor = System.Drawing.Color.White
+        Me._Label4_0.ForeColor = System.Drawing.Color.Black
         Me._Label4_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_0, "Label4(0)")
@@ -82,8 +82,8 @@ Partial Class CNDSR_0
         '
         '_Label4_1
         '
-        Me._Label4_1.BackColor = System.Drawing.Color.Black
-        Me._Label4_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_1.BackColor = System.Drawing.Color.White
+        Me._Label4_1.ForeColor = System.Drawing.Color.Black
         Me._Label4_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_1, "Label4(1)")
@@ -94,8 +94,8 @@ Partial Class CNDSR_0
         '
         '_Label4_2
         '
-        Me._Label4_2.BackColor = System.Drawing.Color.Black
-        Me._Label4_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_2.BackColor = System.Drawing.Color.White
+        Me._Label4_2.ForeColor = System.Drawing.Color.Black
         Me._Label4_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_2, "Label4(2)")
@@ -106,8 +106,8 @@ Partial Class CNDSR_0
         '
         '_Label4_3
         '
-        Me._Label4_3.BackColor = System.Drawing.Color.Black
-        Me._Label4_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_3.BackColor = System.Drawing.Color.White
+        Me._Label4_3.ForeColor = System.Drawing.Color.Black
         Me._Label4_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_3, "Label4(3)")
@@ -118,8 +118,8 @@ Partial Class CNDSR_0
         '
         '_Label10_0
         '
-        Me._Label10_0.BackColor = System.Drawing.Color.Black
-        Me._Label10_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_0.BackColor = System.Drawing.Color.White
+        Me._Label10_0.ForeColor = System.Drawing.Color.Black
         Me._Label10_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_0, "Label10(0)")
@@ -130,8 +130,8 @@ Partial Class CNDSR_0
         '
         '_Label10_1
         '
-        Me._Label10_1.BackColor = System.Drawing.Color.Black
-        Me._Label10_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_1.BackColor = System.Drawing.Color.White
+        Me._Label10_1.ForeColor = System.Drawing.Color.Black
         Me._Label10_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_1, "Label10(1)")
@@ -142,8 +142,8 @@ Partial Class CNDSR_0
         '
         '_Label10_2
         '
-        Me._Label10_2.BackColor = System.Drawing.Color.Black
-        Me._Label10_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_2.BackColor = System.Drawing.Color.White
+        Me._Label10_2.ForeColor = System.Drawing.Color.Black
         Me._Label10_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_2, "Label10(2)")
@@ -154,8 +154,8 @@ Partial Class CNDSR_0
         '
         '_Label10_3
         '
-        Me._Label10_3.BackColor = System.Drawing.Color.Black
-        Me._Label10_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_3.BackColor = System.Drawing.Color.White
+        Me._Label10_3.ForeColor = System.Drawing.Color.Black
         Me._Label10_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_3, "Label10(3)")

@@ -69,8 +69,8 @@ Partial Class COND_MAKEUP
         '
         '_Label7_0
         '
-        Me._Label7_0.BackColor = System.Drawing.Color.Black
-        Me._Label7_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_0.BackColor = System.Drawing.Color.White
+        Me._Label7_0.ForeColor = System.Drawing.Color.Black
         Me._Label7_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_0, "Label7(0)")
@@ -81,8 +81,8 @@ Partial Class COND_MAKEUP
         '
         '_Label7_1
         '
-        Me._Label7_1.BackColor = System.Drawing.Color.Black
-        Me._Label7_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_1.BackColor = System.Drawing.Color.White
+        Me._Label7_1.ForeColor = System.Drawing.Color.Black
         Me._Label7_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_1, "Label7(1)")
@@ -93,8 +93,8 @@ Partial Class COND_MAKEUP
         '
         '_Label7_2
         '
-        Me._Label7_2.BackColor = System.Drawing.Color.Black
-        Me._Label7_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_2.BackColor = System.Drawing.Color.White
+        Me._Label7_2.ForeColor = System.Drawing.Color.Black
         Me._Label7_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_2, "Label7(2)")
@@ -105,8 +105,8 @@ Partial Class COND_MAKEUP
         '
         '_Label7_3
         '
-        Me._Label7_3.BackColor = System.Drawing.Color.Black
-        Me._Label7_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_3.BackColor = System.Drawing.Color.White
+        Me._Label7_3.ForeColor = System.Drawing.Color.Black
         Me._Label7_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_3, "Label7(3)")
@@ -117,8 +117,8 @@ Partial Class COND_MAKEUP
         '
         '_Label7_4
         '
-        Me._Label7_4.BackColor = System.Drawing.Color.Black
-        Me._Label7_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_4.BackColor = System.Drawing.Color.White
+        Me._Label7_4.ForeColor = System.Drawing.Color.Black
         Me._Label7_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_4, "Label7(4)")
@@ -129,8 +129,8 @@ Partial Class COND_MAKEUP
         '
         '_Label7_5
         '
-        Me._Label7_5.BackColor = System.Drawing.Color.Black
-        Me._Label7_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_5.BackColor = System.Drawing.Color.White
+        Me._Label7_5.ForeColor = System.Drawing.Color.Black
         Me._Label7_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_5, "Label7(5)")

@@ -49,8 +49,8 @@ Partial Class Drain_ctrl
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -61,8 +61,8 @@ Partial Class Drain_ctrl
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -73,8 +73,8 @@ Partial Class Drain_ctrl
         '
         '_Label2_0
         '
-        Me._Label2_0.BackColor = System.Drawing.Color.Black
-        Me._Label2_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_0.BackColor = System.Drawing.Color.White
+        Me._Label2_0.ForeColor = System.Drawing.Color.Black
         Me._Label2_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_0, "Label2(0)")
@@ -85,8 +85,8 @@ Partial Class Drain_ctrl
         '
         '_Label2_1
         '
-        Me._Label2_1.BackColor = System.Drawing.Color.Black
-        Me._Label2_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_1.BackColor = System.Drawing.Color.White
+        Me._Label2_1.ForeColor = System.Drawing.Color.Black
         Me._Label2_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_1, "Label2(1)")

@@ -42,8 +42,8 @@ Partial Class FO_Report
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -54,8 +54,8 @@ Partial Class FO_Report
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -66,8 +66,8 @@ Partial Class FO_Report
         '
         'Label2
         '
-        Me.Label2.BackColor = System.Drawing.Color.Black
-        Me.Label2.ForeColor = System.Drawing.Color.Cyan
+        Me.Label2.BackColor = System.Drawing.Color.White
+        Me.Label2.ForeColor = System.Drawing.Color.Black
         Me.Label2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label2, "Label2")
@@ -77,8 +77,8 @@ Partial Class FO_Report
         '
         'Label3
         '
-        Me.Label3.BackColor = System.Drawing.Color.Black
-        Me.Label3.ForeColor = System.Drawing.Color.Cyan
+        Me.Label3.BackColor = System.Drawing.Color.White
+        Me.Label3.ForeColor = System.Drawing.Color.Black
         Me.Label3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label3, "Label3")

@@ -63,8 +63,8 @@ Partial Class HEPA_FLTR
         '
         '_Label4_0
         '
-        Me._Label4_0.BackColor = System.Drawing.Color.Black
-        Me._Label4_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_0.BackColor = System.Drawing.Color.White
+        Me._Label4_0.ForeColor = System.Drawing.Color.Black
         Me._Label4_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_0, "Label4(0)")
@@ -75,8 +75,8 @@ Partial Class HEPA_FLTR
         '
         '_Label4_1
         '
-        Me._Label4_1.BackColor = System.Drawing.Color.Black
-        Me._Label4_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_1.BackColor = System.Drawing.Color.White
+        Me._Label4_1.ForeColor = System.Drawing.Color.Black
         Me._Label4_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_1, "Label4(1)")
@@ -87,8 +87,8 @@ Partial Class HEPA_FLTR
         '
         '_Label4_2
         '
-        Me._Label4_2.BackColor = System.Drawing.Color.Black
-        Me._Label4_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_2.BackColor = System.Drawing.Color.White
+        Me._Label4_2.ForeColor = System.Drawing.Color.Black
         Me._Label4_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_2, "Label4(2)")

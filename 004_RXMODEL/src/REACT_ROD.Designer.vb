@@ -280,8 +280,8 @@ Partial Class REACT_ROD
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -292,8 +292,8 @@ Partial Class REACT_ROD
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -304,8 +304,8 @@ Partial Class REACT_ROD
         '
         '_Label1_2
         '
-        Me._Label1_2.BackColor = System.Drawing.Color.Black
-        Me._Label1_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_2.BackColor = System.Drawing.Color.White
+        Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
@@ -316,8 +316,8 @@ Partial Class REACT_ROD
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -328,8 +328,8 @@ Partial Class REACT_ROD
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -340,8 +340,8 @@ Partial Class REACT_ROD
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -352,8 +352,8 @@ Partial Class REACT_ROD
         '
         '_Label1_6
         '
-        Me._Label1_6.BackColor = System.Drawing.Color.Black
-        Me._Label1_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_6.BackColor = System.Drawing.Color.White
+        Me._Label1_6.ForeColor = System.Drawing.Color.Black
         Me._Label1_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_6, "Label1(6)")
@@ -364,8 +364,8 @@ Partial Class REACT_ROD
         '
         '_Label1_7
         '
-        Me._Label1_7.BackColor = System.Drawing.Color.Black
-        Me._Label1_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_7.BackColor = System.Drawing.Color.White
+        Me._Label1_7.ForeColor = System.Drawing.Color.Black
         Me._Label1_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_7, "Label1(7)")
@@ -376,8 +376,8 @@ Partial Class REACT_ROD
         '
         '_Label1_8
         '
-        Me._Label1_8.BackColor = System.Drawing.Color.Black
-        Me._Label1_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_8.BackColor = System.Drawing.Color.White
+        Me._Label1_8.ForeColor = System.Drawing.Color.Black
         Me._Label1_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_8, "Label1(8)")
@@ -388,8 +388,8 @@ Partial Class REACT_ROD
         '
         '_Label1_9
         '
-        Me._Label1_9.BackColor = System.Drawing.Color.Black
-        Me._Label1_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_9.BackColor = System.Drawing.Color.White
+        Me._Label1_9.ForeColor = System.Drawing.Color.Black
         Me._Label1_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_9, "Label1(9)")
@@ -400,8 +400,8 @@ Partial Class REACT_ROD
         '
         '_Label1_10
         '
-        Me._Label1_10.BackColor = System.Drawing.Color.Black
-        Me._Label1_10.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_10.BackColor = System.Drawing.Color.White
+        Me._Label1_10.ForeColor = System.Drawing.Color.Black
         Me._Label1_10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_10.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_10, "Label1(10)")
@@ -412,8 +412,8 @@ Partial Class REACT_ROD
         '
         '_Label1_11
         '
-        Me._Label1_11.BackColor = System.Drawing.Color.Black
-        Me._Label1_11.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_11.BackColor = System.Drawing.Color.White
+        Me._Label1_11.ForeColor = System.Drawing.Color.Black
         Me._Label1_11.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_11.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_11, "Label1(11)")
@@ -424,8 +424,8 @@ Partial Class REACT_ROD
         '
         '_Label1_12
         '
-        Me._Label1_12.BackColor = System.Drawing.Color.Black
-        Me._Label1_12.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_12.BackColor = System.Drawing.Color.White
+        Me._Label1_12.ForeColor = System.Drawing.Color.Black
         Me._Label1_12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_12.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_12, "Label1(12)")
@@ -436,8 +436,8 @@ Partial Class REACT_ROD
         '
         '_Label1_13
         '
-        Me._Label1_13.BackColor = System.Drawing.Color.Black
-        Me._Label1_13.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_13.BackColor = System.Drawing.Color.White
+        Me._Label1_13.ForeColor = System.Drawing.Color.Black
         Me._Label1_13.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_13.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_13, "Label1(13)")
@@ -448,8 +448,8 @@ Partial Class REACT_ROD
         '
         '_Label1_14
         '
-        Me._Label1_14.BackColor = System.Drawing.Color.Black
-        Me._Label1_14.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_14.BackColor = System.Drawing.Color.White
+        Me._Label1_14.ForeColor = System.Drawing.Color.Black
         Me._Label1_14.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_14.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_14, "Label1(14)")
@@ -460,8 +460,8 @@ Partial Class REACT_ROD
         '
         '_Label1_15
         '
-        Me._Label1_15.BackColor = System.Drawing.Color.Black
-        Me._Label1_15.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_15.BackColor = System.Drawing.Color.White
+        Me._Label1_15.ForeColor = System.Drawing.Color.Black
         Me._Label1_15.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_15.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_15, "Label1(15)")
@@ -472,8 +472,8 @@ Partial Class REACT_ROD
         '
         '_Label1_16
         '
-        Me._Label1_16.BackColor = System.Drawing.Color.Black
-        Me._Label1_16.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_16.BackColor = System.Drawing.Color.White
+        Me._Label1_16.ForeColor = System.Drawing.Color.Black
         Me._Label1_16.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_16.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_16, "Label1(16)")
@@ -484,8 +484,8 @@ Partial Class REACT_ROD
         '
         '_Label1_17
         '
-        Me._Label1_17.BackColor = System.Drawing.Color.Black
-        Me._Label1_17.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_17.BackColor = System.Drawing.Color.White
+        Me._Label1_17.ForeColor = System.Drawing.Color.Black
         Me._Label1_17.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_17.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_17, "Label1(17)")
@@ -496,8 +496,8 @@ Partial Class REACT_ROD
         '
         '_Label1_18
         '
-        Me._Label1_18.BackColor = System.Drawing.Color.Black
-        Me._Label1_18.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_18.BackColor = System.Drawing.Color.White
+        Me._Label1_18.ForeColor = System.Drawing.Color.Black
         Me._Label1_18.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_18.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_18, "Label1(18)")
@@ -508,8 +508,8 @@ Partial Class REACT_ROD
         '
         '_Label1_19
         '
-        Me._Label1_19.BackColor = System.Drawing.Color.Black
-        Me._Label1_19.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_19.BackColor = System.Drawing.Color.White
+        Me._Label1_19.ForeColor = System.Drawing.Color.Black
         Me._Label1_19.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_19.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_19, "Label1(19)")
@@ -520,8 +520,8 @@ Partial Class REACT_ROD
         '
         '_Label1_20
         '
-        Me._Label1_20.BackColor = System.Drawing.Color.Black
-        Me._Label1_20.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_20.BackColor = System.Drawing.Color.White
+        Me._Label1_20.ForeColor = System.Drawing.Color.Black
         Me._Label1_20.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_20.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_20, "Label1(20)")
@@ -532,8 +532,8 @@ Partial Class REACT_ROD
         '
         '_Label1_21
         '
-        Me._Label1_21.BackColor = System.Drawing.Color.Black
-        Me._Label1_21.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_21.BackColor = System.Drawing.Color.White
+        Me._Label1_21.ForeColor = System.Drawing.Color.Black
         Me._Label1_21.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_21.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_21, "Label1(21)")
@@ -544,8 +544,8 @@ Partial Class REACT_ROD
         '
         '_Label1_22
         '
-        Me._Label1_22.BackColor = System.Drawing.Color.Black
-        Me._Label1_22.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_22.BackColor = System.Drawing.Color.White
+        Me._Label1_22.ForeColor = System.Drawing.Color.Black
         Me._Label1_22.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_22.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_22, "Label1(22)")
@@ -556,8 +556,8 @@ Partial Class REACT_ROD
         '
         '_Label1_23
         '
-        Me._Label1_23.BackColor = System.Drawing.Color.Black
-        Me._Label1_23.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_23.BackColor = System.Drawing.Color.White
+        Me._Label1_23.ForeColor = System.Drawing.Color.Black
         Me._Label1_23.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_23.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_23, "Label1(23)")
@@ -568,8 +568,8 @@ Partial Class REACT_ROD
         '
         '_Label1_24
         '
-        Me._Label1_24.BackColor = System.Drawing.Color.Black
-        Me._Label1_24.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_24.BackColor = System.Drawing.Color.White
+        Me._Label1_24.ForeColor = System.Drawing.Color.Black
         Me._Label1_24.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_24.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_24, "Label1(24)")
@@ -580,8 +580,8 @@ Partial Class REACT_ROD
         '
         '_Label2_0
         '
-        Me._Label2_0.BackColor = System.Drawing.Color.Black
-        Me._Label2_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_0.BackColor = System.Drawing.Color.White
+        Me._Label2_0.ForeColor = System.Drawing.Color.Black
         Me._Label2_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_0, "Label2(0)")
@@ -592,8 +592,8 @@ Partial Class REACT_ROD
         '
         '_Label2_1
         '
-        Me._Label2_1.BackColor = System.Drawing.Color.Black
-        Me._Label2_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_1.BackColor = System.Drawing.Color.White
+        Me._Label2_1.ForeColor = System.Drawing.Color.Black
         Me._Label2_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_1, "Label2(1)")
@@ -604,8 +604,8 @@ Partial Class REACT_ROD
         '
         '_Label2_2
         '
-        Me._Label2_2.BackColor = System.Drawing.Color.Black
-        Me._Label2_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_2.BackColor = System.Drawing.Color.White
+        Me._Label2_2.ForeColor = System.Drawing.Color.Black
         Me._Label2_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_2, "Label2(2)")
@@ -616,8 +616,8 @@ Partial Class REACT_ROD
         '
         '_Label2_3
         '
-        Me._Label2_3.BackColor = System.Drawing.Color.Black
-        Me._Label2_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_3.BackColor = System.Drawing.Color.White
+        Me._Label2_3.ForeColor = System.Drawing.Color.Black
         Me._Label2_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_3, "Label2(3)")
@@ -628,8 +628,8 @@ Partial Class REACT_ROD
         '
         '_Label2_4
         '
-        Me._Label2_4.BackColor = System.Drawing.Color.Black
-        Me._Label2_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_4.BackColor = System.Drawing.Color.White
+        Me._Label2_4.ForeColor = System.Drawing.Color.Black
         Me._Label2_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_4, "Label2(4)")
@@ -640,8 +640,8 @@ Partial Class REACT_ROD
         '
         '_Label2_5
         '
-        Me._Label2_5.BackColor = System.Drawing.Color.Black
-        Me._Label2_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_5.BackColor = System.Drawing.Color.White
+        Me._Label2_5.ForeColor = System.Drawing.Color.Black
         Me._Label2_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_5, "Label2(5)")
@@ -652,8 +652,8 @@ Partial Class REACT_ROD
         '
         '_Label2_6
         '
-        Me._Label2_6.BackColor = System.Drawing.Color.Black
-        Me._Label2_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_6.BackColor = System.Drawing.Color.White
+        Me._Label2_6.ForeColor = System.Drawing.Color.Black
         Me._Label2_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_6, "Label2(6)")
@@ -664,8 +664,8 @@ Partial Class REACT_ROD
         '
         '_Label2_7
         '
-        Me._Label2_7.BackColor = System.Drawing.Color.Black
-        Me._Label2_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_7.BackColor = System.Drawing.Color.White
+        Me._Label2_7.ForeColor = System.Drawing.Color.Black
         Me._Label2_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_7, "Label2(7)")
@@ -676,8 +676,8 @@ Partial Class REACT_ROD
         '
         '_Label2_8
         '
-        Me._Label2_8.BackColor = System.Drawing.Color.Black
-        Me._Label2_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_8.BackColor = System.Drawing.Color.White
+        Me._Label2_8.ForeColor = System.Drawing.Color.Black
         Me._Label2_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_8, "Label2(8)")
@@ -688,8 +688,8 @@ Partial Class REACT_ROD
         '
         '_Label2_9
         '
-        Me._Label2_9.BackColor = System.Drawing.Color.Black
-        Me._Label2_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_9.BackColor = System.Drawing.Color.White
+        Me._Label2_9.ForeColor = System.Drawing.Color.Black
         Me._Label2_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_9, "Label2(9)")
@@ -700,8 +700,8 @@ Partial Class REACT_ROD
         '
         '_Label2_10
         '
-        Me._Label2_10.BackColor = System.Drawing.Color.Black
-        Me._Label2_10.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_10.BackColor = System.Drawing.Color.White
+        Me._Label2_10.ForeColor = System.Drawing.Color.Black
         Me._Label2_10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_10.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_10, "Label2(10)")
@@ -712,8 +712,8 @@ Partial Class REACT_ROD
         '
         '_Label2_11
         '
-        Me._Label2_11.BackColor = System.Drawing.Color.Black
-        Me._Label2_11.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_11.BackColor = System.Drawing.Color.White
+        Me._Label2_11.ForeColor = System.Drawing.Color.Black
         Me._Label2_11.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_11.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_11, "Label2(11)")
@@ -724,8 +724,8 @@ Partial Class REACT_ROD
         '
         '_Label2_12
         '
-        Me._Label2_12.BackColor = System.Drawing.Color.Black
-        Me._Label2_12.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_12.BackColor = System.Drawing.Color.White
+        Me._Label2_12.ForeColor = System.Drawing.Color.Black
         Me._Label2_12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_12.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_12, "Label2(12)")
@@ -736,8 +736,8 @@ Partial Class REACT_ROD
         '
         '_Label2_13
         '
-        Me._Label2_13.BackColor = System.Drawing.Color.Black
-        Me._Label2_13.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_13.BackColor = System.Drawing.Color.White
+        Me._Label2_13.ForeColor = System.Drawing.Color.Black
         Me._Label2_13.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_13.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_13, "Label2(13)")
@@ -748,8 +748,8 @@ Partial Class REACT_ROD
         '
         '_Label2_14
         '
-        Me._Label2_14.BackColor = System.Drawing.Color.Black
-        Me._Label2_14.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_14.BackColor = System.Drawing.Color.White
+        Me._Label2_14.ForeColor = System.Drawing.Color.Black
         Me._Label2_14.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_14.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_14, "Label2(14)")
@@ -760,8 +760,8 @@ Partial Class REACT_ROD
         '
         '_Label2_15
         '
-        Me._Label2_15.BackColor = System.Drawing.Color.Black
-        Me._Label2_15.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_15.BackColor = System.Drawing.Color.White
+        Me._Label2_15.ForeColor = System.Drawing.Color.Black
         Me._Label2_15.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_15.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_15, "Label2(15)")
@@ -772,8 +772,8 @@ Partial Class REACT_ROD
         '
         '_Label2_16
         '
-        Me._Label2_16.BackColor = System.Drawing.Color.Black
-        Me._Label2_16.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_16.BackColor = System.Drawing.Color.White
+        Me._Label2_16.ForeColor = System.Drawing.Color.Black
         Me._Label2_16.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_16.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_16, "Label2(16)")
@@ -784,8 +784,8 @@ Partial Class REACT_ROD
         '
         '_Label2_17
         '
-        Me._Label2_17.BackColor = System.Drawing.Color.Black
-        Me._Label2_17.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_17.BackColor = System.Drawing.Color.White
+        Me._Label2_17.ForeColor = System.Drawing.Color.Black
         Me._Label2_17.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_17.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_17, "Label2(17)")
@@ -796,8 +796,8 @@ Partial Class REACT_ROD
         '
         '_Label2_18
         '
-        Me._Label2_18.BackColor = System.Drawing.Color.Black
-        Me._Label2_18.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_18.BackColor = System.Drawing.Color.White
+        Me._Label2_18.ForeColor = System.Drawing.Color.Black
         Me._Label2_18.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_18.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_18, "Label2(18)")
@@ -808,8 +808,8 @@ Partial Class REACT_ROD
         '
         '_Label2_19
         '
-        Me._Label2_19.BackColor = System.Drawing.Color.Black
-        Me._Label2_19.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_19.BackColor = System.Drawing.Color.White
+        Me._Label2_19.ForeColor = System.Drawing.Color.Black
         Me._Label2_19.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_19.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_19, "Label2(19)")
@@ -820,8 +820,8 @@ Partial Class REACT_ROD
         '
         '_Label2_20
         '
-        Me._Label2_20.BackColor = System.Drawing.Color.Black
-        Me._Label2_20.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_20.BackColor = System.Drawing.Color.White
+        Me._Label2_20.ForeColor = System.Drawing.Color.Black
         Me._Label2_20.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_20.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_20, "Label2(20)")
@@ -832,8 +832,8 @@ Partial Class REACT_ROD
         '
         '_Label2_21
         '
-        Me._Label2_21.BackColor = System.Drawing.Color.Black
-        Me._Label2_21.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_21.BackColor = System.Drawing.Color.White
+        Me._Label2_21.ForeColor = System.Drawing.Color.Black
         Me._Label2_21.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_21.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_21, "Label2(21)")
@@ -844,8 +844,8 @@ Partial Class REACT_ROD
         '
         '_Label2_22
         '
-        Me._Label2_22.BackColor = System.Drawing.Color.Black
-        Me._Label2_22.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_22.BackColor = System.Drawing.Color.White
+        Me._Label2_22.ForeColor = System.Drawing.Color.Black
         Me._Label2_22.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_22.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_22, "Label2(22)")
@@ -856,8 +856,8 @@ Partial Class REACT_ROD
         '
         '_Label2_23
         '
-        Me._Label2_23.BackColor = System.Drawing.Color.Black
-        Me._Label2_23.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_23.BackColor = System.Drawing.Color.White
+        Me._Label2_23.ForeColor = System.Drawing.Color.Black
         Me._Label2_23.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_23.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_23, "Label2(23)")
@@ -868,8 +868,8 @@ Partial Class REACT_ROD
         '
         '_Label2_24
         '
-        Me._Label2_24.BackColor = System.Drawing.Color.Black
-        Me._Label2_24.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_24.BackColor = System.Drawing.Color.White
+        Me._Label2_24.ForeColor = System.Drawing.Color.Black
         Me._Label2_24.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_24.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_24, "Label2(24)")
@@ -880,8 +880,8 @@ Partial Class REACT_ROD
         '
         '_Label3_0
         '
-        Me._Label3_0.BackColor = System.Drawing.Color.Black
-        Me._Label3_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_0.BackColor = System.Drawing.Color.White
+        Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
@@ -892,8 +892,8 @@ Partial Class REACT_ROD
         '
         '_Label3_1
         '
-        Me._Label3_1.BackColor = System.Drawing.Color.Black
-        Me._Label3_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_1.BackColor = System.Drawing.Color.White
+        Me._Label3_1.ForeColor = System.Drawing.Color.Black
         Me._Label3_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_1, "Label3(1)")
@@ -904,8 +904,8 @@ Partial Class REACT_ROD
         '
         '_Label3_2
         '
-        Me._Label3_2.BackColor = System.Drawing.Color.Black
-        Me._Label3_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_2.BackColor = System.Drawing.Color.White
+        Me._Label3_2.ForeColor = System.Drawing.Color.Black
         Me._Label3_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_2, "Label3(2)")
@@ -916,8 +916,8 @@ Partial Class REACT_ROD
         '
         '_Label3_3
         '
-        Me._Label3_3.BackColor = System.Drawing.Color.Black
-        Me._Label3_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_3.BackColor = System.Drawing.Color.White
+        Me._Label3_3.ForeColor = System.Drawing.Color.Black
         Me._Label3_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_3, "Label3(3)")
@@ -928,8 +928,8 @@ Partial Class REACT_ROD
         '
         '_Label3_4
         '
-        Me._Label3_4.BackColor = System.Drawing.Color.Black
-        Me._Label3_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_4.BackColor = System.Drawing.Color.White
+        Me._Label3_4.ForeColor = System.Drawing.Color.Black
         Me._Label3_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_4, "Label3(4)")
@@ -940,8 +940,8 @@ Partial Class REACT_ROD
         '
         '_Label3_5
         '
-        Me._Label3_5.BackColor = System.Drawing.Color.Black
-        Me._Label3_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_5.BackColor = System.Drawing.Color.White
+        Me._Label3_5.ForeColor = System.Drawing.Color.Black
         Me._Label3_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_5, "Label3(5)")
@@ -952,8 +952,8 @@ Partial Class REACT_ROD
         '
         '_Label3_6
         '
-        Me._Label3_6.BackColor = System.Drawing.Color.Black
-        Me._Label3_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_6.BackColor = System.Drawing.Color.White
+        Me._Label3_6.ForeColor = System.Drawing.Color.Black
         Me._Label3_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_6, "Label3(6)")
@@ -964,8 +964,8 @@ Partial Class REACT_ROD
         '
         '_Label3_7
         '
-        Me._Label3_7.BackColor = System.Drawing.Color.Black
-        Me._Label3_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_7.BackColor = System.Drawing.Color.White
+        Me._Label3_7.ForeColor = System.Drawing.Color.Black
         Me._Label3_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_7, "Label3(7)")
@@ -976,8 +976,8 @@ Partial Class REACT_ROD
         '
         '_Label3_8
         '
-        Me._Label3_8.BackColor = System.Drawing.Color.Black
-        Me._Label3_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_8.BackColor = System.Drawing.Color.White
+        Me._Label3_8.ForeColor = System.Drawing.Color.Black
         Me._Label3_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_8, "Label3(8)")
@@ -988,8 +988,8 @@ Partial Class REACT_ROD
         '
         '_Label3_9
         '
-        Me._Label3_9.BackColor = System.Drawing.Color.Black
-        Me._Label3_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_9.BackColor = System.Drawing.Color.White
+        Me._Label3_9.ForeColor = System.Drawing.Color.Black
         Me._Label3_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_9, "Label3(9)")
@@ -1000,8 +1000,8 @@ Partial Class REACT_ROD
         '
         '_Label3_10
         '
-        Me._Label3_10.BackColor = System.Drawing.Color.Black
-        Me._Label3_10.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_10.BackColor = System.Drawing.Color.White
+        Me._Label3_10.ForeColor = System.Drawing.Color.Black
         Me._Label3_10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_10.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_10, "Label3(10)")
@@ -1012,8 +1012,8 @@ Partial Class REACT_ROD
         '
         '_Label3_11
         '
-        Me._Label3_11.BackColor = System.Drawing.Color.Black
-        Me._Label3_11.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_11.BackColor = System.Drawing.Color.White
+        Me._Label3_11.ForeColor = System.Drawing.Color.Black
         Me._Label3_11.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_11.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_11, "Label3(11)")
@@ -1024,8 +1024,8 @@ Partial Class REACT_ROD
         '
         '_Label3_12
         '
-        Me._Label3_12.BackColor = System.Drawing.Color.Black
-        Me._Label3_12.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_12.BackColor = System.Drawing.Color.White
+        Me._Label3_12.ForeColor = System.Drawing.Color.Black
         Me._Label3_12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_12.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_12, "Label3(12)")
@@ -1036,8 +1036,8 @@ Partial Class REACT_ROD
         '
         '_Label3_13
         '
-        Me._Label3_13.BackColor = System.Drawing.Color.Black
-        Me._Label3_13.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_13.BackColor = System.Drawing.Color.White
+        Me._Label3_13.ForeColor = System.Drawing.Color.Black
         Me._Label3_13.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_13.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_13, "Label3(13)")
@@ -1048,8 +1048,8 @@ Partial Class REACT_ROD
         '
         '_Label3_14
         '
-        Me._Label3_14.BackColor = System.Drawing.Color.Black
-        Me._Label3_14.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_14.BackColor = System.Drawing.Color.White
+        Me._Label3_14.ForeColor = System.Drawing.Color.Black
         Me._Label3_14.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_14.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_14, "Label3(14)")
@@ -1060,8 +1060,8 @@ Partial Class REACT_ROD
         '
         '_Label3_15
         '
-        Me._Label3_15.BackColor = System.Drawing.Color.Black
-        Me._Label3_15.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_15.BackColor = System.Drawing.Color.White
+        Me._Label3_15.ForeColor = System.Drawing.Color.Black
         Me._Label3_15.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_15.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_15, "Label3(15)")
@@ -1072,8 +1072,8 @@ Partial Class REACT_ROD
         '
         '_Label3_16
         '
-        Me._Label3_16.BackColor = System.Drawing.Color.Black
-        Me._Label3_16.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_16.BackColor = System.Drawing.Color.White
+        Me._Label3_16.ForeColor = System.Drawing.Color.Black
         Me._Label3_16.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_16.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_16, "Label3(16)")
@@ -1084,8 +1084,8 @@ Partial Class REACT_ROD
         '
         '_Label3_17
         '
-        Me._Label3_17.BackColor = System.Drawing.Color.Black
-        Me._Label3_17.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_17.BackColor = System.Drawing.Color.White
+        Me._Label3_17.ForeColor = System.Drawing.Color.Black
         Me._Label3_17.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_17.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_17, "Label3(17)")
@@ -1096,8 +1096,8 @@ Partial Class REACT_ROD
         '
         '_Label3_18
         '
-        Me._Label3_18.BackColor = System.Drawing.Color.Black
-        Me._Label3_18.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_18.BackColor = System.Drawing.Color.White
+        Me._Label3_18.ForeColor = System.Drawing.Color.Black
         Me._Label3_18.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_18.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_18, "Label3(18)")
@@ -1108,8 +1108,8 @@ Partial Class REACT_ROD
         '
         '_Label3_19
         '
-        Me._Label3_19.BackColor = System.Drawing.Color.Black
-        Me._Label3_19.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_19.BackColor = System.Drawing.Color.White
+        Me._Label3_19.ForeColor = System.Drawing.Color.Black
         Me._Label3_19.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_19.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_19, "Label3(19)")
@@ -1120,8 +1120,8 @@ Partial Class REACT_ROD
         '
         '_Label3_20
         '
-        Me._Label3_20.BackColor = System.Drawing.Color.Black
-        Me._Label3_20.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_20.BackColor = System.Drawing.Color.White
+        Me._Label3_20.ForeColor = System.Drawing.Color.Black
         Me._Label3_20.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_20.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_20, "Label3(20)")
@@ -1132,8 +1132,8 @@ Partial Class REACT_ROD
         '
         '_Label3_21
         '
-        Me._Label3_21.BackColor = System.Drawing.Color.Black
-        Me._Label3_21.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_21.BackColor = System.Drawing.Color.White
+        Me._Label3_21.ForeColor = System.Drawing.Color.Black
         Me._Label3_21.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_21.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_21, "Label3(21)")
@@ -1144,8 +1144,8 @@ Partial Class REACT_ROD
         '
         '_Label3_22
         '
-        Me._Label3_22.BackColor = System.Drawing.Color.Black
-        Me._Label3_22.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_22.BackColor = System.Drawing.Color.White
+        Me._Label3_22.ForeColor = System.Drawing.Color.Black
         Me._Label3_22.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_22.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_22, "Label3(22)")
@@ -1156,8 +1156,8 @@ Partial Class REACT_ROD
         '
         '_Label3_23
         '
-        Me._Label3_23.BackColor = System.Drawing.Color.Black
-        Me._Label3_23.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_23.BackColor = System.Drawing.Color.White
+        Me._Label3_23.ForeColor = System.Drawing.Color.Black
         Me._Label3_23.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_23.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_23, "Label3(23)")
@@ -1168,8 +1168,8 @@ Partial Class REACT_ROD
         '
         '_Label3_24
         '
-        Me._Label3_24.BackColor = System.Drawing.Color.Black
-        Me._Label3_24.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_24.BackColor = System.Drawing.Color.White
+        Me._Label3_24.ForeColor = System.Drawing.Color.Black
         Me._Label3_24.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_24.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_24, "Label3(24)")
@@ -1405,8 +1405,8 @@ Partial Class REACT_ROD
         '
         '_Label7_0
         '
-        Me._Label7_0.BackColor = System.Drawing.Color.Black
-        Me._Label7_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_0.BackColor = System.Drawing.Color.White
+        Me._Label7_0.ForeColor = System.Drawing.Color.Black
         Me._Label7_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_0, "Label7(0)")
@@ -1417,8 +1417,8 @@ Partial Class REACT_ROD
         '
         '_Label7_1
         '
-        Me._Label7_1.BackColor = System.Drawing.Color.Black
-        Me._Label7_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_1.BackColor = System.Drawing.Color.White
+        Me._Label7_1.ForeColor = System.Drawing.Color.Black
         Me._Label7_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_1, "Label7(1)")
@@ -1429,8 +1429,8 @@ Partial Class REACT_ROD
         '
         '_Label7_2
         '
-        Me._Label7_2.BackColor = System.Drawing.Color.Black
-        Me._Label7_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_2.BackColor = System.Drawing.Color.White
+        Me._Label7_2.ForeColor = System.Drawing.Color.Black
         Me._Label7_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_2, "Label7(2)")
@@ -1441,8 +1441,8 @@ Partial Class REACT_ROD
         '
         'Label4
         '
-        Me.Label4.BackColor = System.Drawing.Color.Black
-        Me.Label4.ForeColor = System.Drawing.Color.Cyan
+        Me.Label4.BackColor = System.Drawing.Color.White
+        Me.Label4.ForeColor = System.Drawing.Color.Black
         Me.Label4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label4, "Label4")
@@ -1452,8 +1452,8 @@ Partial Class REACT_ROD
         '
         'Label5
         '
-        Me.Label5.BackColor = System.Drawing.Color.Black
-        Me.Label5.ForeColor = System.Drawing.Color.Cyan
+        Me.Label5.BackColor = System.Drawing.Color.White
+        Me.Label5.ForeColor = System.Drawing.Color.Black
         Me.Label5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label5, "Label5")
@@ -1463,8 +1463,8 @@ Partial Class REACT_ROD
         '
         'Label12
         '
-        Me.Label12.BackColor = System.Drawing.Color.Black
-        Me.Label12.ForeColor = System.Drawing.Color.Cyan
+        Me.Label12.BackColor = System.Drawing.Color.White
+        Me.Label12.ForeColor = System.Drawing.Color.Black
         Me.Label12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label12.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label12, "Label12")
@@ -1474,8 +1474,8 @@ Partial Class REACT_ROD
         '
         'Label14
         '
-        Me.Label14.BackColor = System.Drawing.Color.Black
-        Me.Label14.ForeColor = System.Drawing.Color.Cyan
+        Me.Label14.BackColor = System.Drawing.Color.White
+        Me.Label14.ForeColor = System.Drawing.Color.Black
         Me.Label14.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label14.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label14, "Label14")

@@ -81,8 +81,8 @@ Partial Class RX_CONTROL
         '
         'Label3
         '
-        Me.Label3.BackColor = System.Drawing.Color.Black
-        Me.Label3.ForeColor = System.Drawing.Color.Cyan
+        Me.Label3.BackColor = System.Drawing.Color.White
+        Me.Label3.ForeColor = System.Drawing.Color.Black
         Me.Label3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label3, "Label3")
@@ -92,8 +92,8 @@ Partial Class RX_CONTROL
         '
         'Label4
         '
-        Me.Label4.BackColor = System.Drawing.Color.Black
-        Me.Label4.ForeColor = System.Drawing.Color.Cyan
+        Me.Label4.BackColor = System.Drawing.Color.White
+        Me.Label4.ForeColor = System.Drawing.Color.Black
         Me.Label4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label4, "Label4")
@@ -103,8 +103,8 @@ Partial Class RX_CONTROL
         '
         'Label5
         '
-        Me.Label5.BackColor = System.Drawing.Color.Black
-        Me.Label5.ForeColor = System.Drawing.Color.Cyan
+        Me.Label5.BackColor = System.Drawing.Color.White
+        Me.Label5.ForeColor = System.Drawing.Color.Black
         Me.Label5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label5, "Label5")
@@ -114,8 +114,8 @@ Partial Class RX_CONTROL
         '
         'Label7
         '
-        Me.Label7.BackColor = System.Drawing.Color.Black
-        Me.Label7.ForeColor = System.Drawing.Color.Cyan
+        Me.Label7.BackColor = System.Drawing.Color.White
+        Me.Label7.ForeColor = System.Drawing.Color.Black
         Me.Label7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label7, "Label7")
@@ -125,8 +125,8 @@ Partial Class RX_CONTROL
         '
         'Label9
         '
-        Me.Label9.BackColor = System.Drawing.Color.Black
-        Me.Label9.ForeColor = System.Drawing.Color.Cyan
+        Me.Label9.BackColor = System.Drawing.Color.White
+        Me.Label9.ForeColor = System.Drawing.Color.Black
         Me.Label9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label9.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label9, "Label9")
@@ -136,8 +136,8 @@ Partial Class RX_CONTROL
         '
         'Label13
         '
-        Me.Label13.BackColor = System.Drawing.Color.Black
-        Me.Label13.ForeColor = System.Drawing.Color.Cyan
+        Me.Label13.BackColor = System.Drawing.Color.White
+        Me.Label13.ForeColor = System.Drawing.Color.Black
         Me.Label13.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label13.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label13, "Label13")
@@ -147,8 +147,8 @@ Partial Class RX_CONTROL
         '
         'Label16
         '
-        Me.Label16.BackColor = System.Drawing.Color.Black
-        Me.Label16.ForeColor = System.Drawing.Color.Cyan
+        Me.Label16.BackColor = System.Drawing.Color.White
+        Me.Label16.ForeColor = System.Drawing.Color.Black
         Me.Label16.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label16.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label16, "Label16")
@@ -158,8 +158,8 @@ Partial Class RX_CONTROL
         '
         'Label19
         '
-        Me.Label19.BackColor = System.Drawing.Color.Black
-        Me.Label19.ForeColor = System.Drawing.Color.Cyan
+        Me.Label19.BackColor = System.Drawing.Color.White
+        Me.Label19.ForeColor = System.Drawing.Color.Black
         Me.Label19.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label19.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label19, "Label19")

@@ -201,8 +201,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -213,8 +213,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -225,8 +225,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_2
         '
-        Me._Label1_2.BackColor = System.Drawing.Color.Black
-        Me._Label1_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_2.BackColor = System.Drawing.Color.White
+        Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
@@ -237,8 +237,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -249,8 +249,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -261,8 +261,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -273,8 +273,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_6
         '
-        Me._Label1_6.BackColor = System.Drawing.Color.Black
-        Me._Label1_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_6.BackColor = System.Drawing.Color.White
+        Me._Label1_6.ForeColor = System.Drawing.Color.Black
         Me._Label1_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_6, "Label1(6)")
@@ -285,8 +285,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_7
         '
-        Me._Label1_7.BackColor = System.Drawing.Color.Black
-        Me._Label1_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_7.BackColor = System.Drawing.Color.White
+        Me._Label1_7.ForeColor = System.Drawing.Color.Black
         Me._Label1_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_7, "Label1(7)")
@@ -297,8 +297,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_8
         '
-        Me._Label1_8.BackColor = System.Drawing.Color.Black
-        Me._Label1_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_8.BackColor = System.Drawing.Color.White
+        Me._Label1_8.ForeColor = System.Drawing.Color.Black
         Me._Label1_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_8, "Label1(8)")
@@ -309,8 +309,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_9
         '
-        Me._Label1_9.BackColor = System.Drawing.Color.Black
-        Me._Label1_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_9.BackColor = System.Drawing.Color.White
+        Me._Label1_9.ForeColor = System.Drawing.Color.Black
         Me._Label1_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_9, "Label1(9)")
@@ -321,8 +321,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_10
         '
-        Me._Label1_10.BackColor = System.Drawing.Color.Black
-        Me._Label1_10.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_10.BackColor = System.Drawing.Color.White
+        Me._Label1_10.ForeColor = System.Drawing.Color.Black
         Me._Label1_10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_10.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_10, "Label1(10)")
@@ -333,8 +333,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_11
         '
-        Me._Label1_11.BackColor = System.Drawing.Color.Black
-        Me._Label1_11.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_11.BackColor = System.Drawing.Color.White
+        Me._Label1_11.ForeColor = System.Drawing.Color.Black
         Me._Label1_11.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_11.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_11, "Label1(11)")
@@ -345,8 +345,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_12
         '
-        Me._Label1_12.BackColor = System.Drawing.Color.Black
-        Me._Label1_12.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_12.BackColor = System.Drawing.Color.White
+        Me._Label1_12.ForeColor = System.Drawing.Color.Black
         Me._Label1_12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_12.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_12, "Label1(12)")
@@ -357,8 +357,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_13
         '
-        Me._Label1_13.BackColor = System.Drawing.Color.Black
-        Me._Label1_13.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_13.BackColor = System.Drawing.Color.White
+        Me._Label1_13.ForeColor = System.Drawing.Color.Black
         Me._Label1_13.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_13.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_13, "Label1(13)")
@@ -369,8 +369,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_14
         '
-        Me._Label1_14.BackColor = System.Drawing.Color.Black
-        Me._Label1_14.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_14.BackColor = System.Drawing.Color.White
+        Me._Label1_14.ForeColor = System.Drawing.Color.Black
         Me._Label1_14.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_14.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_14, "Label1(14)")
@@ -381,8 +381,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_15
         '
-        Me._Label1_15.BackColor = System.Drawing.Color.Black
-        Me._Label1_15.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_15.BackColor = System.Drawing.Color.White
+        Me._Label1_15.ForeColor = System.Drawing.Color.Black
         Me._Label1_15.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_15.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_15, "Label1(15)")
@@ -393,8 +393,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_16
         '
-        Me._Label1_16.BackColor = System.Drawing.Color.Black
-        Me._Label1_16.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_16.BackColor = System.Drawing.Color.White
+        Me._Label1_16.ForeColor = System.Drawing.Color.Black
         Me._Label1_16.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_16.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_16, "Label1(16)")
@@ -405,8 +405,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_17
         '
-        Me._Label1_17.BackColor = System.Drawing.Color.Black
-        Me._Label1_17.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_17.BackColor = System.Drawing.Color.White
+        Me._Label1_17.ForeColor = System.Drawing.Color.Black
         Me._Label1_17.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_17.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_17, "Label1(17)")
@@ -417,8 +417,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_18
         '
-        Me._Label1_18.BackColor = System.Drawing.Color.Black
-        Me._Label1_18.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_18.BackColor = System.Drawing.Color.White
+        Me._Label1_18.ForeColor = System.Drawing.Color.Black
         Me._Label1_18.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_18.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_18, "Label1(18)")
@@ -429,8 +429,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_19
         '
-        Me._Label1_19.BackColor = System.Drawing.Color.Black
-        Me._Label1_19.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_19.BackColor = System.Drawing.Color.White
+        Me._Label1_19.ForeColor = System.Drawing.Color.Black
         Me._Label1_19.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_19.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_19, "Label1(19)")
@@ -441,8 +441,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_20
         '
-        Me._Label1_20.BackColor = System.Drawing.Color.Black
-        Me._Label1_20.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_20.BackColor = System.Drawing.Color.White
+        Me._Label1_20.ForeColor = System.Drawing.Color.Black
         Me._Label1_20.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_20.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_20, "Label1(20)")
@@ -453,8 +453,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_21
         '
-        Me._Label1_21.BackColor = System.Drawing.Color.Black
-        Me._Label1_21.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_21.BackColor = System.Drawing.Color.White
+        Me._Label1_21.ForeColor = System.Drawing.Color.Black
         Me._Label1_21.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_21.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_21, "Label1(21)")
@@ -465,8 +465,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_22
         '
-        Me._Label1_22.BackColor = System.Drawing.Color.Black
-        Me._Label1_22.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_22.BackColor = System.Drawing.Color.White
+        Me._Label1_22.ForeColor = System.Drawing.Color.Black
         Me._Label1_22.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_22.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_22, "Label1(22)")
@@ -477,8 +477,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_23
         '
-        Me._Label1_23.BackColor = System.Drawing.Color.Black
-        Me._Label1_23.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_23.BackColor = System.Drawing.Color.White
+        Me._Label1_23.ForeColor = System.Drawing.Color.Black
         Me._Label1_23.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_23.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_23, "Label1(23)")
@@ -489,8 +489,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_24
         '
-        Me._Label1_24.BackColor = System.Drawing.Color.Black
-        Me._Label1_24.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_24.BackColor = System.Drawing.Color.White
+        Me._Label1_24.ForeColor = System.Drawing.Color.Black
         Me._Label1_24.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_24.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_24, "Label1(24)")
@@ -501,8 +501,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_25
         '
-        Me._Label1_25.BackColor = System.Drawing.Color.Black
-        Me._Label1_25.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_25.BackColor = System.Drawing.Color.White
+        Me._Label1_25.ForeColor = System.Drawing.Color.Black
         Me._Label1_25.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_25.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_25, "Label1(25)")
@@ -513,8 +513,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_26
         '
-        Me._Label1_26.BackColor = System.Drawing.Color.Black
-        Me._Label1_26.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_26.BackColor = System.Drawing.Color.White
+        Me._Label1_26.ForeColor = System.Drawing.Color.Black
         Me._Label1_26.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_26.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_26, "Label1(26)")
@@ -525,8 +525,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_27
         '
-        Me._Label1_27.BackColor = System.Drawing.Color.Black
-        Me._Label1_27.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_27.BackColor = System.Drawing.Color.White
+        Me._Label1_27.ForeColor = System.Drawing.Color.Black
         Me._Label1_27.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_27.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_27, "Label1(27)")
@@ -537,8 +537,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_28
         '
-        Me._Label1_28.BackColor = System.Drawing.Color.Black
-        Me._Label1_28.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_28.BackColor = System.Drawing.Color.White
+        Me._Label1_28.ForeColor = System.Drawing.Color.Black
         Me._Label1_28.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_28.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_28, "Label1(28)")
@@ -549,8 +549,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_29
         '
-        Me._Label1_29.BackColor = System.Drawing.Color.Black
-        Me._Label1_29.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_29.BackColor = System.Drawing.Color.White
+        Me._Label1_29.ForeColor = System.Drawing.Color.Black
         Me._Label1_29.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_29.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_29, "Label1(29)")
@@ -561,8 +561,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_30
         '
-        Me._Label1_30.BackColor = System.Drawing.Color.Black
-        Me._Label1_30.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_30.BackColor = System.Drawing.Color.White
+        Me._Label1_30.ForeColor = System.Drawing.Color.Black
         Me._Label1_30.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_30.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_30, "Label1(30)")
@@ -573,8 +573,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_31
         '
-        Me._Label1_31.BackColor = System.Drawing.Color.Black
-        Me._Label1_31.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_31.BackColor = System.Drawing.Color.White
+        Me._Label1_31.ForeColor = System.Drawing.Color.Black
         Me._Label1_31.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_31.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_31, "Label1(31)")
@@ -585,8 +585,8 @@ Partial Class SCEMAT_0
         '
         '_Label1_32
         '
-        Me._Label1_32.BackColor = System.Drawing.Color.Black
-        Me._Label1_32.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_32.BackColor = System.Drawing.Color.White
+        Me._Label1_32.ForeColor = System.Drawing.Color.Black
         Me._Label1_32.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_32.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_32, "Label1(32)")

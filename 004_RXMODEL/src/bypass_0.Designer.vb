@@ -47,8 +47,8 @@ Partial Class bypass_0
         '
         '_Label2_0
         '
-        Me._Label2_0.BackColor = System.Drawing.Color.Black
-        Me._Label2_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_0.BackColor = System.Drawing.Color.White
+        Me._Label2_0.ForeColor = System.Drawing.Color.Black
         Me._Label2_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_0, "Label2(0)")
@@ -59,8 +59,8 @@ Partial Class bypass_0
         '
         '_Label2_1
         '
-        Me._Label2_1.BackColor = System.Drawing.Color.Black
-        Me._Label2_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_1.BackColor = System.Drawing.Color.White
+        Me._Label2_1.ForeColor = System.Drawing.Color.Black
         Me._Label2_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_1, "Label2(1)")
@@ -71,8 +71,8 @@ Partial Class bypass_0
         '
         '_Label2_2
         '
-        Me._Label2_2.BackColor = System.Drawing.Color.Black
-        Me._Label2_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label2_2.BackColor = System.Drawing.Color.White
+        Me._Label2_2.ForeColor = System.Drawing.Color.Black
         Me._Label2_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label2_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label2_2, "Label2(2)")
@@ -83,8 +83,8 @@ Partial Class bypass_0
         '
         '_Label5_0
         '
-        Me._Label5_0.BackColor = System.Drawing.Color.Black
-        Me._Label5_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_0.BackColor = System.Drawing.Color.White
+        Me._Label5_0.ForeColor = System.Drawing.Color.Black
         Me._Label5_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_0, "Label5(0)")
@@ -95,8 +95,8 @@ Partial Class bypass_0
         '
         '_Label5_1
         '
-        Me._Label5_1.BackColor = System.Drawing.Color.Black
-        Me._Label5_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_1.BackColor = System.Drawing.Color.White
+        Me._Label5_1.ForeColor = System.Drawing.Color.Black
         Me._Label5_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_1, "Label5(1)")

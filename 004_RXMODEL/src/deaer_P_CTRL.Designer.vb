@@ -55,8 +55,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -67,8 +67,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -79,8 +79,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label1_2
         '
-        Me._Label1_2.BackColor = System.Drawing.Color.Black
-        Me._Label1_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_2.BackColor = System.Drawing.Color.White
+        Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
@@ -91,8 +91,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -103,8 +103,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -115,8 +115,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -127,8 +127,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label1_6
         '
-        Me._Label1_6.BackColor = System.Drawing.Color.Black
-        Me._Label1_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_6.BackColor = System.Drawing.Color.White
+        Me._Label1_6.ForeColor = System.Drawing.Color.Black
         Me._Label1_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_6, "Label1(6)")
@@ -139,8 +139,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label5_0
         '
-        Me._Label5_0.BackColor = System.Drawing.Color.Black
-        Me._Label5_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_0.BackColor = System.Drawing.Color.White
+        Me._Label5_0.ForeColor = System.Drawing.Color.Black
         Me._Label5_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_0, "Label5(0)")
@@ -151,8 +151,8 @@ Partial Class deaer_P_CTRL
         '
         '_Label5_1
         '
-        Me._Label5_1.BackColor = System.Drawing.Color.Black
-        Me._Label5_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_1.BackColor = System.Drawing.Color.White
+        Me._Label5_1.ForeColor = System.Drawing.Color.Black
         Me._Label5_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_1, "Label5(1)")

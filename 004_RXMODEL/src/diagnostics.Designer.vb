@@ -45,8 +45,8 @@ Partial Class diagnostics
         '
         '_Label6_4
         '
-        Me._Label6_4.BackColor = System.Drawing.Color.Black
-        Me._Label6_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label6_4.BackColor = System.Drawing.Color.White
+        Me._Label6_4.ForeColor = System.Drawing.Color.Black
         Me._Label6_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label6_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label6_4, "Label6(4)")
@@ -57,8 +57,8 @@ Partial Class diagnostics
         '
         '_Label6_5
         '
-        Me._Label6_5.BackColor = System.Drawing.Color.Black
-        Me._Label6_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label6_5.BackColor = System.Drawing.Color.White
+        Me._Label6_5.ForeColor = System.Drawing.Color.Black
         Me._Label6_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label6_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label6_5, "Label6(5)")
@@ -69,8 +69,8 @@ Partial Class diagnostics
         '
         '_Label7_0
         '
-        Me._Label7_0.BackColor = System.Drawing.Color.Black
-        Me._Label7_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label7_0.BackColor = System.Drawing.Color.White
+        Me._Label7_0.ForeColor = System.Drawing.Color.Black
         Me._Label7_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label7_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label7_0, "Label7(0)")
@@ -81,8 +81,8 @@ Partial Class diagnostics
         '
         'Label18
         '
-        Me.Label18.BackColor = System.Drawing.Color.Black
-        Me.Label18.ForeColor = System.Drawing.Color.Cyan
+        Me.Label18.BackColor = System.Drawing.Color.White
+        Me.Label18.ForeColor = System.Drawing.Color.Black
         Me.Label18.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label18.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label18, "Label18")

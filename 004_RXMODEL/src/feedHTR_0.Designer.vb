@@ -68,8 +68,8 @@ Partial Class feedHTR_0
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -80,8 +80,8 @@ Partial Class feedHTR_0
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -92,8 +92,8 @@ Partial Class feedHTR_0
         '
         '_Label1_2
         '
-        Me._Label1_2.BackColor = System.Drawing.Color.Black
-        Me._Label1_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_2.BackColor = System.Drawing.Color.White
+        Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
@@ -104,8 +104,8 @@ Partial Class feedHTR_0
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -116,8 +116,8 @@ Partial Class feedHTR_0
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -128,8 +128,8 @@ Partial Class feedHTR_0
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -140,8 +140,8 @@ Partial Class feedHTR_0
         '
         '_Label1_6
         '
-        Me._Label1_6.BackColor = System.Drawing.Color.Black
-        Me._Label1_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_6.BackColor = System.Drawing.Color.White
+        Me._Label1_6.ForeColor = System.Drawing.Color.Black
         Me._Label1_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_6, "Label1(6)")
@@ -152,8 +152,8 @@ Partial Class feedHTR_0
         '
         '_Label1_7
         '
-        Me._Label1_7.BackColor = System.Drawing.Color.Black
-        Me._Label1_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_7.BackColor = System.Drawing.Color.White
+        Me._Label1_7.ForeColor = System.Drawing.Color.Black
         Me._Label1_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_7, "Label1(7)")
@@ -164,8 +164,8 @@ Partial Class feedHTR_0
         '
         '_Label1_8
         '
-        Me._Label1_8.BackColor = System.Drawing.Color.Black
-        Me._Label1_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_8.BackColor = System.Drawing.Color.White
+        Me._Label1_8.ForeColor = System.Drawing.Color.Black
         Me._Label1_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_8, "Label1(8)")
@@ -176,8 +176,8 @@ Partial Class feedHTR_0
         '
         '_Label1_9
         '
-        Me._Label1_9.BackColor = System.Drawing.Color.Black
-        Me._Label1_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_9.BackColor = System.Drawing.Color.White
+        Me._Label1_9.ForeColor = System.Drawing.Color.Black
         Me._Label1_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_9, "Label1(9)")
@@ -188,8 +188,8 @@ Partial Class feedHTR_0
         '
         '_Label1_10
         '
-        Me._Label1_10.BackColor = System.Drawing.Color.Black
-        Me._Label1_10.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_10.BackColor = System.Drawing.Color.White
+        Me._Label1_10.ForeColor = System.Drawing.Color.Black
         Me._Label1_10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_10.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_10, "Label1(10)")
@@ -200,8 +200,8 @@ Partial Class feedHTR_0
         '
         '_Label1_11
         '
-        Me._Label1_11.BackColor = System.Drawing.Color.Black
-        Me._Label1_11.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_11.BackColor = System.Drawing.Color.White
+        Me._Label1_11.ForeColor = System.Drawing.Color.Black
         Me._Label1_11.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_11.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_11, "Label1(11)")
@@ -212,8 +212,8 @@ Partial Class feedHTR_0
         '
         '_Label1_12
         '
-        Me._Label1_12.BackColor = System.Drawing.Color.Black
-        Me._Label1_12.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_12.BackColor = System.Drawing.Color.White
+        Me._Label1_12.ForeColor = System.Drawing.Color.Black
         Me._Label1_12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_12.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_12, "Label1(12)")
@@ -224,8 +224,8 @@ Partial Class feedHTR_0
         '
         '_Label1_13
         '
-        Me._Label1_13.BackColor = System.Drawing.Color.Black
-        Me._Label1_13.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_13.BackColor = System.Drawing.Color.White
+        Me._Label1_13.ForeColor = System.Drawing.Color.Black
         Me._Label1_13.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_13.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_13, "Label1(13)")
@@ -236,8 +236,8 @@ Partial Class feedHTR_0
         '
         '_Label1_14
         '
-        Me._Label1_14.BackColor = System.Drawing.Color.Black
-        Me._Label1_14.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_14.BackColor = System.Drawing.Color.White
+        Me._Label1_14.ForeColor = System.Drawing.Color.Black
         Me._Label1_14.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_14.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_14, "Label1(14)")
@@ -248,8 +248,8 @@ Partial Class feedHTR_0
         '
         '_Label1_15
         '
-        Me._Label1_15.BackColor = System.Drawing.Color.Black
-        Me._Label1_15.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_15.BackColor = System.Drawing.Color.White
+        Me._Label1_15.ForeColor = System.Drawing.Color.Black
         Me._Label1_15.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_15.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_15, "Label1(15)")
@@ -260,8 +260,8 @@ Partial Class feedHTR_0
         '
         '_Label1_16
         '
-        Me._Label1_16.BackColor = System.Drawing.Color.Black
-        Me._Label1_16.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_16.BackColor = System.Drawing.Color.White
+        Me._Label1_16.ForeColor = System.Drawing.Color.Black
         Me._Label1_16.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_16.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_16, "Label1(16)")

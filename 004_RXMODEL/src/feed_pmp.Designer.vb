@@ -97,8 +97,8 @@ Partial Class feed_pmp
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -109,8 +109,8 @@ Partial Class feed_pmp
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -121,8 +121,8 @@ Partial Class feed_pmp
         '
         '_Label1_2
         '
-        Me._Label1_2.BackColor = System.Drawing.Color.Black
-        Me._Label1_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_2.BackColor = System.Drawing.Color.White
+        Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
@@ -133,8 +133,8 @@ Partial Class feed_pmp
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -145,8 +145,8 @@ Partial Class feed_pmp
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -157,8 +157,8 @@ Partial Class feed_pmp
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -169,8 +169,8 @@ Partial Class feed_pmp
         '
         '_Label3_0
         '
-        Me._Label3_0.BackColor = System.Drawing.Color.Black
-        Me._Label3_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_0.BackColor = System.Drawing.Color.White
+        Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
@@ -181,8 +181,8 @@ Partial Class feed_pmp
         '
         '_Label3_1
         '
-        Me._Label3_1.BackColor = System.Drawing.Color.Black
-        Me._Label3_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_1.BackColor = System.Drawing.Color.White
+        Me._Label3_1.ForeColor = System.Drawing.Color.Black
         Me._Label3_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_1, "Label3(1)")
@@ -193,8 +193,8 @@ Partial Class feed_pmp
         '
         '_Label3_2
         '
-        Me._Label3_2.BackColor = System.Drawing.Color.Black
-        Me._Label3_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_2.BackColor = System.Drawing.Color.White
+        Me._Label3_2.ForeColor = System.Drawing.Color.Black
         Me._Label3_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_2, "Label3(2)")
@@ -205,8 +205,8 @@ Partial Class feed_pmp
         '
         '_Label3_3
         '
-        Me._Label3_3.BackColor = System.Drawing.Color.Black
-        Me._Label3_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_3.BackColor = System.Drawing.Color.White
+        Me._Label3_3.ForeColor = System.Drawing.Color.Black
         Me._Label3_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_3, "Label3(3)")
@@ -217,8 +217,8 @@ Partial Class feed_pmp
         '
         '_Label3_4
         '
-        Me._Label3_4.BackColor = System.Drawing.Color.Black
-        Me._Label3_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_4.BackColor = System.Drawing.Color.White
+        Me._Label3_4.ForeColor = System.Drawing.Color.Black
         Me._Label3_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_4, "Label3(4)")
@@ -229,8 +229,8 @@ Partial Class feed_pmp
         '
         '_Label3_5
         '
-        Me._Label3_5.BackColor = System.Drawing.Color.Black
-        Me._Label3_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_5.BackColor = System.Drawing.Color.White
+        Me._Label3_5.ForeColor = System.Drawing.Color.Black
         Me._Label3_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_5, "Label3(5)")
@@ -241,8 +241,8 @@ Partial Class feed_pmp
         '
         '_Label5_0
         '
-        Me._Label5_0.BackColor = System.Drawing.Color.Black
-        Me._Label5_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_0.BackColor = System.Drawing.Color.White
+        Me._Label5_0.ForeColor = System.Drawing.Color.Black
         Me._Label5_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_0, "Label5(0)")
@@ -253,8 +253,8 @@ Partial Class feed_pmp
         '
         '_Label5_1
         '
-        Me._Label5_1.BackColor = System.Drawing.Color.Black
-        Me._Label5_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_1.BackColor = System.Drawing.Color.White
+        Me._Label5_1.ForeColor = System.Drawing.Color.Black
         Me._Label5_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_1, "Label5(1)")
@@ -265,8 +265,8 @@ Partial Class feed_pmp
         '
         '_Label5_2
         '
-        Me._Label5_2.BackColor = System.Drawing.Color.Black
-        Me._Label5_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_2.BackColor = System.Drawing.Color.White
+        Me._Label5_2.ForeColor = System.Drawing.Color.Black
         Me._Label5_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_2, "Label5(2)")
@@ -277,8 +277,8 @@ Partial Class feed_pmp
         '
         '_Label5_3
         '
-        Me._Label5_3.BackColor = System.Drawing.Color.Black
-        Me._Label5_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_3.BackColor = System.Drawing.Color.White
+        Me._Label5_3.ForeColor = System.Drawing.Color.Black
         Me._Label5_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_3, "Label5(3)")
@@ -289,8 +289,8 @@ Partial Class feed_pmp
         '
         '_Label5_4
         '
-        Me._Label5_4.BackColor = System.Drawing.Color.Black
-        Me._Label5_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label5_4.BackColor = System.Drawing.Color.White
+        Me._Label5_4.ForeColor = System.Drawing.Color.Black
         Me._Label5_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label5_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label5_4, "Label5(4)")
@@ -301,8 +301,8 @@ Partial Class feed_pmp
         '
         '_Label10_0
         '
-        Me._Label10_0.BackColor = System.Drawing.Color.Black
-        Me._Label10_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_0.BackColor = System.Drawing.Color.White
+        Me._Label10_0.ForeColor = System.Drawing.Color.Black
         Me._Label10_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_0, "Label10(0)")
@@ -313,8 +313,8 @@ Partial Class feed_pmp
         '
         '_Label10_1
         '
-        Me._Label10_1.BackColor = System.Drawing.Color.Black
-        Me._Label10_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_1.BackColor = System.Drawing.Color.White
+        Me._Label10_1.ForeColor = System.Drawing.Color.Black
         Me._Label10_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_1, "Label10(1)")
@@ -325,8 +325,8 @@ Partial Class feed_pmp
         '
         '_Label10_2
         '
-        Me._Label10_2.BackColor = System.Drawing.Color.Black
-        Me._Label10_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_2.BackColor = System.Drawing.Color.White
+        Me._Label10_2.ForeColor = System.Drawing.Color.Black
         Me._Label10_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_2, "Label10(2)")
@@ -337,8 +337,8 @@ Partial Class feed_pmp
         '
         '_Label10_3
         '
-        Me._Label10_3.BackColor = System.Drawing.Color.Black
-        Me._Label10_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_3.BackColor = System.Drawing.Color.White
+        Me._Label10_3.ForeColor = System.Drawing.Color.Black
         Me._Label10_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_3, "Label10(3)")
@@ -349,8 +349,8 @@ Partial Class feed_pmp
         '
         '_Label10_4
         '
-        Me._Label10_4.BackColor = System.Drawing.Color.Black
-        Me._Label10_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_4.BackColor = System.Drawing.Color.White
+        Me._Label10_4.ForeColor = System.Drawing.Color.Black
         Me._Label10_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_4, "Label10(4)")
@@ -361,8 +361,8 @@ Partial Class feed_pmp
         '
         '_Label10_5
         '
-        Me._Label10_5.BackColor = System.Drawing.Color.Black
-        Me._Label10_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_5.BackColor = System.Drawing.Color.White
+        Me._Label10_5.ForeColor = System.Drawing.Color.Black
         Me._Label10_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_5, "Label10(5)")
@@ -373,8 +373,8 @@ Partial Class feed_pmp
         '
         '_Label10_6
         '
-        Me._Label10_6.BackColor = System.Drawing.Color.Black
-        Me._Label10_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_6.BackColor = System.Drawing.Color.White
+        Me._Label10_6.ForeColor = System.Drawing.Color.Black
         Me._Label10_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_6, "Label10(6)")
@@ -385,8 +385,8 @@ Partial Class feed_pmp
         '
         '_Label10_7
         '
-        Me._Label10_7.BackColor = System.Drawing.Color.Black
-        Me._Label10_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label10_7.BackColor = System.Drawing.Color.White
+        Me._Label10_7.ForeColor = System.Drawing.Color.Black
         Me._Label10_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label10_7, "Label10(7)")

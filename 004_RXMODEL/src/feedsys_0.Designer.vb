@@ -54,8 +54,8 @@ Partial Class feedsys_0
         '
         '_Label3_0
         '
-        Me._Label3_0.BackColor = System.Drawing.Color.Black
-        Me._Label3_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_0.BackColor = System.Drawing.Color.White
+        Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
@@ -66,8 +66,8 @@ Partial Class feedsys_0
         '
         '_Label3_1
         '
-        Me._Label3_1.BackColor = System.Drawing.Color.Black
-        Me._Label3_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_1.BackColor = System.Drawing.Color.White
+        Me._Label3_1.ForeColor = System.Drawing.Color.Black
         Me._Label3_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_1, "Label3(1)")
@@ -78,8 +78,8 @@ Partial Class feedsys_0
         '
         '_Label3_2
         '
-        Me._Label3_2.BackColor = System.Drawing.Color.Black
-        Me._Label3_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_2.BackColor = System.Drawing.Color.White
+        Me._Label3_2.ForeColor = System.Drawing.Color.Black
         Me._Label3_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_2, "Label3(2)")
@@ -90,8 +90,8 @@ Partial Class feedsys_0
         '
         '_Label3_3
         '
-        Me._Label3_3.BackColor = System.Drawing.Color.Black
-        Me._Label3_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_3.BackColor = System.Drawing.Color.White
+        Me._Label3_3.ForeColor = System.Drawing.Color.Black
         Me._Label3_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_3, "Label3(3)")
@@ -102,8 +102,8 @@ Partial Class feedsys_0
         '
         '_Label3_4
         '
-        Me._Label3_4.BackColor = System.Drawing.Color.Black
-        Me._Label3_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_4.BackColor = System.Drawing.Color.White
+        Me._Label3_4.ForeColor = System.Drawing.Color.Black
         Me._Label3_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_4, "Label3(4)")
@@ -114,8 +114,8 @@ Partial Class feedsys_0
         '
         '_Label3_5
         '
-        Me._Label3_5.BackColor = System.Drawing.Color.Black
-        Me._Label3_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_5.BackColor = System.Drawing.Color.White
+        Me._Label3_5.ForeColor = System.Drawing.Color.Black
         Me._Label3_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_5, "Label3(5)")
@@ -126,8 +126,8 @@ Partial Class feedsys_0
         '
         '_Label3_6
         '
-        Me._Label3_6.BackColor = System.Drawing.Color.Black
-        Me._Label3_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_6.BackColor = System.Drawing.Color.White
+        Me._Label3_6.ForeColor = System.Drawing.Color.Black
         Me._Label3_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_6, "Label3(6)")
@@ -138,8 +138,8 @@ Partial Class feedsys_0
         '
         '_Label3_7
         '
-        Me._Label3_7.BackColor = System.Drawing.Color.Black
-        Me._Label3_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_7.BackColor = System.Drawing.Color.White
+        Me._Label3_7.ForeColor = System.Drawing.Color.Black
         Me._Label3_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_7, "Label3(7)")
@@ -150,8 +150,8 @@ Partial Class feedsys_0
         '
         '_Label3_8
         '
-        Me._Label3_8.BackColor = System.Drawing.Color.Black
-        Me._Label3_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_8.BackColor = System.Drawing.Color.White
+        Me._Label3_8.ForeColor = System.Drawing.Color.Black
         Me._Label3_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_8, "Label3(8)")
@@ -162,8 +162,8 @@ Partial Class feedsys_0
         '
         '_Label3_9
         '
-        Me._Label3_9.BackColor = System.Drawing.Color.Black
-        Me._Label3_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_9.BackColor = System.Drawing.Color.White
+        Me._Label3_9.ForeColor = System.Drawing.Color.Black
         Me._Label3_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_9, "Label3(9)")

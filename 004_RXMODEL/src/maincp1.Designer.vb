@@ -68,8 +68,8 @@ Partial Class maincp1
         '
         '_Label3_0
         '
-        Me._Label3_0.BackColor = System.Drawing.Color.Black
-        Me._Label3_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_0.BackColor = System.Drawing.Color.White
+        Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
@@ -80,8 +80,8 @@ Partial Class maincp1
         '
         '_Label3_1
         '
-        Me._Label3_1.BackColor = System.Drawing.Color.Black
-        Me._Label3_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_1.BackColor = System.Drawing.Color.White
+        Me._Label3_1.ForeColor = System.Drawing.Color.Black
         Me._Label3_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_1, "Label3(1)")
@@ -92,8 +92,8 @@ Partial Class maincp1
         '
         '_Label3_2
         '
-        Me._Label3_2.BackColor = System.Drawing.Color.Black
-        Me._Label3_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_2.BackColor = System.Drawing.Color.White
+        Me._Label3_2.ForeColor = System.Drawing.Color.Black
         Me._Label3_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_2, "Label3(2)")
@@ -104,8 +104,8 @@ Partial Class maincp1
         '
         '_Label3_3
         '
-        Me._Label3_3.BackColor = System.Drawing.Color.Black
-        Me._Label3_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_3.BackColor = System.Drawing.Color.White
+        Me._Label3_3.ForeColor = System.Drawing.Color.Black
         Me._Label3_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_3, "Label3(3)")
@@ -116,8 +116,8 @@ Partial Class maincp1
         '
         '_Label3_4
         '
-        Me._Label3_4.BackColor = System.Drawing.Color.Black
-        Me._Label3_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_4.BackColor = System.Drawing.Color.White
+        Me._Label3_4.ForeColor = System.Drawing.Color.Black
         Me._Label3_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_4, "Label3(4)")
@@ -128,8 +128,8 @@ Partial Class maincp1
         '
         '_Label3_5
         '
-        Me._Label3_5.BackColor = System.Drawing.Color.Black
-        Me._Label3_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_5.BackColor = System.Drawing.Color.White
+        Me._Label3_5.ForeColor = System.Drawing.Color.Black
         Me._Label3_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_5, "Label3(5)")
@@ -140,8 +140,8 @@ Partial Class maincp1
         '
         '_Label11_0
         '
-        Me._Label11_0.BackColor = System.Drawing.Color.Black
-        Me._Label11_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label11_0.BackColor = System.Drawing.Color.White
+        Me._Label11_0.ForeColor = System.Drawing.Color.Black
         Me._Label11_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label11_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label11_0, "Label11(0)")
@@ -152,8 +152,8 @@ Partial Class maincp1
         '
         '_Label11_1
         '
-        Me._Label11_1.BackColor = System.Drawing.Color.Black
-        Me._Label11_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label11_1.BackColor = System.Drawing.Color.White
+        Me._Label11_1.ForeColor = System.Drawing.Color.Black
         Me._Label11_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label11_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label11_1, "Label11(1)")
@@ -164,8 +164,8 @@ Partial Class maincp1
         '
         '_Label11_2
         '
-        Me._Label11_2.BackColor = System.Drawing.Color.Black
-        Me._Label11_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label11_2.BackColor = System.Drawing.Color.White
+        Me._Label11_2.ForeColor = System.Drawing.Color.Black
         Me._Label11_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label11_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label11_2, "Label11(2)")
@@ -176,8 +176,8 @@ Partial Class maincp1
         '
         '_Label17_0
         '
-        Me._Label17_0.BackColor = System.Drawing.Color.Black
-        Me._Label17_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label17_0.BackColor = System.Drawing.Color.White
+        Me._Label17_0.ForeColor = System.Drawing.Color.Black
         Me._Label17_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label17_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label17_0, "Label17(0)")
@@ -188,8 +188,8 @@ Partial Class maincp1
         '
         '_Label17_1
         '
-        Me._Label17_1.BackColor = System.Drawing.Color.Black
-        Me._Label17_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label17_1.BackColor = System.Drawing.Color.White
+        Me._Label17_1.ForeColor = System.Drawing.Color.Black
         Me._Label17_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label17_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label17_1, "Label17(1)")
@@ -200,8 +200,8 @@ Partial Class maincp1
         '
         '_Label17_2
         '
-        Me._Label17_2.BackColor = System.Drawing.Color.Black
-        Me._Label17_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label17_2.BackColor = System.Drawing.Color.White
+        Me._Label17_2.ForeColor = System.Drawing.Color.Black
         Me._Label17_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label17_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label17_2, "Label17(2)")
@@ -212,8 +212,8 @@ Partial Class maincp1
         '
         'Label4
         '
-        Me.Label4.BackColor = System.Drawing.Color.Black
-        Me.Label4.ForeColor = System.Drawing.Color.Cyan
+        Me.Label4.BackColor = System.Drawing.Color.White
+        Me.Label4.ForeColor = System.Drawing.Color.Black
         Me.Label4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label4, "Label4")
@@ -223,8 +223,8 @@ Partial Class maincp1
         '
         'Label10
         '
-        Me.Label10.BackColor = System.Drawing.Color.Black
-        Me.Label10.ForeColor = System.Drawing.Color.Cyan
+        Me.Label10.BackColor = System.Drawing.Color.White
+        Me.Label10.ForeColor = System.Drawing.Color.Black
         Me.Label10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label10.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label10, "Label10")

@@ -52,8 +52,8 @@ Partial Class turbine_0
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -64,8 +64,8 @@ Partial Class turbine_0
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -76,8 +76,8 @@ Partial Class turbine_0
         '
         '_Label1_2
         '
-        Me._Label1_2.BackColor = System.Drawing.Color.Black
-        Me._Label1_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_2.BackColor = System.Drawing.Color.White
+        Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
@@ -88,8 +88,8 @@ Partial Class turbine_0
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -100,8 +100,8 @@ Partial Class turbine_0
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -112,8 +112,8 @@ Partial Class turbine_0
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -124,8 +124,8 @@ Partial Class turbine_0
         '
         '_Label1_6
         '
-        Me._Label1_6.BackColor = System.Drawing.Color.Black
-        Me._Label1_6.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_6.BackColor = System.Drawing.Color.White
+        Me._Label1_6.ForeColor = System.Drawing.Color.Black
         Me._Label1_6.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_6.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_6, "Label1(6)")
@@ -136,8 +136,8 @@ Partial Class turbine_0
         '
         '_Label1_7
         '
-        Me._Label1_7.BackColor = System.Drawing.Color.Black
-        Me._Label1_7.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_7.BackColor = System.Drawing.Color.White
+        Me._Label1_7.ForeColor = System.Drawing.Color.Black
         Me._Label1_7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_7.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_7, "Label1(7)")
@@ -148,8 +148,8 @@ Partial Class turbine_0
         '
         '_Label1_8
         '
-        Me._Label1_8.BackColor = System.Drawing.Color.Black
-        Me._Label1_8.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_8.BackColor = System.Drawing.Color.White
+        Me._Label1_8.ForeColor = System.Drawing.Color.Black
         Me._Label1_8.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_8.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_8, "Label1(8)")

@@ -116,8 +116,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_0
         '
-        Me._Label1_0.BackColor = System.Drawing.Color.Black
-        Me._Label1_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_0.BackColor = System.Drawing.Color.White
+        Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
@@ -128,8 +128,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_1
         '
-        Me._Label1_1.BackColor = System.Drawing.Color.Black
-        Me._Label1_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_1.BackColor = System.Drawing.Color.White
+        Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
@@ -140,8 +140,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_3
         '
-        Me._Label1_3.BackColor = System.Drawing.Color.Black
-        Me._Label1_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_3.BackColor = System.Drawing.Color.White
+        Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
@@ -152,8 +152,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_4
         '
-        Me._Label1_4.BackColor = System.Drawing.Color.Black
-        Me._Label1_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_4.BackColor = System.Drawing.Color.White
+        Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
@@ -164,8 +164,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_5
         '
-        Me._Label1_5.BackColor = System.Drawing.Color.Black
-        Me._Label1_5.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_5.BackColor = System.Drawing.Color.White
+        Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_5.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
@@ -176,8 +176,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_9
         '
-        Me._Label1_9.BackColor = System.Drawing.Color.Black
-        Me._Label1_9.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_9.BackColor = System.Drawing.Color.White
+        Me._Label1_9.ForeColor = System.Drawing.Color.Black
         Me._Label1_9.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_9.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_9, "Label1(9)")
@@ -188,8 +188,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_10
         '
-        Me._Label1_10.BackColor = System.Drawing.Color.Black
-        Me._Label1_10.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_10.BackColor = System.Drawing.Color.White
+        Me._Label1_10.ForeColor = System.Drawing.Color.Black
         Me._Label1_10.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_10.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_10, "Label1(10)")
@@ -200,8 +200,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_11
         '
-        Me._Label1_11.BackColor = System.Drawing.Color.Black
-        Me._Label1_11.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_11.BackColor = System.Drawing.Color.White
+        Me._Label1_11.ForeColor = System.Drawing.Color.Black
         Me._Label1_11.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_11.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_11, "Label1(11)")
@@ -212,8 +212,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label1_12
         '
-        Me._Label1_12.BackColor = System.Drawing.Color.Black
-        Me._Label1_12.ForeColor = System.Drawing.Color.Cyan
+        Me._Label1_12.BackColor = System.Drawing.Color.White
+        Me._Label1_12.ForeColor = System.Drawing.Color.Black
         Me._Label1_12.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_12.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label1_12, "Label1(12)")
@@ -224,8 +224,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label3_0
         '
-        Me._Label3_0.BackColor = System.Drawing.Color.Black
-        Me._Label3_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_0.BackColor = System.Drawing.Color.White
+        Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
@@ -236,8 +236,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label3_1
         '
-        Me._Label3_1.BackColor = System.Drawing.Color.Black
-        Me._Label3_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label3_1.BackColor = System.Drawing.Color.White
+        Me._Label3_1.ForeColor = System.Drawing.Color.Black
         Me._Label3_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label3_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label3_1, "Label3(1)")
@@ -248,8 +248,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label4_0
         '
-        Me._Label4_0.BackColor = System.Drawing.Color.Black
-        Me._Label4_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_0.BackColor = System.Drawing.Color.White
+        Me._Label4_0.ForeColor = System.Drawing.Color.Black
         Me._Label4_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_0, "Label4(0)")
@@ -260,8 +260,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label4_1
         '
-        Me._Label4_1.BackColor = System.Drawing.Color.Black
-        Me._Label4_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_1.BackColor = System.Drawing.Color.White
+        Me._Label4_1.ForeColor = System.Drawing.Color.Black
         Me._Label4_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_1, "Label4(1)")
@@ -272,8 +272,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label4_2
         '
-        Me._Label4_2.BackColor = System.Drawing.Color.Black
-        Me._Label4_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_2.BackColor = System.Drawing.Color.White
+        Me._Label4_2.ForeColor = System.Drawing.Color.Black
         Me._Label4_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_2, "Label4(2)")
@@ -284,8 +284,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label4_3
         '
-        Me._Label4_3.BackColor = System.Drawing.Color.Black
-        Me._Label4_3.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_3.BackColor = System.Drawing.Color.White
+        Me._Label4_3.ForeColor = System.Drawing.Color.Black
         Me._Label4_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_3.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_3, "Label4(3)")
@@ -296,8 +296,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label4_4
         '
-        Me._Label4_4.BackColor = System.Drawing.Color.Black
-        Me._Label4_4.ForeColor = System.Drawing.Color.Cyan
+        Me._Label4_4.BackColor = System.Drawing.Color.White
+        Me._Label4_4.ForeColor = System.Drawing.Color.Black
         Me._Label4_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_4.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label4_4, "Label4(4)")
@@ -308,8 +308,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label6_0
         '
-        Me._Label6_0.BackColor = System.Drawing.Color.Black
-        Me._Label6_0.ForeColor = System.Drawing.Color.Cyan
+        Me._Label6_0.BackColor = System.Drawing.Color.White
+        Me._Label6_0.ForeColor = System.Drawing.Color.Black
         Me._Label6_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label6_0.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label6_0, "Label6(0)")
@@ -320,8 +320,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label6_1
         '
-        Me._Label6_1.BackColor = System.Drawing.Color.Black
-        Me._Label6_1.ForeColor = System.Drawing.Color.Cyan
+        Me._Label6_1.BackColor = System.Drawing.Color.White
+        Me._Label6_1.ForeColor = System.Drawing.Color.Black
         Me._Label6_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label6_1.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label6_1, "Label6(1)")
@@ -332,8 +332,8 @@ Partial Class turbine_s_ctrl
         '
         '_Label6_2
         '
-        Me._Label6_2.BackColor = System.Drawing.Color.Black
-        Me._Label6_2.ForeColor = System.Drawing.Color.Cyan
+        Me._Label6_2.BackColor = System.Drawing.Color.White
+        Me._Label6_2.ForeColor = System.Drawing.Color.Black
         Me._Label6_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label6_2.Text = "---"
         Me.ToolTip1.SetToolTip(Me._Label6_2, "Label6(2)")
@@ -344,8 +344,8 @@ Partial Class turbine_s_ctrl
         '
         'Label7
         '
-        Me.Label7.BackColor = System.Drawing.Color.Black
-        Me.Label7.ForeColor = System.Drawing.Color.Cyan
+        Me.Label7.BackColor = System.Drawing.Color.White
+        Me.Label7.ForeColor = System.Drawing.Color.Black
         Me.Label7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Text = "---"
         Me.ToolTip1.SetToolTip(Me.Label7, "Label7")
