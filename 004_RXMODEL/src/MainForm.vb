@@ -284,7 +284,8 @@ Friend Class MainForm
 
         End If
 
-        model_timer = New model_timer
+        ' The default instance: UNITSMDI and DISPLAY set this window's menus through it.
+        model_timer = My.Forms.model_timer
         model_timer.WindowState = FormWindowState.Normal
         VB6.ShowForm(model_timer, VB6.FormShowConstants.Modeless)
         model_timer.WindowState = FormWindowState.Normal

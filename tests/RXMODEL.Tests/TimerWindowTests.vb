@@ -34,6 +34,15 @@ Public Class TimerWindowTests
     End Sub
 
     <Test>
+    Public Sub TheUnitsSetByTheProgramShowInTheTimerWindowsMenu()
+        Dim timer As RXMODEL.model_timer = Plant.Main().model_timer
+        RXMODEL.UNITSMDI.SET_UNITS(1)
+        Assert.AreEqual({False, True}, {timer._uni_m_or_a_0.Checked, timer._uni_m_or_a_1.Checked})
+        RXMODEL.UNITSMDI.SET_UNITS(0)
+        Assert.AreEqual({True, False}, {timer._uni_m_or_a_0.Checked, timer._uni_m_or_a_1.Checked})
+    End Sub
+
+    <Test>
     Public Sub TheCustomStepTakesOneTo999Milliseconds()
         Dim timer As RXMODEL.model_timer = Plant.Main().model_timer
         timer.tbTempConfirm.Enabled = True ' hidden at start
