@@ -61,19 +61,14 @@ Public Class BoardTests
     Public Sub DraggingTheHelpIconOntoAPanelShowsItsHelpAndHeading()
         Dim board As RXMODEL.controlboard = Plant.Board()
         Dim drag As New DragEventArgs(New DataObject(board.Image1.Image), 0, 300, 300, DragDropEffects.All, DragDropEffects.All)
-        Raise(board.Image1, "OnDragOver", drag)
-        Raise(Panel(0), "OnDragDrop", drag)
+        Plant.Raise(board.Image1, "OnDragOver", drag)
+        Plant.Raise(Panel(0), "OnDragDrop", drag)
         Dim help As RXMODEL.show_help = Application.OpenForms.OfType(Of RXMODEL.show_help).Single()
         Assert.AreEqual(Panel(0).Tag, help.Label1.Text)
         Assert.AreEqual("Reactor Rods", board.bottom_Info.Text)
         help.Close()
-        Raise(Panel(0), "OnDragDrop", drag) ' no drag from the icon: no help
+        Plant.Raise(Panel(0), "OnDragDrop", drag) ' no drag from the icon: no help
         Assert.AreEqual(0, Application.OpenForms.OfType(Of RXMODEL.show_help).Count())
-    End Sub
-
-    Private Shared Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {e})
-        Plant.Pump(50)
     End Sub
 
     <Test>

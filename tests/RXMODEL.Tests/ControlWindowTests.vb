@@ -35,8 +35,8 @@ Public Class ControlWindowTests
         w.Command1(0).PerformClick() ' level control to manual
         w.Command2(4).PerformClick() ' start condensate pump 13
         Plant.Click(w.Image2(5))     ' polisher 2: regenerate
-        Dim setpoint As Single, f As Single = 0
-        Dim mode As Short = GETDAR(setpoint, 1)
+        Dim setpoint As Single
+        GETDAR(setpoint, 1)
         Dim pressureSet As Single = Plant.Table()(Plant.H + DAR + 8)
         Dim spinUp As Reflection.MethodInfo = GetType(RXMODEL.SGSpin).GetMethod("OnSpinUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         spinUp.Invoke(w.Spin3, {EventArgs.Empty})

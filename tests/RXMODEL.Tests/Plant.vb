@@ -59,7 +59,6 @@ Friend Module Plant
     ''' <summary>Runs the main loop until one more simulated second has been shown.</summary>
     Public Sub Second()
         Main()
-        Dim seen As Short = RXMODEL.GLOBALRX.timsho
         Pump(1300)
     End Sub
 
@@ -95,8 +94,13 @@ Friend Module Plant
     Public Sub Click(ByVal target As Control, Optional ByVal button As MouseButtons = MouseButtons.Left)
         Dim args As New MouseEventArgs(button, 1, 2, 2, 0)
         For Each name As String In {"OnMouseDown", "OnMouseClick", "OnClick", "OnMouseUp"}
-            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {args})
+            Raise(target, name, args)
         Next
+    End Sub
+
+    ''' <summary>Raises one of the control's events through its protected On... method.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
         Pump(50)
     End Sub
 
