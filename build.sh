@@ -12,8 +12,19 @@ for lib in chrnob_32 Kernel32 user32; do
     done
 done
 cd bin/RXMODEL.Tests
-xvfb-run -a mono runner/nunit3-console.exe RXMODEL.Tests.dll --inprocess --workers=0 --noresult --noheader > test-output.txt || status=$?
-cat test-output.txt
-# The plain closing line: passed and failed counts.
+# Each test's name is printed as it starts, so that a run that stops shows where. A run that
+# ends without its summary (the runtime crashed or hung; it is stopped after five minutes) is
+# run once more.
+run_tests() {
+    xvfb-run -a timeout -k 10 300 mono runner/nunit3-console.exe RXMODEL.Tests.dll --inprocess --workers=0 \
+        --noresult --noheader --labels=Before > test-output.txt 2>&1 || true
+    cat test-output.txt
+}
+run_tests
+if ! grep -q "Test Count:" test-output.txt; then
+    echo "The test run ended without its summary; running it once more."
+    run_tests
+fi
+# The plain closing line: passed and failed counts. The summary decides the result.
 sed -n 's/.*Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\),.*/\1 passed, \2 failed/p' test-output.txt
-exit ${status:-0}
+grep -q "Overall result: Passed" test-output.txt
