@@ -73,7 +73,7 @@ Partial Class CNDSR_0
         Me._Label4_0.BackColor = System.Drawing.Color.White
         Me._Label4_0.ForeColor = System.Drawing.Color.Black
         Me._Label4_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_0.Text = "---"
+        Me._Label4_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_0, "Label4(0)")
         Me.Label4.SetIndex(Me._Label4_0, CType(0, Short))
         Me._Label4_0.Location = New System.Drawing.Point(4, 25)
@@ -85,7 +85,7 @@ Partial Class CNDSR_0
         Me._Label4_1.BackColor = System.Drawing.Color.White
         Me._Label4_1.ForeColor = System.Drawing.Color.Black
         Me._Label4_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_1.Text = "---"
+        Me._Label4_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_1, "Label4(1)")
         Me.Label4.SetIndex(Me._Label4_1, CType(1, Short))
         Me._Label4_1.Location = New System.Drawing.Point(93, 25)
@@ -97,7 +97,7 @@ Partial Class CNDSR_0
         Me._Label4_2.BackColor = System.Drawing.Color.White
         Me._Label4_2.ForeColor = System.Drawing.Color.Black
         Me._Label4_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_2.Text = "---"
+        Me._Label4_2.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_2, "Label4(2)")
         Me.Label4.SetIndex(Me._Label4_2, CType(2, Short))
         Me._Label4_2.Location = New System.Drawing.Point(4, 43)
@@ -109,7 +109,7 @@ Partial Class CNDSR_0
         Me._Label4_3.BackColor = System.Drawing.Color.White
         Me._Label4_3.ForeColor = System.Drawing.Color.Black
         Me._Label4_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_3.Text = "---"
+        Me._Label4_3.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_3, "Label4(3)")
         Me.Label4.SetIndex(Me._Label4_3, CType(3, Short))
         Me._Label4_3.Location = New System.Drawing.Point(93, 43)

@@ -175,7 +175,7 @@
         Me._Label10_2.Location = New System.Drawing.Point(12, 82)
         Me._Label10_2.Name = "_Label10_2"
         Me._Label10_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label10_2.Size = New System.Drawing.Size(55, 15)
+        Me._Label10_2.Size = New System.Drawing.Size(55, 16)
         Me._Label10_2.TabIndex = 14
         Me._Label10_2.Text = "----"
         Me._Label10_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -190,7 +190,7 @@
         Me._Label10_1.Location = New System.Drawing.Point(16, 36)
         Me._Label10_1.Name = "_Label10_1"
         Me._Label10_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label10_1.Size = New System.Drawing.Size(46, 11)
+        Me._Label10_1.Size = New System.Drawing.Size(46, 16)
         Me._Label10_1.TabIndex = 13
         Me._Label10_1.Text = "----"
         Me._Label10_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -205,7 +205,7 @@
         Me._Label10_0.Location = New System.Drawing.Point(18, 12)
         Me._Label10_0.Name = "_Label10_0"
         Me._Label10_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label10_0.Size = New System.Drawing.Size(46, 11)
+        Me._Label10_0.Size = New System.Drawing.Size(46, 16)
         Me._Label10_0.TabIndex = 12
         Me._Label10_0.Text = "----"
         Me._Label10_0.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -276,7 +276,7 @@
         Me._Label4_21.Location = New System.Drawing.Point(140, 80)
         Me._Label4_21.Name = "_Label4_21"
         Me._Label4_21.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_21.Size = New System.Drawing.Size(40, 13)
+        Me._Label4_21.Size = New System.Drawing.Size(40, 16)
         Me._Label4_21.TabIndex = 7
         Me._Label4_21.Text = "OPEN"
         Me._Label4_21.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -291,7 +291,7 @@
         Me._Label4_20.Location = New System.Drawing.Point(94, 80)
         Me._Label4_20.Name = "_Label4_20"
         Me._Label4_20.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_20.Size = New System.Drawing.Size(40, 13)
+        Me._Label4_20.Size = New System.Drawing.Size(40, 16)
         Me._Label4_20.TabIndex = 6
         Me._Label4_20.Text = "CLOSE"
         Me._Label4_20.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -306,7 +306,7 @@
         Me._Label4_19.Location = New System.Drawing.Point(140, 28)
         Me._Label4_19.Name = "_Label4_19"
         Me._Label4_19.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_19.Size = New System.Drawing.Size(29, 13)
+        Me._Label4_19.Size = New System.Drawing.Size(29, 16)
         Me._Label4_19.TabIndex = 5
         Me._Label4_19.Text = "OFF"
         Me._Label4_19.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -321,7 +321,7 @@
         Me._Label4_18.Location = New System.Drawing.Point(100, 28)
         Me._Label4_18.Name = "_Label4_18"
         Me._Label4_18.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_18.Size = New System.Drawing.Size(29, 13)
+        Me._Label4_18.Size = New System.Drawing.Size(29, 16)
         Me._Label4_18.TabIndex = 4
         Me._Label4_18.Text = "ON"
         Me._Label4_18.TextAlign = System.Drawing.ContentAlignment.TopCenter

@@ -86,7 +86,7 @@ Partial Class DEAER_0
         Me._Label1_9.Location = New System.Drawing.Point(14, 174)
         Me._Label1_9.Name = "_Label1_9"
         Me._Label1_9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_9.Size = New System.Drawing.Size(43, 11)
+        Me._Label1_9.Size = New System.Drawing.Size(43, 16)
         Me._Label1_9.TabIndex = 3
         Me._Label1_9.Text = "---"
         '
@@ -99,7 +99,7 @@ Partial Class DEAER_0
         Me._Label1_8.Location = New System.Drawing.Point(148, 40)
         Me._Label1_8.Name = "_Label1_8"
         Me._Label1_8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_8.Size = New System.Drawing.Size(43, 11)
+        Me._Label1_8.Size = New System.Drawing.Size(43, 16)
         Me._Label1_8.TabIndex = 9
         Me._Label1_8.Text = "---"
         Me._Label1_8.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -113,7 +113,7 @@ Partial Class DEAER_0
         Me._Label1_6.Location = New System.Drawing.Point(54, 182)
         Me._Label1_6.Name = "_Label1_6"
         Me._Label1_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_6.Size = New System.Drawing.Size(43, 11)
+        Me._Label1_6.Size = New System.Drawing.Size(43, 16)
         Me._Label1_6.TabIndex = 8
         Me._Label1_6.Text = "---"
         Me._Label1_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -127,7 +127,7 @@ Partial Class DEAER_0
         Me._Label1_5.Location = New System.Drawing.Point(138, 172)
         Me._Label1_5.Name = "_Label1_5"
         Me._Label1_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_5.Size = New System.Drawing.Size(43, 11)
+        Me._Label1_5.Size = New System.Drawing.Size(43, 16)
         Me._Label1_5.TabIndex = 7
         Me._Label1_5.Text = "---"
         '
@@ -141,7 +141,7 @@ Partial Class DEAER_0
         Me._Label1_4.Location = New System.Drawing.Point(44, 106)
         Me._Label1_4.Name = "_Label1_4"
         Me._Label1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_4.Size = New System.Drawing.Size(59, 15)
+        Me._Label1_4.Size = New System.Drawing.Size(59, 16)
         Me._Label1_4.TabIndex = 6
         Me._Label1_4.Text = "---"
         Me._Label1_4.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -156,7 +156,7 @@ Partial Class DEAER_0
         Me._Label1_3.Location = New System.Drawing.Point(44, 126)
         Me._Label1_3.Name = "_Label1_3"
         Me._Label1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_3.Size = New System.Drawing.Size(59, 15)
+        Me._Label1_3.Size = New System.Drawing.Size(59, 16)
         Me._Label1_3.TabIndex = 5
         Me._Label1_3.Text = "---"
         Me._Label1_3.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -171,7 +171,7 @@ Partial Class DEAER_0
         Me._Label1_2.Location = New System.Drawing.Point(44, 52)
         Me._Label1_2.Name = "_Label1_2"
         Me._Label1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_2.Size = New System.Drawing.Size(59, 15)
+        Me._Label1_2.Size = New System.Drawing.Size(59, 16)
         Me._Label1_2.TabIndex = 4
         Me._Label1_2.Text = "---"
         Me._Label1_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -185,7 +185,7 @@ Partial Class DEAER_0
         Me._Label1_1.Location = New System.Drawing.Point(0, 18)
         Me._Label1_1.Name = "_Label1_1"
         Me._Label1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_1.Size = New System.Drawing.Size(44, 12)
+        Me._Label1_1.Size = New System.Drawing.Size(44, 16)
         Me._Label1_1.TabIndex = 2
         Me._Label1_1.Text = "---"
         Me._Label1_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -199,7 +199,7 @@ Partial Class DEAER_0
         Me._Label1_0.Location = New System.Drawing.Point(118, 18)
         Me._Label1_0.Name = "_Label1_0"
         Me._Label1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_0.Size = New System.Drawing.Size(43, 11)
+        Me._Label1_0.Size = New System.Drawing.Size(43, 16)
         Me._Label1_0.TabIndex = 1
         Me._Label1_0.Text = "---"
         '

@@ -554,7 +554,7 @@ Partial Class deaer_L_CTRL
         Me._Label4_6.Location = New System.Drawing.Point(156, 38)
         Me._Label4_6.Name = "_Label4_6"
         Me._Label4_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_6.Size = New System.Drawing.Size(25, 12)
+        Me._Label4_6.Size = New System.Drawing.Size(25, 14)
         Me._Label4_6.TabIndex = 35
         Me._Label4_6.Text = "OFF"
         Me._Label4_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -569,7 +569,7 @@ Partial Class deaer_L_CTRL
         Me._Label4_3.Location = New System.Drawing.Point(92, 22)
         Me._Label4_3.Name = "_Label4_3"
         Me._Label4_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_3.Size = New System.Drawing.Size(25, 13)
+        Me._Label4_3.Size = New System.Drawing.Size(25, 14)
         Me._Label4_3.TabIndex = 34
         Me._Label4_3.Text = "ON"
         Me._Label4_3.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -584,7 +584,7 @@ Partial Class deaer_L_CTRL
         Me._Label4_2.Location = New System.Drawing.Point(30, 38)
         Me._Label4_2.Name = "_Label4_2"
         Me._Label4_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_2.Size = New System.Drawing.Size(25, 12)
+        Me._Label4_2.Size = New System.Drawing.Size(25, 14)
         Me._Label4_2.TabIndex = 33
         Me._Label4_2.Text = "OFF"
         Me._Label4_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -599,7 +599,7 @@ Partial Class deaer_L_CTRL
         Me._Label4_1.Location = New System.Drawing.Point(30, 22)
         Me._Label4_1.Name = "_Label4_1"
         Me._Label4_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_1.Size = New System.Drawing.Size(25, 13)
+        Me._Label4_1.Size = New System.Drawing.Size(25, 14)
         Me._Label4_1.TabIndex = 32
         Me._Label4_1.Text = "ON"
         Me._Label4_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -614,7 +614,7 @@ Partial Class deaer_L_CTRL
         Me._Label4_5.Location = New System.Drawing.Point(156, 22)
         Me._Label4_5.Name = "_Label4_5"
         Me._Label4_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_5.Size = New System.Drawing.Size(25, 12)
+        Me._Label4_5.Size = New System.Drawing.Size(25, 14)
         Me._Label4_5.TabIndex = 31
         Me._Label4_5.Text = "ON"
         Me._Label4_5.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -629,7 +629,7 @@ Partial Class deaer_L_CTRL
         Me._Label4_4.Location = New System.Drawing.Point(92, 38)
         Me._Label4_4.Name = "_Label4_4"
         Me._Label4_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_4.Size = New System.Drawing.Size(25, 13)
+        Me._Label4_4.Size = New System.Drawing.Size(25, 14)
         Me._Label4_4.TabIndex = 30
         Me._Label4_4.Text = "OFF"
         Me._Label4_4.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -913,7 +913,7 @@ Partial Class deaer_L_CTRL
         Me._Label2_0.Location = New System.Drawing.Point(30, 124)
         Me._Label2_0.Name = "_Label2_0"
         Me._Label2_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label2_0.Size = New System.Drawing.Size(43, 15)
+        Me._Label2_0.Size = New System.Drawing.Size(43, 17)
         Me._Label2_0.TabIndex = 4
         Me._Label2_0.Text = "AUTO"
         Me._Label2_0.TextAlign = System.Drawing.ContentAlignment.TopCenter

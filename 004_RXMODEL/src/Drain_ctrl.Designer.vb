@@ -76,7 +76,7 @@ Partial Class Drain_ctrl
         Me._Label2_0.BackColor = System.Drawing.Color.White
         Me._Label2_0.ForeColor = System.Drawing.Color.Black
         Me._Label2_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label2_0.Text = "---"
+        Me._Label2_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label2_0, "Label2(0)")
         Me.Label2.SetIndex(Me._Label2_0, CType(0, Short))
         Me._Label2_0.Location = New System.Drawing.Point(4, 25)
@@ -88,7 +88,7 @@ Partial Class Drain_ctrl
         Me._Label2_1.BackColor = System.Drawing.Color.White
         Me._Label2_1.ForeColor = System.Drawing.Color.Black
         Me._Label2_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label2_1.Text = "---"
+        Me._Label2_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label2_1, "Label2(1)")
         Me.Label2.SetIndex(Me._Label2_1, CType(1, Short))
         Me._Label2_1.Location = New System.Drawing.Point(93, 25)

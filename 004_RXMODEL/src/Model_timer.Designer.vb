@@ -519,7 +519,7 @@ Partial Class model_timer
         Me.Label1.Location = New System.Drawing.Point(36, 26)
         Me.Label1.Name = "Label1"
         Me.Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label1.Size = New System.Drawing.Size(107, 15)
+        Me.Label1.Size = New System.Drawing.Size(107, 16)
         Me.Label1.TabIndex = 0
         '
         'TEMPToolStripMenuItem

@@ -86,7 +86,7 @@ Partial Class bypass_0
         Me._Label5_0.BackColor = System.Drawing.Color.White
         Me._Label5_0.ForeColor = System.Drawing.Color.Black
         Me._Label5_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label5_0.Text = "---"
+        Me._Label5_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label5_0, "Label5(0)")
         Me.Label5.SetIndex(Me._Label5_0, CType(0, Short))
         Me._Label5_0.Location = New System.Drawing.Point(4, 61)
@@ -98,7 +98,7 @@ Partial Class bypass_0
         Me._Label5_1.BackColor = System.Drawing.Color.White
         Me._Label5_1.ForeColor = System.Drawing.Color.Black
         Me._Label5_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label5_1.Text = "---"
+        Me._Label5_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label5_1, "Label5(1)")
         Me.Label5.SetIndex(Me._Label5_1, CType(1, Short))
         Me._Label5_1.Location = New System.Drawing.Point(4, 79)

@@ -237,7 +237,7 @@ Partial Class controlboard
         Me.lblCondDASet.ForeColor = System.Drawing.Color.Red
         Me.lblCondDASet.Location = New System.Drawing.Point(785, 618)
         Me.lblCondDASet.Name = "lblCondDASet"
-        Me.lblCondDASet.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondDASet.Size = New System.Drawing.Size(36, 17)
         Me.lblCondDASet.TabIndex = 85
         Me.lblCondDASet.Tag = resources.GetString("lblCondDASet.Tag")
         Me.lblCondDASet.Text = "100%"
@@ -249,7 +249,7 @@ Partial Class controlboard
         Me.lblPolisherDifferential.ForeColor = System.Drawing.Color.Red
         Me.lblPolisherDifferential.Location = New System.Drawing.Point(925, 715)
         Me.lblPolisherDifferential.Name = "lblPolisherDifferential"
-        Me.lblPolisherDifferential.Size = New System.Drawing.Size(36, 12)
+        Me.lblPolisherDifferential.Size = New System.Drawing.Size(36, 17)
         Me.lblPolisherDifferential.TabIndex = 84
         Me.lblPolisherDifferential.Tag = resources.GetString("lblPolisherDifferential.Tag")
         Me.lblPolisherDifferential.Text = "100%"
@@ -261,7 +261,7 @@ Partial Class controlboard
         Me.lblCondConductivity.ForeColor = System.Drawing.Color.Red
         Me.lblCondConductivity.Location = New System.Drawing.Point(922, 632)
         Me.lblCondConductivity.Name = "lblCondConductivity"
-        Me.lblCondConductivity.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondConductivity.Size = New System.Drawing.Size(36, 17)
         Me.lblCondConductivity.TabIndex = 83
         Me.lblCondConductivity.Tag = resources.GetString("lblCondConductivity.Tag")
         Me.lblCondConductivity.Text = "100%"
@@ -273,7 +273,7 @@ Partial Class controlboard
         Me.lblPolisherValve.ForeColor = System.Drawing.Color.Red
         Me.lblPolisherValve.Location = New System.Drawing.Point(805, 713)
         Me.lblPolisherValve.Name = "lblPolisherValve"
-        Me.lblPolisherValve.Size = New System.Drawing.Size(36, 12)
+        Me.lblPolisherValve.Size = New System.Drawing.Size(36, 17)
         Me.lblPolisherValve.TabIndex = 82
         Me.lblPolisherValve.Tag = resources.GetString("lblPolisherValve.Tag")
         Me.lblPolisherValve.Text = "100%"
@@ -285,7 +285,7 @@ Partial Class controlboard
         Me.lblCondValve.ForeColor = System.Drawing.Color.Red
         Me.lblCondValve.Location = New System.Drawing.Point(859, 665)
         Me.lblCondValve.Name = "lblCondValve"
-        Me.lblCondValve.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondValve.Size = New System.Drawing.Size(36, 17)
         Me.lblCondValve.TabIndex = 81
         Me.lblCondValve.Tag = resources.GetString("lblCondValve.Tag")
         Me.lblCondValve.Text = "100%"
@@ -297,7 +297,7 @@ Partial Class controlboard
         Me.lblCondFlow.ForeColor = System.Drawing.Color.Red
         Me.lblCondFlow.Location = New System.Drawing.Point(871, 587)
         Me.lblCondFlow.Name = "lblCondFlow"
-        Me.lblCondFlow.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondFlow.Size = New System.Drawing.Size(36, 17)
         Me.lblCondFlow.TabIndex = 80
         Me.lblCondFlow.Tag = resources.GetString("lblCondFlow.Tag")
         Me.lblCondFlow.Text = "100%"
@@ -309,7 +309,7 @@ Partial Class controlboard
         Me.lblCondPres.ForeColor = System.Drawing.Color.Red
         Me.lblCondPres.Location = New System.Drawing.Point(803, 587)
         Me.lblCondPres.Name = "lblCondPres"
-        Me.lblCondPres.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondPres.Size = New System.Drawing.Size(36, 17)
         Me.lblCondPres.TabIndex = 79
         Me.lblCondPres.Tag = resources.GetString("lblCondPres.Tag")
         Me.lblCondPres.Text = "100%"
@@ -321,7 +321,7 @@ Partial Class controlboard
         Me.lblDALevel.ForeColor = System.Drawing.Color.Red
         Me.lblDALevel.Location = New System.Drawing.Point(734, 587)
         Me.lblDALevel.Name = "lblDALevel"
-        Me.lblDALevel.Size = New System.Drawing.Size(36, 12)
+        Me.lblDALevel.Size = New System.Drawing.Size(36, 17)
         Me.lblDALevel.TabIndex = 78
         Me.lblDALevel.Tag = resources.GetString("lblDALevel.Tag")
         Me.lblDALevel.Text = "100%"
@@ -333,7 +333,7 @@ Partial Class controlboard
         Me.lblHEPABypass.ForeColor = System.Drawing.Color.Red
         Me.lblHEPABypass.Location = New System.Drawing.Point(916, 291)
         Me.lblHEPABypass.Name = "lblHEPABypass"
-        Me.lblHEPABypass.Size = New System.Drawing.Size(36, 12)
+        Me.lblHEPABypass.Size = New System.Drawing.Size(36, 17)
         Me.lblHEPABypass.TabIndex = 77
         Me.lblHEPABypass.Tag = resources.GetString("lblHEPABypass.Tag")
         Me.lblHEPABypass.Text = "100%"
@@ -345,7 +345,7 @@ Partial Class controlboard
         Me.lblStackRadiation.ForeColor = System.Drawing.Color.Red
         Me.lblStackRadiation.Location = New System.Drawing.Point(916, 244)
         Me.lblStackRadiation.Name = "lblStackRadiation"
-        Me.lblStackRadiation.Size = New System.Drawing.Size(36, 12)
+        Me.lblStackRadiation.Size = New System.Drawing.Size(36, 17)
         Me.lblStackRadiation.TabIndex = 76
         Me.lblStackRadiation.Tag = resources.GetString("lblStackRadiation.Tag")
         Me.lblStackRadiation.Text = "100%"
@@ -357,7 +357,7 @@ Partial Class controlboard
         Me.lblReactorLevelSet.ForeColor = System.Drawing.Color.Red
         Me.lblReactorLevelSet.Location = New System.Drawing.Point(795, 194)
         Me.lblReactorLevelSet.Name = "lblReactorLevelSet"
-        Me.lblReactorLevelSet.Size = New System.Drawing.Size(36, 12)
+        Me.lblReactorLevelSet.Size = New System.Drawing.Size(36, 17)
         Me.lblReactorLevelSet.TabIndex = 75
         Me.lblReactorLevelSet.Tag = resources.GetString("lblReactorLevelSet.Tag")
         Me.lblReactorLevelSet.Text = "100%"
@@ -369,7 +369,7 @@ Partial Class controlboard
         Me.lblFeedwaterValve.ForeColor = System.Drawing.Color.Red
         Me.lblFeedwaterValve.Location = New System.Drawing.Point(839, 237)
         Me.lblFeedwaterValve.Name = "lblFeedwaterValve"
-        Me.lblFeedwaterValve.Size = New System.Drawing.Size(36, 12)
+        Me.lblFeedwaterValve.Size = New System.Drawing.Size(36, 17)
         Me.lblFeedwaterValve.TabIndex = 74
         Me.lblFeedwaterValve.Tag = resources.GetString("lblFeedwaterValve.Tag")
         Me.lblFeedwaterValve.Text = "100%"
@@ -381,7 +381,7 @@ Partial Class controlboard
         Me.lblFeedwaterFlow.ForeColor = System.Drawing.Color.Red
         Me.lblFeedwaterFlow.Location = New System.Drawing.Point(848, 156)
         Me.lblFeedwaterFlow.Name = "lblFeedwaterFlow"
-        Me.lblFeedwaterFlow.Size = New System.Drawing.Size(36, 12)
+        Me.lblFeedwaterFlow.Size = New System.Drawing.Size(36, 17)
         Me.lblFeedwaterFlow.TabIndex = 73
         Me.lblFeedwaterFlow.Tag = resources.GetString("lblFeedwaterFlow.Tag")
         Me.lblFeedwaterFlow.Text = "100%"
@@ -393,7 +393,7 @@ Partial Class controlboard
         Me.lblFeedwaterPressure.ForeColor = System.Drawing.Color.Red
         Me.lblFeedwaterPressure.Location = New System.Drawing.Point(792, 156)
         Me.lblFeedwaterPressure.Name = "lblFeedwaterPressure"
-        Me.lblFeedwaterPressure.Size = New System.Drawing.Size(36, 12)
+        Me.lblFeedwaterPressure.Size = New System.Drawing.Size(36, 17)
         Me.lblFeedwaterPressure.TabIndex = 72
         Me.lblFeedwaterPressure.Tag = resources.GetString("lblFeedwaterPressure.Tag")
         Me.lblFeedwaterPressure.Text = "100%"
@@ -405,7 +405,7 @@ Partial Class controlboard
         Me.lblReactorLevel.ForeColor = System.Drawing.Color.Red
         Me.lblReactorLevel.Location = New System.Drawing.Point(738, 156)
         Me.lblReactorLevel.Name = "lblReactorLevel"
-        Me.lblReactorLevel.Size = New System.Drawing.Size(36, 12)
+        Me.lblReactorLevel.Size = New System.Drawing.Size(36, 17)
         Me.lblReactorLevel.TabIndex = 71
         Me.lblReactorLevel.Tag = resources.GetString("lblReactorLevel.Tag")
         Me.lblReactorLevel.Text = "100%"
@@ -417,7 +417,7 @@ Partial Class controlboard
         Me.lblCondensatePump2.ForeColor = System.Drawing.Color.Red
         Me.lblCondensatePump2.Location = New System.Drawing.Point(652, 712)
         Me.lblCondensatePump2.Name = "lblCondensatePump2"
-        Me.lblCondensatePump2.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondensatePump2.Size = New System.Drawing.Size(36, 17)
         Me.lblCondensatePump2.TabIndex = 70
         Me.lblCondensatePump2.Tag = resources.GetString("lblCondensatePump2.Tag")
         Me.lblCondensatePump2.Text = "100%"
@@ -429,7 +429,7 @@ Partial Class controlboard
         Me.lblCondensatePump1.ForeColor = System.Drawing.Color.Red
         Me.lblCondensatePump1.Location = New System.Drawing.Point(652, 670)
         Me.lblCondensatePump1.Name = "lblCondensatePump1"
-        Me.lblCondensatePump1.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondensatePump1.Size = New System.Drawing.Size(36, 17)
         Me.lblCondensatePump1.TabIndex = 69
         Me.lblCondensatePump1.Tag = resources.GetString("lblCondensatePump1.Tag")
         Me.lblCondensatePump1.Text = "100%"
@@ -441,7 +441,7 @@ Partial Class controlboard
         Me.lblCondensateTank2.ForeColor = System.Drawing.Color.Red
         Me.lblCondensateTank2.Location = New System.Drawing.Point(652, 628)
         Me.lblCondensateTank2.Name = "lblCondensateTank2"
-        Me.lblCondensateTank2.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondensateTank2.Size = New System.Drawing.Size(36, 17)
         Me.lblCondensateTank2.TabIndex = 68
         Me.lblCondensateTank2.Tag = resources.GetString("lblCondensateTank2.Tag")
         Me.lblCondensateTank2.Text = "100%"
@@ -453,7 +453,7 @@ Partial Class controlboard
         Me.lblCondensateTank1.ForeColor = System.Drawing.Color.Red
         Me.lblCondensateTank1.Location = New System.Drawing.Point(652, 585)
         Me.lblCondensateTank1.Name = "lblCondensateTank1"
-        Me.lblCondensateTank1.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondensateTank1.Size = New System.Drawing.Size(36, 17)
         Me.lblCondensateTank1.TabIndex = 67
         Me.lblCondensateTank1.Tag = resources.GetString("lblCondensateTank1.Tag")
         Me.lblCondensateTank1.Text = "100%"
@@ -465,7 +465,7 @@ Partial Class controlboard
         Me.lblCondOutletTemp.ForeColor = System.Drawing.Color.Red
         Me.lblCondOutletTemp.Location = New System.Drawing.Point(655, 532)
         Me.lblCondOutletTemp.Name = "lblCondOutletTemp"
-        Me.lblCondOutletTemp.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondOutletTemp.Size = New System.Drawing.Size(36, 17)
         Me.lblCondOutletTemp.TabIndex = 66
         Me.lblCondOutletTemp.Tag = resources.GetString("lblCondOutletTemp.Tag")
         Me.lblCondOutletTemp.Text = "100%"
@@ -477,7 +477,7 @@ Partial Class controlboard
         Me.lblCondInletTemp.ForeColor = System.Drawing.Color.Red
         Me.lblCondInletTemp.Location = New System.Drawing.Point(590, 532)
         Me.lblCondInletTemp.Name = "lblCondInletTemp"
-        Me.lblCondInletTemp.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondInletTemp.Size = New System.Drawing.Size(36, 17)
         Me.lblCondInletTemp.TabIndex = 65
         Me.lblCondInletTemp.Tag = resources.GetString("lblCondInletTemp.Tag")
         Me.lblCondInletTemp.Text = "100%"
@@ -489,7 +489,7 @@ Partial Class controlboard
         Me.lblCircWaterFlow.ForeColor = System.Drawing.Color.Red
         Me.lblCircWaterFlow.Location = New System.Drawing.Point(524, 532)
         Me.lblCircWaterFlow.Name = "lblCircWaterFlow"
-        Me.lblCircWaterFlow.Size = New System.Drawing.Size(36, 12)
+        Me.lblCircWaterFlow.Size = New System.Drawing.Size(36, 17)
         Me.lblCircWaterFlow.TabIndex = 64
         Me.lblCircWaterFlow.Tag = resources.GetString("lblCircWaterFlow.Tag")
         Me.lblCircWaterFlow.Text = "100%"
@@ -501,7 +501,7 @@ Partial Class controlboard
         Me.lblHotwellLevelSet.ForeColor = System.Drawing.Color.Red
         Me.lblHotwellLevelSet.Location = New System.Drawing.Point(618, 344)
         Me.lblHotwellLevelSet.Name = "lblHotwellLevelSet"
-        Me.lblHotwellLevelSet.Size = New System.Drawing.Size(36, 12)
+        Me.lblHotwellLevelSet.Size = New System.Drawing.Size(36, 17)
         Me.lblHotwellLevelSet.TabIndex = 63
         Me.lblHotwellLevelSet.Tag = resources.GetString("lblHotwellLevelSet.Tag")
         Me.lblHotwellLevelSet.Text = "100%"
@@ -513,7 +513,7 @@ Partial Class controlboard
         Me.lblHotwellLevel.ForeColor = System.Drawing.Color.Red
         Me.lblHotwellLevel.Location = New System.Drawing.Point(576, 312)
         Me.lblHotwellLevel.Name = "lblHotwellLevel"
-        Me.lblHotwellLevel.Size = New System.Drawing.Size(36, 12)
+        Me.lblHotwellLevel.Size = New System.Drawing.Size(36, 17)
         Me.lblHotwellLevel.TabIndex = 62
         Me.lblHotwellLevel.Tag = resources.GetString("lblHotwellLevel.Tag")
         Me.lblHotwellLevel.Text = "100%"
@@ -525,7 +525,7 @@ Partial Class controlboard
         Me.lblSteamSeal.ForeColor = System.Drawing.Color.Red
         Me.lblSteamSeal.Location = New System.Drawing.Point(588, 276)
         Me.lblSteamSeal.Name = "lblSteamSeal"
-        Me.lblSteamSeal.Size = New System.Drawing.Size(36, 12)
+        Me.lblSteamSeal.Size = New System.Drawing.Size(36, 17)
         Me.lblSteamSeal.TabIndex = 61
         Me.lblSteamSeal.Tag = resources.GetString("lblSteamSeal.Tag")
         Me.lblSteamSeal.Text = "100%"
@@ -537,7 +537,7 @@ Partial Class controlboard
         Me.lblHydraulicOil.ForeColor = System.Drawing.Color.Red
         Me.lblHydraulicOil.Location = New System.Drawing.Point(655, 208)
         Me.lblHydraulicOil.Name = "lblHydraulicOil"
-        Me.lblHydraulicOil.Size = New System.Drawing.Size(36, 12)
+        Me.lblHydraulicOil.Size = New System.Drawing.Size(36, 17)
         Me.lblHydraulicOil.TabIndex = 60
         Me.lblHydraulicOil.Tag = resources.GetString("lblHydraulicOil.Tag")
         Me.lblHydraulicOil.Text = "100%"
@@ -549,7 +549,7 @@ Partial Class controlboard
         Me.lblLubeOil.ForeColor = System.Drawing.Color.Red
         Me.lblLubeOil.Location = New System.Drawing.Point(588, 208)
         Me.lblLubeOil.Name = "lblLubeOil"
-        Me.lblLubeOil.Size = New System.Drawing.Size(36, 12)
+        Me.lblLubeOil.Size = New System.Drawing.Size(36, 17)
         Me.lblLubeOil.TabIndex = 59
         Me.lblLubeOil.Tag = resources.GetString("lblLubeOil.Tag")
         Me.lblLubeOil.Text = "100%"
@@ -561,7 +561,7 @@ Partial Class controlboard
         Me.lblSteamDumpSetpoint.ForeColor = System.Drawing.Color.Red
         Me.lblSteamDumpSetpoint.Location = New System.Drawing.Point(629, 70)
         Me.lblSteamDumpSetpoint.Name = "lblSteamDumpSetpoint"
-        Me.lblSteamDumpSetpoint.Size = New System.Drawing.Size(36, 12)
+        Me.lblSteamDumpSetpoint.Size = New System.Drawing.Size(36, 17)
         Me.lblSteamDumpSetpoint.TabIndex = 58
         Me.lblSteamDumpSetpoint.Tag = resources.GetString("lblSteamDumpSetpoint.Tag")
         Me.lblSteamDumpSetpoint.Text = "100%"
@@ -573,7 +573,7 @@ Partial Class controlboard
         Me.lblSteamDumpValve.ForeColor = System.Drawing.Color.Red
         Me.lblSteamDumpValve.Location = New System.Drawing.Point(658, 39)
         Me.lblSteamDumpValve.Name = "lblSteamDumpValve"
-        Me.lblSteamDumpValve.Size = New System.Drawing.Size(36, 12)
+        Me.lblSteamDumpValve.Size = New System.Drawing.Size(36, 17)
         Me.lblSteamDumpValve.TabIndex = 57
         Me.lblSteamDumpValve.Tag = resources.GetString("lblSteamDumpValve.Tag")
         Me.lblSteamDumpValve.Text = "100%"
@@ -585,7 +585,7 @@ Partial Class controlboard
         Me.lblSteamDumpPressure.ForeColor = System.Drawing.Color.Red
         Me.lblSteamDumpPressure.Location = New System.Drawing.Point(583, 39)
         Me.lblSteamDumpPressure.Name = "lblSteamDumpPressure"
-        Me.lblSteamDumpPressure.Size = New System.Drawing.Size(36, 12)
+        Me.lblSteamDumpPressure.Size = New System.Drawing.Size(36, 17)
         Me.lblSteamDumpPressure.TabIndex = 56
         Me.lblSteamDumpPressure.Tag = resources.GetString("lblSteamDumpPressure.Tag")
         Me.lblSteamDumpPressure.Text = "100%"
@@ -597,7 +597,7 @@ Partial Class controlboard
         Me.lblCondensorVacuum.ForeColor = System.Drawing.Color.Red
         Me.lblCondensorVacuum.Location = New System.Drawing.Point(503, 480)
         Me.lblCondensorVacuum.Name = "lblCondensorVacuum"
-        Me.lblCondensorVacuum.Size = New System.Drawing.Size(36, 12)
+        Me.lblCondensorVacuum.Size = New System.Drawing.Size(36, 17)
         Me.lblCondensorVacuum.TabIndex = 55
         Me.lblCondensorVacuum.Tag = resources.GetString("lblCondensorVacuum.Tag")
         Me.lblCondensorVacuum.Text = "100%"
@@ -609,7 +609,7 @@ Partial Class controlboard
         Me.lblDASetpoint.ForeColor = System.Drawing.Color.Red
         Me.lblDASetpoint.Location = New System.Drawing.Point(480, 370)
         Me.lblDASetpoint.Name = "lblDASetpoint"
-        Me.lblDASetpoint.Size = New System.Drawing.Size(36, 12)
+        Me.lblDASetpoint.Size = New System.Drawing.Size(36, 17)
         Me.lblDASetpoint.TabIndex = 54
         Me.lblDASetpoint.Tag = resources.GetString("lblDASetpoint.Tag")
         Me.lblDASetpoint.Text = "100%"
@@ -621,7 +621,7 @@ Partial Class controlboard
         Me.lblDAFlowValve.ForeColor = System.Drawing.Color.Red
         Me.lblDAFlowValve.Location = New System.Drawing.Point(512, 336)
         Me.lblDAFlowValve.Name = "lblDAFlowValve"
-        Me.lblDAFlowValve.Size = New System.Drawing.Size(36, 12)
+        Me.lblDAFlowValve.Size = New System.Drawing.Size(36, 17)
         Me.lblDAFlowValve.TabIndex = 53
         Me.lblDAFlowValve.Tag = resources.GetString("lblDAFlowValve.Tag")
         Me.lblDAFlowValve.Text = "100%"
@@ -633,7 +633,7 @@ Partial Class controlboard
         Me.lblDAPressure.ForeColor = System.Drawing.Color.Red
         Me.lblDAPressure.Location = New System.Drawing.Point(430, 336)
         Me.lblDAPressure.Name = "lblDAPressure"
-        Me.lblDAPressure.Size = New System.Drawing.Size(36, 12)
+        Me.lblDAPressure.Size = New System.Drawing.Size(36, 17)
         Me.lblDAPressure.TabIndex = 52
         Me.lblDAPressure.Tag = resources.GetString("lblDAPressure.Tag")
         Me.lblDAPressure.Text = "100%"
@@ -645,7 +645,7 @@ Partial Class controlboard
         Me.lblTurbPresSet.ForeColor = System.Drawing.Color.Red
         Me.lblTurbPresSet.Location = New System.Drawing.Point(480, 226)
         Me.lblTurbPresSet.Name = "lblTurbPresSet"
-        Me.lblTurbPresSet.Size = New System.Drawing.Size(36, 12)
+        Me.lblTurbPresSet.Size = New System.Drawing.Size(36, 17)
         Me.lblTurbPresSet.TabIndex = 51
         Me.lblTurbPresSet.Tag = resources.GetString("lblTurbPresSet.Tag")
         Me.lblTurbPresSet.Text = "100%"
@@ -657,7 +657,7 @@ Partial Class controlboard
         Me.lblMWOutput.ForeColor = System.Drawing.Color.Red
         Me.lblMWOutput.Location = New System.Drawing.Point(508, 192)
         Me.lblMWOutput.Name = "lblMWOutput"
-        Me.lblMWOutput.Size = New System.Drawing.Size(36, 12)
+        Me.lblMWOutput.Size = New System.Drawing.Size(36, 17)
         Me.lblMWOutput.TabIndex = 50
         Me.lblMWOutput.Tag = resources.GetString("lblMWOutput.Tag")
         Me.lblMWOutput.Text = "100%"
@@ -669,7 +669,7 @@ Partial Class controlboard
         Me.lblMainPressure.ForeColor = System.Drawing.Color.Red
         Me.lblMainPressure.Location = New System.Drawing.Point(435, 192)
         Me.lblMainPressure.Name = "lblMainPressure"
-        Me.lblMainPressure.Size = New System.Drawing.Size(36, 12)
+        Me.lblMainPressure.Size = New System.Drawing.Size(36, 17)
         Me.lblMainPressure.TabIndex = 49
         Me.lblMainPressure.Tag = resources.GetString("lblMainPressure.Tag")
         Me.lblMainPressure.Text = "100%"
@@ -681,7 +681,7 @@ Partial Class controlboard
         Me.lblTurbineValveOpen.ForeColor = System.Drawing.Color.Red
         Me.lblTurbineValveOpen.Location = New System.Drawing.Point(508, 134)
         Me.lblTurbineValveOpen.Name = "lblTurbineValveOpen"
-        Me.lblTurbineValveOpen.Size = New System.Drawing.Size(36, 12)
+        Me.lblTurbineValveOpen.Size = New System.Drawing.Size(36, 17)
         Me.lblTurbineValveOpen.TabIndex = 48
         Me.lblTurbineValveOpen.Tag = resources.GetString("lblTurbineValveOpen.Tag")
         Me.lblTurbineValveOpen.Text = "100%"
@@ -693,7 +693,7 @@ Partial Class controlboard
         Me.lblTurbineRPM.ForeColor = System.Drawing.Color.Red
         Me.lblTurbineRPM.Location = New System.Drawing.Point(435, 134)
         Me.lblTurbineRPM.Name = "lblTurbineRPM"
-        Me.lblTurbineRPM.Size = New System.Drawing.Size(36, 12)
+        Me.lblTurbineRPM.Size = New System.Drawing.Size(36, 17)
         Me.lblTurbineRPM.TabIndex = 47
         Me.lblTurbineRPM.Tag = resources.GetString("lblTurbineRPM.Tag")
         Me.lblTurbineRPM.Text = "100%"
@@ -705,7 +705,7 @@ Partial Class controlboard
         Me.lblOCCSFuel2.ForeColor = System.Drawing.Color.Red
         Me.lblOCCSFuel2.Location = New System.Drawing.Point(441, 585)
         Me.lblOCCSFuel2.Name = "lblOCCSFuel2"
-        Me.lblOCCSFuel2.Size = New System.Drawing.Size(36, 12)
+        Me.lblOCCSFuel2.Size = New System.Drawing.Size(36, 17)
         Me.lblOCCSFuel2.TabIndex = 46
         Me.lblOCCSFuel2.Tag = resources.GetString("lblOCCSFuel2.Tag")
         Me.lblOCCSFuel2.Text = "100%"
@@ -717,7 +717,7 @@ Partial Class controlboard
         Me.lblOCCSTemp2.ForeColor = System.Drawing.Color.Red
         Me.lblOCCSTemp2.Location = New System.Drawing.Point(362, 585)
         Me.lblOCCSTemp2.Name = "lblOCCSTemp2"
-        Me.lblOCCSTemp2.Size = New System.Drawing.Size(36, 12)
+        Me.lblOCCSTemp2.Size = New System.Drawing.Size(36, 17)
         Me.lblOCCSTemp2.TabIndex = 45
         Me.lblOCCSTemp2.Tag = resources.GetString("lblOCCSTemp2.Tag")
         Me.lblOCCSTemp2.Text = "100%"
@@ -729,7 +729,7 @@ Partial Class controlboard
         Me.lblOCCSFlow2.ForeColor = System.Drawing.Color.Red
         Me.lblOCCSFlow2.Location = New System.Drawing.Point(280, 585)
         Me.lblOCCSFlow2.Name = "lblOCCSFlow2"
-        Me.lblOCCSFlow2.Size = New System.Drawing.Size(36, 12)
+        Me.lblOCCSFlow2.Size = New System.Drawing.Size(36, 17)
         Me.lblOCCSFlow2.TabIndex = 44
         Me.lblOCCSFlow2.Tag = resources.GetString("lblOCCSFlow2.Tag")
         Me.lblOCCSFlow2.Text = "100%"
@@ -741,7 +741,7 @@ Partial Class controlboard
         Me.lblOCCSFuel1.ForeColor = System.Drawing.Color.Red
         Me.lblOCCSFuel1.Location = New System.Drawing.Point(441, 540)
         Me.lblOCCSFuel1.Name = "lblOCCSFuel1"
-        Me.lblOCCSFuel1.Size = New System.Drawing.Size(36, 12)
+        Me.lblOCCSFuel1.Size = New System.Drawing.Size(36, 17)
         Me.lblOCCSFuel1.TabIndex = 43
         Me.lblOCCSFuel1.Tag = resources.GetString("lblOCCSFuel1.Tag")
         Me.lblOCCSFuel1.Text = "100%"
@@ -753,7 +753,7 @@ Partial Class controlboard
         Me.lblOCCSTemp1.ForeColor = System.Drawing.Color.Red
         Me.lblOCCSTemp1.Location = New System.Drawing.Point(362, 540)
         Me.lblOCCSTemp1.Name = "lblOCCSTemp1"
-        Me.lblOCCSTemp1.Size = New System.Drawing.Size(36, 12)
+        Me.lblOCCSTemp1.Size = New System.Drawing.Size(36, 17)
         Me.lblOCCSTemp1.TabIndex = 42
         Me.lblOCCSTemp1.Tag = resources.GetString("lblOCCSTemp1.Tag")
         Me.lblOCCSTemp1.Text = "100%"
@@ -765,7 +765,7 @@ Partial Class controlboard
         Me.lblOCCSFlow1.ForeColor = System.Drawing.Color.Red
         Me.lblOCCSFlow1.Location = New System.Drawing.Point(280, 540)
         Me.lblOCCSFlow1.Name = "lblOCCSFlow1"
-        Me.lblOCCSFlow1.Size = New System.Drawing.Size(36, 12)
+        Me.lblOCCSFlow1.Size = New System.Drawing.Size(36, 17)
         Me.lblOCCSFlow1.TabIndex = 41
         Me.lblOCCSFlow1.Tag = resources.GetString("lblOCCSFlow1.Tag")
         Me.lblOCCSFlow1.Text = "100%"
@@ -777,7 +777,7 @@ Partial Class controlboard
         Me.lblRDrainOpen.ForeColor = System.Drawing.Color.Red
         Me.lblRDrainOpen.Location = New System.Drawing.Point(353, 480)
         Me.lblRDrainOpen.Name = "lblRDrainOpen"
-        Me.lblRDrainOpen.Size = New System.Drawing.Size(36, 12)
+        Me.lblRDrainOpen.Size = New System.Drawing.Size(36, 17)
         Me.lblRDrainOpen.TabIndex = 40
         Me.lblRDrainOpen.Tag = resources.GetString("lblRDrainOpen.Tag")
         Me.lblRDrainOpen.Text = "100%"
@@ -789,7 +789,7 @@ Partial Class controlboard
         Me.lblECCSSet.ForeColor = System.Drawing.Color.Red
         Me.lblECCSSet.Location = New System.Drawing.Point(313, 370)
         Me.lblECCSSet.Name = "lblECCSSet"
-        Me.lblECCSSet.Size = New System.Drawing.Size(36, 12)
+        Me.lblECCSSet.Size = New System.Drawing.Size(36, 17)
         Me.lblECCSSet.TabIndex = 39
         Me.lblECCSSet.Tag = resources.GetString("lblECCSSet.Tag")
         Me.lblECCSSet.Text = "100%"
@@ -801,7 +801,7 @@ Partial Class controlboard
         Me.lblDieselRPM.ForeColor = System.Drawing.Color.Red
         Me.lblDieselRPM.Location = New System.Drawing.Point(365, 397)
         Me.lblDieselRPM.Name = "lblDieselRPM"
-        Me.lblDieselRPM.Size = New System.Drawing.Size(36, 12)
+        Me.lblDieselRPM.Size = New System.Drawing.Size(36, 17)
         Me.lblDieselRPM.TabIndex = 38
         Me.lblDieselRPM.Tag = resources.GetString("lblDieselRPM.Tag")
         Me.lblDieselRPM.Text = "0"
@@ -813,7 +813,7 @@ Partial Class controlboard
         Me.lblDieselFlow.ForeColor = System.Drawing.Color.Red
         Me.lblDieselFlow.Location = New System.Drawing.Point(365, 343)
         Me.lblDieselFlow.Name = "lblDieselFlow"
-        Me.lblDieselFlow.Size = New System.Drawing.Size(36, 12)
+        Me.lblDieselFlow.Size = New System.Drawing.Size(36, 17)
         Me.lblDieselFlow.TabIndex = 37
         Me.lblDieselFlow.Tag = resources.GetString("lblDieselFlow.Tag")
         Me.lblDieselFlow.Text = "100%"
@@ -825,7 +825,7 @@ Partial Class controlboard
         Me.lblECCPump2.ForeColor = System.Drawing.Color.Red
         Me.lblECCPump2.Location = New System.Drawing.Point(357, 281)
         Me.lblECCPump2.Name = "lblECCPump2"
-        Me.lblECCPump2.Size = New System.Drawing.Size(36, 12)
+        Me.lblECCPump2.Size = New System.Drawing.Size(36, 17)
         Me.lblECCPump2.TabIndex = 36
         Me.lblECCPump2.Tag = resources.GetString("lblECCPump2.Tag")
         Me.lblECCPump2.Text = "100%"
@@ -837,7 +837,7 @@ Partial Class controlboard
         Me.lblECCPump1.ForeColor = System.Drawing.Color.Red
         Me.lblECCPump1.Location = New System.Drawing.Point(274, 281)
         Me.lblECCPump1.Name = "lblECCPump1"
-        Me.lblECCPump1.Size = New System.Drawing.Size(36, 12)
+        Me.lblECCPump1.Size = New System.Drawing.Size(36, 17)
         Me.lblECCPump1.TabIndex = 35
         Me.lblECCPump1.Tag = resources.GetString("lblECCPump1.Tag")
         Me.lblECCPump1.Text = "100%"
@@ -849,7 +849,7 @@ Partial Class controlboard
         Me.lblECCFlow.ForeColor = System.Drawing.Color.Red
         Me.lblECCFlow.Location = New System.Drawing.Point(316, 119)
         Me.lblECCFlow.Name = "lblECCFlow"
-        Me.lblECCFlow.Size = New System.Drawing.Size(36, 12)
+        Me.lblECCFlow.Size = New System.Drawing.Size(36, 17)
         Me.lblECCFlow.TabIndex = 34
         Me.lblECCFlow.Tag = resources.GetString("lblECCFlow.Tag")
         Me.lblECCFlow.Text = "100%"
@@ -861,7 +861,7 @@ Partial Class controlboard
         Me.lblLoop2Void.ForeColor = System.Drawing.Color.Red
         Me.lblLoop2Void.Location = New System.Drawing.Point(147, 583)
         Me.lblLoop2Void.Name = "lblLoop2Void"
-        Me.lblLoop2Void.Size = New System.Drawing.Size(36, 12)
+        Me.lblLoop2Void.Size = New System.Drawing.Size(36, 17)
         Me.lblLoop2Void.TabIndex = 33
         Me.lblLoop2Void.Tag = resources.GetString("lblLoop2Void.Tag")
         Me.lblLoop2Void.Text = "100%"
@@ -873,7 +873,7 @@ Partial Class controlboard
         Me.lblLoop2Flow.ForeColor = System.Drawing.Color.Red
         Me.lblLoop2Flow.Location = New System.Drawing.Point(67, 583)
         Me.lblLoop2Flow.Name = "lblLoop2Flow"
-        Me.lblLoop2Flow.Size = New System.Drawing.Size(36, 12)
+        Me.lblLoop2Flow.Size = New System.Drawing.Size(36, 17)
         Me.lblLoop2Flow.TabIndex = 32
         Me.lblLoop2Flow.Tag = resources.GetString("lblLoop2Flow.Tag")
         Me.lblLoop2Flow.Text = "100%"
@@ -885,7 +885,7 @@ Partial Class controlboard
         Me.lblLoop1Void.ForeColor = System.Drawing.Color.Red
         Me.lblLoop1Void.Location = New System.Drawing.Point(147, 390)
         Me.lblLoop1Void.Name = "lblLoop1Void"
-        Me.lblLoop1Void.Size = New System.Drawing.Size(36, 12)
+        Me.lblLoop1Void.Size = New System.Drawing.Size(36, 17)
         Me.lblLoop1Void.TabIndex = 31
         Me.lblLoop1Void.Tag = resources.GetString("lblLoop1Void.Tag")
         Me.lblLoop1Void.Text = "100%"
@@ -897,7 +897,7 @@ Partial Class controlboard
         Me.lblLoop1Flow.ForeColor = System.Drawing.Color.Red
         Me.lblLoop1Flow.Location = New System.Drawing.Point(67, 390)
         Me.lblLoop1Flow.Name = "lblLoop1Flow"
-        Me.lblLoop1Flow.Size = New System.Drawing.Size(36, 12)
+        Me.lblLoop1Flow.Size = New System.Drawing.Size(36, 17)
         Me.lblLoop1Flow.TabIndex = 30
         Me.lblLoop1Flow.Tag = resources.GetString("lblLoop1Flow.Tag")
         Me.lblLoop1Flow.Text = "100%"
@@ -909,7 +909,7 @@ Partial Class controlboard
         Me.lblRemainingFuel.ForeColor = System.Drawing.Color.Red
         Me.lblRemainingFuel.Location = New System.Drawing.Point(193, 328)
         Me.lblRemainingFuel.Name = "lblRemainingFuel"
-        Me.lblRemainingFuel.Size = New System.Drawing.Size(36, 12)
+        Me.lblRemainingFuel.Size = New System.Drawing.Size(36, 17)
         Me.lblRemainingFuel.TabIndex = 29
         Me.lblRemainingFuel.Tag = resources.GetString("lblRemainingFuel.Tag")
         Me.lblRemainingFuel.Text = "100%"
@@ -921,7 +921,7 @@ Partial Class controlboard
         Me.lblThermalPower.ForeColor = System.Drawing.Color.Red
         Me.lblThermalPower.Location = New System.Drawing.Point(26, 328)
         Me.lblThermalPower.Name = "lblThermalPower"
-        Me.lblThermalPower.Size = New System.Drawing.Size(36, 12)
+        Me.lblThermalPower.Size = New System.Drawing.Size(36, 17)
         Me.lblThermalPower.TabIndex = 28
         Me.lblThermalPower.Tag = resources.GetString("lblThermalPower.Tag")
         Me.lblThermalPower.Text = "100%"
@@ -933,7 +933,7 @@ Partial Class controlboard
         Me.lblNeutronFlux.ForeColor = System.Drawing.Color.Red
         Me.lblNeutronFlux.Location = New System.Drawing.Point(193, 274)
         Me.lblNeutronFlux.Name = "lblNeutronFlux"
-        Me.lblNeutronFlux.Size = New System.Drawing.Size(36, 12)
+        Me.lblNeutronFlux.Size = New System.Drawing.Size(36, 17)
         Me.lblNeutronFlux.TabIndex = 27
         Me.lblNeutronFlux.Tag = resources.GetString("lblNeutronFlux.Tag")
         Me.lblNeutronFlux.Text = "100%"
@@ -945,7 +945,7 @@ Partial Class controlboard
         Me.lblNeutronRate.ForeColor = System.Drawing.Color.Red
         Me.lblNeutronRate.Location = New System.Drawing.Point(26, 274)
         Me.lblNeutronRate.Name = "lblNeutronRate"
-        Me.lblNeutronRate.Size = New System.Drawing.Size(36, 12)
+        Me.lblNeutronRate.Size = New System.Drawing.Size(36, 17)
         Me.lblNeutronRate.TabIndex = 4
         Me.lblNeutronRate.Tag = resources.GetString("lblNeutronRate.Tag")
         Me.lblNeutronRate.Text = "100%"

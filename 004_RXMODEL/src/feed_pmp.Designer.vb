@@ -100,7 +100,7 @@ Partial Class feed_pmp
         Me._Label1_0.BackColor = System.Drawing.Color.White
         Me._Label1_0.ForeColor = System.Drawing.Color.Black
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_0.Text = "---"
+        Me._Label1_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_0, "Label1(0)")
         Me.Label1.SetIndex(Me._Label1_0, CType(0, Short))
         Me._Label1_0.Location = New System.Drawing.Point(4, 4)
@@ -112,7 +112,7 @@ Partial Class feed_pmp
         Me._Label1_1.BackColor = System.Drawing.Color.White
         Me._Label1_1.ForeColor = System.Drawing.Color.Black
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_1.Text = "---"
+        Me._Label1_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_1, "Label1(1)")
         Me.Label1.SetIndex(Me._Label1_1, CType(1, Short))
         Me._Label1_1.Location = New System.Drawing.Point(93, 4)
@@ -124,7 +124,7 @@ Partial Class feed_pmp
         Me._Label1_2.BackColor = System.Drawing.Color.White
         Me._Label1_2.ForeColor = System.Drawing.Color.Black
         Me._Label1_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_2.Text = "---"
+        Me._Label1_2.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_2, "Label1(2)")
         Me.Label1.SetIndex(Me._Label1_2, CType(2, Short))
         Me._Label1_2.Location = New System.Drawing.Point(4, 22)
@@ -136,7 +136,7 @@ Partial Class feed_pmp
         Me._Label1_3.BackColor = System.Drawing.Color.White
         Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_3.Text = "---"
+        Me._Label1_3.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
         Me.Label1.SetIndex(Me._Label1_3, CType(3, Short))
         Me._Label1_3.Location = New System.Drawing.Point(93, 22)
@@ -148,7 +148,7 @@ Partial Class feed_pmp
         Me._Label1_4.BackColor = System.Drawing.Color.White
         Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_4.Text = "---"
+        Me._Label1_4.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
         Me.Label1.SetIndex(Me._Label1_4, CType(4, Short))
         Me._Label1_4.Location = New System.Drawing.Point(4, 40)
@@ -160,7 +160,7 @@ Partial Class feed_pmp
         Me._Label1_5.BackColor = System.Drawing.Color.White
         Me._Label1_5.ForeColor = System.Drawing.Color.Black
         Me._Label1_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_5.Text = "---"
+        Me._Label1_5.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_5, "Label1(5)")
         Me.Label1.SetIndex(Me._Label1_5, CType(5, Short))
         Me._Label1_5.Location = New System.Drawing.Point(93, 40)
@@ -244,7 +244,7 @@ Partial Class feed_pmp
         Me._Label5_0.BackColor = System.Drawing.Color.White
         Me._Label5_0.ForeColor = System.Drawing.Color.Black
         Me._Label5_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label5_0.Text = "---"
+        Me._Label5_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label5_0, "Label5(0)")
         Me.Label5.SetIndex(Me._Label5_0, CType(0, Short))
         Me._Label5_0.Location = New System.Drawing.Point(4, 118)
@@ -256,7 +256,7 @@ Partial Class feed_pmp
         Me._Label5_1.BackColor = System.Drawing.Color.White
         Me._Label5_1.ForeColor = System.Drawing.Color.Black
         Me._Label5_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label5_1.Text = "---"
+        Me._Label5_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label5_1, "Label5(1)")
         Me.Label5.SetIndex(Me._Label5_1, CType(1, Short))
         Me._Label5_1.Location = New System.Drawing.Point(93, 118)
@@ -268,7 +268,7 @@ Partial Class feed_pmp
         Me._Label5_2.BackColor = System.Drawing.Color.White
         Me._Label5_2.ForeColor = System.Drawing.Color.Black
         Me._Label5_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label5_2.Text = "---"
+        Me._Label5_2.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label5_2, "Label5(2)")
         Me.Label5.SetIndex(Me._Label5_2, CType(2, Short))
         Me._Label5_2.Location = New System.Drawing.Point(4, 136)
@@ -280,7 +280,7 @@ Partial Class feed_pmp
         Me._Label5_3.BackColor = System.Drawing.Color.White
         Me._Label5_3.ForeColor = System.Drawing.Color.Black
         Me._Label5_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label5_3.Text = "---"
+        Me._Label5_3.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label5_3, "Label5(3)")
         Me.Label5.SetIndex(Me._Label5_3, CType(3, Short))
         Me._Label5_3.Location = New System.Drawing.Point(93, 136)
@@ -292,7 +292,7 @@ Partial Class feed_pmp
         Me._Label5_4.BackColor = System.Drawing.Color.White
         Me._Label5_4.ForeColor = System.Drawing.Color.Black
         Me._Label5_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label5_4.Text = "---"
+        Me._Label5_4.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label5_4, "Label5(4)")
         Me.Label5.SetIndex(Me._Label5_4, CType(4, Short))
         Me._Label5_4.Location = New System.Drawing.Point(4, 154)

@@ -71,7 +71,7 @@ Partial Class maincp2
         Me._Label3_0.BackColor = System.Drawing.Color.White
         Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_0.Text = "---"
+        Me._Label3_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
         Me.Label3.SetIndex(Me._Label3_0, CType(0, Short))
         Me._Label3_0.Location = New System.Drawing.Point(4, 4)
@@ -83,7 +83,7 @@ Partial Class maincp2
         Me._Label3_1.BackColor = System.Drawing.Color.White
         Me._Label3_1.ForeColor = System.Drawing.Color.Black
         Me._Label3_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_1.Text = "---"
+        Me._Label3_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_1, "Label3(1)")
         Me.Label3.SetIndex(Me._Label3_1, CType(1, Short))
         Me._Label3_1.Location = New System.Drawing.Point(93, 4)
@@ -95,7 +95,7 @@ Partial Class maincp2
         Me._Label3_2.BackColor = System.Drawing.Color.White
         Me._Label3_2.ForeColor = System.Drawing.Color.Black
         Me._Label3_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_2.Text = "---"
+        Me._Label3_2.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_2, "Label3(2)")
         Me.Label3.SetIndex(Me._Label3_2, CType(2, Short))
         Me._Label3_2.Location = New System.Drawing.Point(4, 22)
@@ -107,7 +107,7 @@ Partial Class maincp2
         Me._Label3_3.BackColor = System.Drawing.Color.White
         Me._Label3_3.ForeColor = System.Drawing.Color.Black
         Me._Label3_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_3.Text = "---"
+        Me._Label3_3.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_3, "Label3(3)")
         Me.Label3.SetIndex(Me._Label3_3, CType(3, Short))
         Me._Label3_3.Location = New System.Drawing.Point(93, 22)
@@ -119,7 +119,7 @@ Partial Class maincp2
         Me._Label3_4.BackColor = System.Drawing.Color.White
         Me._Label3_4.ForeColor = System.Drawing.Color.Black
         Me._Label3_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_4.Text = "---"
+        Me._Label3_4.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_4, "Label3(4)")
         Me.Label3.SetIndex(Me._Label3_4, CType(4, Short))
         Me._Label3_4.Location = New System.Drawing.Point(4, 40)
@@ -131,7 +131,7 @@ Partial Class maincp2
         Me._Label3_5.BackColor = System.Drawing.Color.White
         Me._Label3_5.ForeColor = System.Drawing.Color.Black
         Me._Label3_5.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_5.Text = "---"
+        Me._Label3_5.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_5, "Label3(5)")
         Me.Label3.SetIndex(Me._Label3_5, CType(5, Short))
         Me._Label3_5.Location = New System.Drawing.Point(93, 40)

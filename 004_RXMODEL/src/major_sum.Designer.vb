@@ -68,7 +68,7 @@
         Me._Label3_4.Location = New System.Drawing.Point(244, 98)
         Me._Label3_4.Name = "_Label3_4"
         Me._Label3_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label3_4.Size = New System.Drawing.Size(53, 10)
+        Me._Label3_4.Size = New System.Drawing.Size(53, 14)
         Me._Label3_4.TabIndex = 5
         Me._Label3_4.Text = "-----"
         Me._Label3_4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -83,7 +83,7 @@
         Me._Label3_3.Location = New System.Drawing.Point(249, 152)
         Me._Label3_3.Name = "_Label3_3"
         Me._Label3_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label3_3.Size = New System.Drawing.Size(40, 10)
+        Me._Label3_3.Size = New System.Drawing.Size(40, 14)
         Me._Label3_3.TabIndex = 13
         Me._Label3_3.Text = "-----"
         Me._Label3_3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -98,7 +98,7 @@
         Me._Label3_2.Location = New System.Drawing.Point(249, 129)
         Me._Label3_2.Name = "_Label3_2"
         Me._Label3_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label3_2.Size = New System.Drawing.Size(40, 10)
+        Me._Label3_2.Size = New System.Drawing.Size(40, 14)
         Me._Label3_2.TabIndex = 12
         Me._Label3_2.Text = "-----"
         Me._Label3_2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -113,7 +113,7 @@
         Me._Label3_1.Location = New System.Drawing.Point(249, 67)
         Me._Label3_1.Name = "_Label3_1"
         Me._Label3_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label3_1.Size = New System.Drawing.Size(40, 10)
+        Me._Label3_1.Size = New System.Drawing.Size(40, 14)
         Me._Label3_1.TabIndex = 11
         Me._Label3_1.Text = "-----"
         Me._Label3_1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -128,7 +128,7 @@
         Me._Label2_3.Location = New System.Drawing.Point(126, 147)
         Me._Label2_3.Name = "_Label2_3"
         Me._Label2_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label2_3.Size = New System.Drawing.Size(40, 10)
+        Me._Label2_3.Size = New System.Drawing.Size(40, 14)
         Me._Label2_3.TabIndex = 10
         Me._Label2_3.Text = "-----"
         Me._Label2_3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -143,7 +143,7 @@
         Me._Label2_2.Location = New System.Drawing.Point(122, 98)
         Me._Label2_2.Name = "_Label2_2"
         Me._Label2_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label2_2.Size = New System.Drawing.Size(53, 10)
+        Me._Label2_2.Size = New System.Drawing.Size(53, 14)
         Me._Label2_2.TabIndex = 9
         Me._Label2_2.Text = "-----"
         Me._Label2_2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -158,7 +158,7 @@
         Me._Label2_1.Location = New System.Drawing.Point(126, 67)
         Me._Label2_1.Name = "_Label2_1"
         Me._Label2_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label2_1.Size = New System.Drawing.Size(40, 10)
+        Me._Label2_1.Size = New System.Drawing.Size(40, 14)
         Me._Label2_1.TabIndex = 8
         Me._Label2_1.Text = "-----"
         Me._Label2_1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -173,7 +173,7 @@
         Me._Label3_0.Location = New System.Drawing.Point(249, 35)
         Me._Label3_0.Name = "_Label3_0"
         Me._Label3_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label3_0.Size = New System.Drawing.Size(40, 10)
+        Me._Label3_0.Size = New System.Drawing.Size(40, 14)
         Me._Label3_0.TabIndex = 7
         Me._Label3_0.Text = "-----"
         Me._Label3_0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -188,7 +188,7 @@
         Me._Label2_0.Location = New System.Drawing.Point(126, 35)
         Me._Label2_0.Name = "_Label2_0"
         Me._Label2_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label2_0.Size = New System.Drawing.Size(40, 10)
+        Me._Label2_0.Size = New System.Drawing.Size(40, 14)
         Me._Label2_0.TabIndex = 6
         Me._Label2_0.Text = "-----"
         Me._Label2_0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -203,7 +203,7 @@
         Me._Label1_4.Location = New System.Drawing.Point(14, 152)
         Me._Label1_4.Name = "_Label1_4"
         Me._Label1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_4.Size = New System.Drawing.Size(40, 10)
+        Me._Label1_4.Size = New System.Drawing.Size(40, 14)
         Me._Label1_4.TabIndex = 4
         Me._Label1_4.Text = "-----"
         Me._Label1_4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -218,7 +218,7 @@
         Me._Label1_3.Location = New System.Drawing.Point(14, 129)
         Me._Label1_3.Name = "_Label1_3"
         Me._Label1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_3.Size = New System.Drawing.Size(40, 10)
+        Me._Label1_3.Size = New System.Drawing.Size(40, 14)
         Me._Label1_3.TabIndex = 3
         Me._Label1_3.Text = "-----"
         Me._Label1_3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -233,7 +233,7 @@
         Me._Label1_2.Location = New System.Drawing.Point(14, 67)
         Me._Label1_2.Name = "_Label1_2"
         Me._Label1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_2.Size = New System.Drawing.Size(40, 10)
+        Me._Label1_2.Size = New System.Drawing.Size(40, 14)
         Me._Label1_2.TabIndex = 2
         Me._Label1_2.Text = "-----"
         Me._Label1_2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -248,7 +248,7 @@
         Me._Label1_1.Location = New System.Drawing.Point(14, 98)
         Me._Label1_1.Name = "_Label1_1"
         Me._Label1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_1.Size = New System.Drawing.Size(40, 10)
+        Me._Label1_1.Size = New System.Drawing.Size(40, 14)
         Me._Label1_1.TabIndex = 1
         Me._Label1_1.Text = "-----"
         Me._Label1_1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -263,7 +263,7 @@
         Me._Label1_0.Location = New System.Drawing.Point(14, 35)
         Me._Label1_0.Name = "_Label1_0"
         Me._Label1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_0.Size = New System.Drawing.Size(40, 10)
+        Me._Label1_0.Size = New System.Drawing.Size(40, 14)
         Me._Label1_0.TabIndex = 0
         Me._Label1_0.Text = "-----"
         Me._Label1_0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

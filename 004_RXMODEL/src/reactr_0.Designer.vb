@@ -82,7 +82,7 @@
         Me._Label9_7.Location = New System.Drawing.Point(112, 198)
         Me._Label9_7.Name = "_Label9_7"
         Me._Label9_7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_7.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_7.Size = New System.Drawing.Size(39, 16)
         Me._Label9_7.TabIndex = 8
         Me._Label9_7.Text = "----"
         Me._Label9_7.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -96,7 +96,7 @@
         Me._Label9_6.Location = New System.Drawing.Point(112, 44)
         Me._Label9_6.Name = "_Label9_6"
         Me._Label9_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_6.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_6.Size = New System.Drawing.Size(39, 16)
         Me._Label9_6.TabIndex = 2
         Me._Label9_6.Text = "----"
         Me._Label9_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -110,7 +110,7 @@
         Me._Label9_0.Location = New System.Drawing.Point(44, 224)
         Me._Label9_0.Name = "_Label9_0"
         Me._Label9_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_0.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_0.Size = New System.Drawing.Size(39, 16)
         Me._Label9_0.TabIndex = 3
         Me._Label9_0.Text = "----"
         '
@@ -123,7 +123,7 @@
         Me._Label9_5.Location = New System.Drawing.Point(220, 24)
         Me._Label9_5.Name = "_Label9_5"
         Me._Label9_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_5.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_5.Size = New System.Drawing.Size(39, 16)
         Me._Label9_5.TabIndex = 4
         Me._Label9_5.Text = "----"
         Me._Label9_5.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -137,7 +137,7 @@
         Me._Label9_4.Location = New System.Drawing.Point(4, 24)
         Me._Label9_4.Name = "_Label9_4"
         Me._Label9_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_4.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_4.Size = New System.Drawing.Size(39, 16)
         Me._Label9_4.TabIndex = 5
         Me._Label9_4.Text = "----"
         '
@@ -150,7 +150,7 @@
         Me._Label9_3.Location = New System.Drawing.Point(182, 128)
         Me._Label9_3.Name = "_Label9_3"
         Me._Label9_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_3.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_3.Size = New System.Drawing.Size(39, 16)
         Me._Label9_3.TabIndex = 6
         Me._Label9_3.Text = "----"
         Me._Label9_3.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -164,7 +164,7 @@
         Me._Label9_2.Location = New System.Drawing.Point(42, 128)
         Me._Label9_2.Name = "_Label9_2"
         Me._Label9_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_2.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_2.Size = New System.Drawing.Size(39, 16)
         Me._Label9_2.TabIndex = 7
         Me._Label9_2.Text = "----"
         '
@@ -177,7 +177,7 @@
         Me._Label9_1.Location = New System.Drawing.Point(182, 224)
         Me._Label9_1.Name = "_Label9_1"
         Me._Label9_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label9_1.Size = New System.Drawing.Size(39, 15)
+        Me._Label9_1.Size = New System.Drawing.Size(39, 16)
         Me._Label9_1.TabIndex = 1
         Me._Label9_1.Text = "----"
         Me._Label9_1.TextAlign = System.Drawing.ContentAlignment.TopRight

@@ -227,7 +227,7 @@ Partial Class turbine_s_ctrl
         Me._Label3_0.BackColor = System.Drawing.Color.White
         Me._Label3_0.ForeColor = System.Drawing.Color.Black
         Me._Label3_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_0.Text = "---"
+        Me._Label3_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_0, "Label3(0)")
         Me.Label3.SetIndex(Me._Label3_0, CType(0, Short))
         Me._Label3_0.Location = New System.Drawing.Point(4, 61)
@@ -239,7 +239,7 @@ Partial Class turbine_s_ctrl
         Me._Label3_1.BackColor = System.Drawing.Color.White
         Me._Label3_1.ForeColor = System.Drawing.Color.Black
         Me._Label3_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label3_1.Text = "---"
+        Me._Label3_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label3_1, "Label3(1)")
         Me.Label3.SetIndex(Me._Label3_1, CType(1, Short))
         Me._Label3_1.Location = New System.Drawing.Point(93, 61)
@@ -251,7 +251,7 @@ Partial Class turbine_s_ctrl
         Me._Label4_0.BackColor = System.Drawing.Color.White
         Me._Label4_0.ForeColor = System.Drawing.Color.Black
         Me._Label4_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_0.Text = "---"
+        Me._Label4_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_0, "Label4(0)")
         Me.Label4.SetIndex(Me._Label4_0, CType(0, Short))
         Me._Label4_0.Location = New System.Drawing.Point(4, 82)
@@ -263,7 +263,7 @@ Partial Class turbine_s_ctrl
         Me._Label4_1.BackColor = System.Drawing.Color.White
         Me._Label4_1.ForeColor = System.Drawing.Color.Black
         Me._Label4_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_1.Text = "---"
+        Me._Label4_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_1, "Label4(1)")
         Me.Label4.SetIndex(Me._Label4_1, CType(1, Short))
         Me._Label4_1.Location = New System.Drawing.Point(93, 82)
@@ -275,7 +275,7 @@ Partial Class turbine_s_ctrl
         Me._Label4_2.BackColor = System.Drawing.Color.White
         Me._Label4_2.ForeColor = System.Drawing.Color.Black
         Me._Label4_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_2.Text = "---"
+        Me._Label4_2.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_2, "Label4(2)")
         Me.Label4.SetIndex(Me._Label4_2, CType(2, Short))
         Me._Label4_2.Location = New System.Drawing.Point(182, 82)
@@ -287,7 +287,7 @@ Partial Class turbine_s_ctrl
         Me._Label4_3.BackColor = System.Drawing.Color.White
         Me._Label4_3.ForeColor = System.Drawing.Color.Black
         Me._Label4_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_3.Text = "---"
+        Me._Label4_3.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_3, "Label4(3)")
         Me.Label4.SetIndex(Me._Label4_3, CType(3, Short))
         Me._Label4_3.Location = New System.Drawing.Point(271, 82)
@@ -299,7 +299,7 @@ Partial Class turbine_s_ctrl
         Me._Label4_4.BackColor = System.Drawing.Color.White
         Me._Label4_4.ForeColor = System.Drawing.Color.Black
         Me._Label4_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label4_4.Text = "---"
+        Me._Label4_4.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label4_4, "Label4(4)")
         Me.Label4.SetIndex(Me._Label4_4, CType(4, Short))
         Me._Label4_4.Location = New System.Drawing.Point(4, 100)
@@ -311,7 +311,7 @@ Partial Class turbine_s_ctrl
         Me._Label6_0.BackColor = System.Drawing.Color.White
         Me._Label6_0.ForeColor = System.Drawing.Color.Black
         Me._Label6_0.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label6_0.Text = "---"
+        Me._Label6_0.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label6_0, "Label6(0)")
         Me.Label6.SetIndex(Me._Label6_0, CType(0, Short))
         Me._Label6_0.Location = New System.Drawing.Point(4, 121)
@@ -323,7 +323,7 @@ Partial Class turbine_s_ctrl
         Me._Label6_1.BackColor = System.Drawing.Color.White
         Me._Label6_1.ForeColor = System.Drawing.Color.Black
         Me._Label6_1.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label6_1.Text = "---"
+        Me._Label6_1.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label6_1, "Label6(1)")
         Me.Label6.SetIndex(Me._Label6_1, CType(1, Short))
         Me._Label6_1.Location = New System.Drawing.Point(93, 121)
@@ -335,7 +335,7 @@ Partial Class turbine_s_ctrl
         Me._Label6_2.BackColor = System.Drawing.Color.White
         Me._Label6_2.ForeColor = System.Drawing.Color.Black
         Me._Label6_2.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label6_2.Text = "---"
+        Me._Label6_2.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label6_2, "Label6(2)")
         Me.Label6.SetIndex(Me._Label6_2, CType(2, Short))
         Me._Label6_2.Location = New System.Drawing.Point(182, 121)
@@ -347,7 +347,7 @@ Partial Class turbine_s_ctrl
         Me.Label7.BackColor = System.Drawing.Color.White
         Me.Label7.ForeColor = System.Drawing.Color.Black
         Me.Label7.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.Text = "---"
+        Me.Label7.Text = ""
         Me.ToolTip1.SetToolTip(Me.Label7, "Label7")
         Me.Label7.Location = New System.Drawing.Point(4, 142)
         Me.Label7.Name = "Label7"
@@ -358,6 +358,7 @@ Partial Class turbine_s_ctrl
         Me.Text1.Location = New System.Drawing.Point(4, 163)
         Me.Text1.Name = "Text1"
         Me.Text1.Size = New System.Drawing.Size(86, 20)
+        Me.Text1.TabIndex = 0
         '
         '_Gauge1_0
         '

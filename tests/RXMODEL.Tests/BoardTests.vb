@@ -29,6 +29,7 @@ Public Class BoardTests
             Plant.Click(Panel(p.Key))
             Assert.IsTrue(Loaded(p.Value), "panel " & p.Key)
         Next
+        Assert.AreEqual(Drawing.Point.Empty, Plant.Board().turbine_s_ctrl.AutoScrollPosition) ' opens at its top
         Plant.Second() ' every open window shows its values
         For Each p In Panels
             Plant.Click(Panel(p.Key))

@@ -106,4 +106,20 @@ Public Class DisplayTests
         Assert.AreEqual({"39.6", "237.6", "316.8"}, {board.ECC_CONTROL.Label1(0).Text, board.SD_COOLING.Label1(0).Text, board.HEPA_FLTR.Label4(1).Text})
         board.ECC_CONTROL.Close() : board.SD_COOLING.Close() : board.HEPA_FLTR.Close()
     End Sub
+
+    ' Under Mono a Label draws no text unless it is at least its font's height plus one pixel tall:
+    ' every label that a routine writes a value into, or lights as a lamp, is that tall.
+    <Test>
+    Public Sub WrittenLabelsAreTallEnoughToBeDrawn()
+        Dim sum = Open(Of RXMODEL.major_sum)(), cv = Open(Of RXMODEL.cndsr_v)(), dl = Open(Of RXMODEL.deaer_L_CTRL)()
+        Dim da = Open(Of RXMODEL.DEAER_0)(), rx = Open(Of RXMODEL.reactr_0)()
+        Dim labels As New List(Of System.Windows.Forms.Label)(board.Picture1.Controls.OfType(Of System.Windows.Forms.Label)().Where(Function(l) l.Name.StartsWith("lbl")))
+        For Each a As IEnumerable In {sum.Label1, sum.Label2, sum.Label3, cv.Label10, dl.Label2, da.Label1, rx.Label9}
+            labels.AddRange(a.Cast(Of System.Windows.Forms.Label)())
+        Next
+        labels.AddRange({cv.Label4(18), cv.Label4(19), cv.Label4(20), cv.Label4(21), RXMODEL.My.MyProject.Forms.model_timer.Label1})
+        labels.AddRange(Enumerable.Range(1, 6).Select(Function(i) dl.Label4(i)))
+        Assert.IsEmpty(labels.Where(Function(l) l.Height < l.Font.Height + 1).Select(Function(l) l.Name))
+        sum.Close() : cv.Close() : dl.Close() : da.Close() : rx.Close()
+    End Sub
 End Class
