@@ -32,9 +32,9 @@ Partial Public Class controlboard
 		End If
 	End Sub
 	Private Sub Image1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image1.MouseMove
-		' DoDragDrop blocks until the drop or cancel, so the flag is cleared after the drag ends
-		' and each press starts at most one drag.
-		If mouseDownFlag Then Image1.DoDragDrop(Image1.Image, System.Windows.Forms.DragDropEffects.All)
+		' Mono delivers MouseMove while DoDragDrop runs (until the drop or cancel), so the flag is
+		' cleared before the drag starts and each press starts at most one drag.
+		If mouseDownFlag Then mouseDownFlag = False : Image1.DoDragDrop(Image1.Image, System.Windows.Forms.DragDropEffects.All)
 		mouseDownFlag = False
 	End Sub
 	
@@ -73,13 +73,12 @@ Partial Public Class controlboard
 			SHStatic.Left = VB.Int(eventArgs.X) - MainForm.Bounds.X
 			Dim temp_size As System.Drawing.Size = TextRenderer.MeasureText(eventSender.Tag, SHStatic.Label1.Font)
 			SHStatic.Label1.Text = eventSender.Tag
-			' Width is capped at 500 pixels, and height stays 0 unless the text is wider than
-			' that.
+			' Width is capped at 500 pixels. The text area holds two lines, or for a wider text one
+			' line per full 500 pixels plus two spare lines: width 1200 and line height 16 give
+			' (2 + 2) * 16 = 64.
 			Dim t As Integer = Math.Min(temp_size.Width, 500)
-			Dim t1 As Integer = 0
+			Dim t1 As Integer = 2 * temp_size.Height
 			If temp_size.Width > 500 Then
-				' Height is one text line per full 500 pixels plus two spare lines. For example,
-				' width 1200 and line height 16 give (2 + 2) * 16 = 64.
 				t1 = ((temp_size.Width \ 500) + 2) * temp_size.Height
 			End If
 			SHStatic.Size = New System.Drawing.Size(t, t1)
@@ -92,14 +91,21 @@ Partial Public Class controlboard
 			If SHStatic.Top + SHStatic.Height > Me.Top + Me.Height Then
 				SHStatic.Top = (Me.Top + Me.Height) - SHStatic.Height
 			End If
-			' Style 0 shows the popup modeless, so the board stays usable while it is open.
+			' Style 0 shows the popup modeless, so the board stays usable while it is open. Showing
+			' it places it by its default bounds, so the bounds set above are put back, with the
+			' text area's height below the title bar.
+			Dim placed As System.Drawing.Rectangle = SHStatic.Bounds
 			VB6.ShowForm(SHStatic, 0, Nothing)
 			SHStatic.BringToFront()
 			SHStatic.WindowState = System.Windows.Forms.FormWindowState.Normal
+			SHStatic.Bounds = placed
+			SHStatic.Height = t1 + SHStatic.Height - SHStatic.ClientSize.Height
 			SHStatic.Label1.Top = 0
 			SHStatic.Label1.Left = 0
 			' Caps the label 15 pixels narrower than the popup.
 			SHStatic.Label1.MaximumSize = New System.Drawing.Size(SHStatic.Size.Width - 15, SHStatic.Size.Height)
+			' The label fills that size, so the text wraps in it.
+			SHStatic.Label1.MinimumSize = SHStatic.Label1.MaximumSize
 			Call show_bottom_info(eventSender.Tag)
 			SHStatic.Visible = True
 		Else

@@ -9,6 +9,20 @@ Friend Class FO_Report
 		fo_report_loaded = -1
 	End Sub
 
+	' "Repair it now" repairs item malfnum and charges its cost; a short budget refuses it with
+	' the Budget Office's memo. The report then closes.
+	Private Sub Label2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label2.Click
+		If SETMAL(malfnum, 0) < 0 Then
+			MsgBox("Comrade, have you checked the budget lately ?" & vbCrLf & "You do not have enough money in the budget" & vbCrLf & "to repair this piece of equipment.", MsgBoxStyle.Information, "Budget Office Memo")
+		End If
+		Close()
+	End Sub
+
+	' "Ignore it for now" leaves the item broken.
+	Private Sub Label3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label3.Click
+		Close()
+	End Sub
+
 	Private Sub FO_Report_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		fo_report_loaded = 0
 	End Sub
