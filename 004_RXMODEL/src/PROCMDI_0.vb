@@ -129,6 +129,10 @@ Public Sub alarm_up()
     VB6.ShowForm(MainForm.CBStatic.ALARMS, VB6.FormShowConstants.Modeless)
     MainForm.CBStatic.ALARMS.WindowState = System.Windows.Forms.FormWindowState.Normal
     MainForm.CBStatic.ALARMS.Size = New System.Drawing.Size(328, 244)
+    ' Mono restores a window that was minimized before it was first shown where its icon was, at
+    ' the bottom of the main window: it is moved up, into the main window's view.
+    Dim view As Integer = MainForm.CBStatic.ALARMS.Parent.ClientSize.Height
+    If MainForm.CBStatic.ALARMS.Bottom > view Then MainForm.CBStatic.ALARMS.Top = Math.Max(0, view - MainForm.CBStatic.ALARMS.Height)
     MainForm.CBStatic.ALARMS.BringToFront()
 End Sub
 ''' <summary>

@@ -143,7 +143,7 @@ Partial Class turbine_s_ctrl
         Me._Label1_3.BackColor = System.Drawing.Color.White
         Me._Label1_3.ForeColor = System.Drawing.Color.Black
         Me._Label1_3.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_3.Text = "---"
+        Me._Label1_3.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_3, "Label1(3)")
         Me.Label1.SetIndex(Me._Label1_3, CType(3, Short))
         Me._Label1_3.Location = New System.Drawing.Point(182, 4)
@@ -155,7 +155,7 @@ Partial Class turbine_s_ctrl
         Me._Label1_4.BackColor = System.Drawing.Color.White
         Me._Label1_4.ForeColor = System.Drawing.Color.Black
         Me._Label1_4.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._Label1_4.Text = "---"
+        Me._Label1_4.Text = ""
         Me.ToolTip1.SetToolTip(Me._Label1_4, "Label1(4)")
         Me.Label1.SetIndex(Me._Label1_4, CType(4, Short))
         Me._Label1_4.Location = New System.Drawing.Point(271, 4)
