@@ -8,7 +8,7 @@ dotnet build tests/RXMODEL.Tests/RXMODEL.Tests.vbproj -nologo -v q
 # The native stand-ins go beside the program and beside the tests.
 for lib in chrnob_32 Kernel32 user32; do
     for dir in bin/RXMODEL bin/RXMODEL.Tests; do
-        gcc -shared -fPIC -O2 -o $dir/lib$lib.so stubs/$lib/$lib.c -lm
+        gcc -shared -fPIC -O2 -o $dir/lib$lib.so stubs/$lib/$lib.c -lm -lX11
     done
 done
 cd bin/RXMODEL.Tests
