@@ -98,6 +98,8 @@ static float T[N];
 
 static float clampf(float x, float lo, float hi) { return x < lo ? lo : x > hi ? hi : x; }
 static void set_target(int i, float x) { if (i >= 0 && i < H) TGT(i) = x; }
+/* A switch acts at once: its value and its target both take x. */
+static void set_now(int i, float x) { VAL(i) = x; set_target(i, x); }
 
 /* ---- the table ---- */
 int GET_DATA_CNT(short *i) { (void)i; return N; }
@@ -226,7 +228,7 @@ void SETDAR(float *x, short *i)
     else if (*i >= 0 && *i < 48)
         set_target(DAR + *i, *x);
     if (*i == 3)
-        VAL(DAR + 1) = *x, set_target(DAR + 1, *x);
+        set_now(DAR + 1, *x);
 }
 
 /* SETCND(x, i) switches condenser item i (0 circulating water on, 1 the breaker), whose state is
@@ -235,8 +237,7 @@ short SETCND(float *x, short *i)
 {
     if (*i < 0 || *i > 10)
         return -1;
-    VAL(CND + 21 + *i) = *x;
-    set_target(CND + 21 + *i, *x);
+    set_now(CND + 21 + *i, *x);
     return 0;
 }
 short HEPAST(float *x, short *i) { if (*i < 0 || *i >= 16) return -1; set_target(HEPA + *i, *x); return 0; }
@@ -247,8 +248,7 @@ short IXCLST(float *x, short *i)
 {
     if (*i < 1 || *i > 2)
         return -1;
-    VAL(IXCL + 12 + *i) = *x;
-    set_target(IXCL + 12 + *i, *x);
+    set_now(IXCL + 12 + *i, *x);
     return 0;
 }
 
@@ -256,7 +256,7 @@ short IXCLST(float *x, short *i)
 void SETPMP(short *i, short *on)
 {
     if (*i >= 11 && *i <= 13)
-        set_target(CND + 1 + *i, *on), VAL(CND + 1 + *i) = *on;
+        set_now(CND + 1 + *i, *on);
     else if (*i >= 0 && *i < 6)
         VAL(PMP + *i) = *on;
 }

@@ -37,10 +37,9 @@ int SetWindowPos(int hwnd, int after, int x, int y, int cx, int cy, int flags)
     if (data) XFree(data), data = NULL;
     state = XInternAtom(d, "_NET_WM_STATE", False);
     above = XInternAtom(d, "_NET_WM_STATE_ABOVE", False);
-    XGetWindowAttributes(d, top, &attr);
     if (XGetSelectionOwner(d, XInternAtom(d, "WM_S0", False)) == None) {
         if (after == -1) XRaiseWindow(d, top);
-    } else if (attr.map_state == IsViewable) {
+    } else if (XGetWindowAttributes(d, top, &attr) && attr.map_state == IsViewable) {
         XEvent e = { 0 };
         e.xclient.type = ClientMessage;
         e.xclient.window = top;

@@ -62,13 +62,13 @@ Public Class BoardTests
     Public Sub DraggingTheHelpIconOntoAPanelShowsItsHelpAndHeading()
         Dim board As RXMODEL.controlboard = Plant.Board()
         Dim drag As New DragEventArgs(New DataObject(board.Image1.Image), 0, 300, 300, DragDropEffects.All, DragDropEffects.All)
-        Plant.Raise(board.Image1, "OnDragOver", drag)
-        Plant.Raise(Panel(0), "OnDragDrop", drag)
+        Plant.Raise(board.Image1, drag, "OnDragOver")
+        Plant.Raise(Panel(0), drag, "OnDragDrop")
         Dim help As RXMODEL.show_help = Application.OpenForms.OfType(Of RXMODEL.show_help).Single()
         Assert.AreEqual(Panel(0).Tag, help.Label1.Text)
         Assert.AreEqual("Reactor Rods", board.bottom_Info.Text)
         help.Close()
-        Plant.Raise(Panel(0), "OnDragDrop", drag) ' no drag from the icon: no help
+        Plant.Raise(Panel(0), drag, "OnDragDrop") ' no drag from the icon: no help
         Assert.AreEqual(0, Application.OpenForms.OfType(Of RXMODEL.show_help).Count())
     End Sub
 

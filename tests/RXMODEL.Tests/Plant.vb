@@ -92,15 +92,15 @@ Friend Module Plant
 
     ''' <summary>A mouse click as the user makes it, raised on the control itself.</summary>
     Public Sub Click(ByVal target As Control, Optional ByVal button As MouseButtons = MouseButtons.Left)
-        Dim args As New MouseEventArgs(button, 1, 2, 2, 0)
-        For Each name As String In {"OnMouseDown", "OnMouseClick", "OnClick", "OnMouseUp"}
-            Raise(target, name, args)
-        Next
+        Raise(target, New MouseEventArgs(button, 1, 2, 2, 0), "OnMouseDown", "OnMouseClick", "OnClick", "OnMouseUp")
     End Sub
 
-    ''' <summary>Raises one of the control's events through its protected On... method.</summary>
-    Public Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    ''' <summary>Raises the control's events, in order, through their protected On... methods, then
+    ''' runs the message loop once.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal e As EventArgs, ByVal ParamArray names() As String)
+        For Each name As String In names
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+        Next
         Pump(50)
     End Sub
 
