@@ -81,7 +81,7 @@
         Me.ShapeContainer1.Margin = New System.Windows.Forms.Padding(0)
         Me.ShapeContainer1.Name = "ShapeContainer1"
         Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.Shape2})
-        Me.ShapeContainer1.Size = New System.Drawing.Size(199, 101)
+        Me.ShapeContainer1.Size = New System.Drawing.Size(199, 117)
         Me.ShapeContainer1.TabIndex = 16
         Me.ShapeContainer1.TabStop = False
         '
@@ -90,9 +90,9 @@
         Me.Shape2.BackColor = System.Drawing.SystemColors.Window
         Me.Shape2.BorderColor = System.Drawing.SystemColors.WindowText
         Me.Shape2.FillColor = System.Drawing.Color.Black
-        Me.Shape2.Location = New System.Drawing.Point(10, 48)
+        Me.Shape2.Location = New System.Drawing.Point(10, 55)
         Me.Shape2.Name = "Shape2"
-        Me.Shape2.Size = New System.Drawing.Size(59, 51)
+        Me.Shape2.Size = New System.Drawing.Size(59, 60)
         '
         '_Command4_0
         '
@@ -156,10 +156,10 @@
         Me.Label11.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label11.Font = New System.Drawing.Font("Corbel", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label11.Location = New System.Drawing.Point(14, 50)
+        Me.Label11.Location = New System.Drawing.Point(14, 57)
         Me.Label11.Name = "Label11"
         Me.Label11.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label11.Size = New System.Drawing.Size(52, 31)
+        Me.Label11.Size = New System.Drawing.Size(52, 35)
         Me.Label11.TabIndex = 15
         Me.Label11.Text = "STEAM EJECTOR FLOW"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -172,10 +172,10 @@
         Me._Label10_2.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_2.ForeColor = System.Drawing.Color.Red
         Me.Label10.SetIndex(Me._Label10_2, CType(2, Short))
-        Me._Label10_2.Location = New System.Drawing.Point(12, 82)
+        Me._Label10_2.Location = New System.Drawing.Point(12, 92)
         Me._Label10_2.Name = "_Label10_2"
         Me._Label10_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label10_2.Size = New System.Drawing.Size(55, 16)
+        Me._Label10_2.Size = New System.Drawing.Size(55, 19)
         Me._Label10_2.TabIndex = 14
         Me._Label10_2.Text = "----"
         Me._Label10_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -187,7 +187,7 @@
         Me._Label10_1.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_1.ForeColor = System.Drawing.Color.Red
         Me.Label10.SetIndex(Me._Label10_1, CType(1, Short))
-        Me._Label10_1.Location = New System.Drawing.Point(16, 36)
+        Me._Label10_1.Location = New System.Drawing.Point(16, 41)
         Me._Label10_1.Name = "_Label10_1"
         Me._Label10_1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._Label10_1.Size = New System.Drawing.Size(46, 16)
@@ -202,7 +202,7 @@
         Me._Label10_0.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label10_0.ForeColor = System.Drawing.Color.Red
         Me.Label10.SetIndex(Me._Label10_0, CType(0, Short))
-        Me._Label10_0.Location = New System.Drawing.Point(18, 12)
+        Me._Label10_0.Location = New System.Drawing.Point(18, 13)
         Me._Label10_0.Name = "_Label10_0"
         Me._Label10_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._Label10_0.Size = New System.Drawing.Size(46, 16)
@@ -216,10 +216,10 @@
         Me.Label9.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label9.Font = New System.Drawing.Font("Corbel", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label9.Location = New System.Drawing.Point(6, 24)
+        Me.Label9.Location = New System.Drawing.Point(6, 29)
         Me.Label9.Name = "Label9"
         Me.Label9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label9.Size = New System.Drawing.Size(67, 10)
+        Me.Label9.Size = New System.Drawing.Size(67, 12)
         Me.Label9.TabIndex = 11
         Me.Label9.Text = "TEMPERATURE"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -230,10 +230,10 @@
         Me.Label8.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label8.Font = New System.Drawing.Font("Corbel", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label8.Location = New System.Drawing.Point(6, 2)
+        Me.Label8.Location = New System.Drawing.Point(6, 1)
         Me.Label8.Name = "Label8"
         Me.Label8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label8.Size = New System.Drawing.Size(67, 9)
+        Me.Label8.Size = New System.Drawing.Size(67, 12)
         Me.Label8.TabIndex = 10
         Me.Label8.Text = "PRESSURE"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -247,7 +247,7 @@
         Me.Label7.Location = New System.Drawing.Point(82, 54)
         Me.Label7.Name = "Label7"
         Me.Label7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label7.Size = New System.Drawing.Size(109, 22)
+        Me.Label7.Size = New System.Drawing.Size(109, 23)
         Me.Label7.TabIndex = 9
         Me.Label7.Text = "CONDENSER VACUUM BREAKER"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -331,7 +331,7 @@
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(199, 101)
+        Me.ClientSize = New System.Drawing.Size(199, 117)
         Me.Controls.Add(Me._Command4_0)
         Me.Controls.Add(Me._Command4_1)
         Me.Controls.Add(Me._Command5_0)

@@ -75,11 +75,12 @@ Partial Public Class controlboard
 			SHStatic.Label1.Text = eventSender.Tag
 			' Width is capped at 500 pixels. The text area holds two lines, or for a wider text one
 			' line per full 500 pixels plus two spare lines: width 1200 and line height 16 give
-			' (2 + 2) * 16 = 64.
+			' (2 + 2) * 16 = 64. A line is the font's line spacing, which can be more than the
+			' measured text height.
 			Dim t As Integer = Math.Min(temp_size.Width, 500)
-			Dim t1 As Integer = 2 * temp_size.Height
+			Dim t1 As Integer = 2 * SHStatic.Label1.Font.Height
 			If temp_size.Width > 500 Then
-				t1 = ((temp_size.Width \ 500) + 2) * temp_size.Height
+				t1 = ((temp_size.Width \ 500) + 2) * SHStatic.Label1.Font.Height
 			End If
 			SHStatic.Size = New System.Drawing.Size(t, t1)
 			
@@ -93,13 +94,14 @@ Partial Public Class controlboard
 			End If
 			' Style 0 shows the popup modeless, so the board stays usable while it is open. Showing
 			' it places it by its default bounds, so the bounds set above are put back, with the
-			' text area's height below the title bar.
+			' text area's height below the title bar. The board has the same frame as the popup,
+			' and is tall enough to measure it.
 			Dim placed As System.Drawing.Rectangle = SHStatic.Bounds
 			VB6.ShowForm(SHStatic, 0, Nothing)
 			SHStatic.BringToFront()
 			SHStatic.WindowState = System.Windows.Forms.FormWindowState.Normal
 			SHStatic.Bounds = placed
-			SHStatic.Height = t1 + SHStatic.Height - SHStatic.ClientSize.Height
+			SHStatic.Height = t1 + Me.Height - Me.ClientSize.Height
 			SHStatic.Label1.Top = 0
 			SHStatic.Label1.Left = 0
 			' Caps the label 15 pixels narrower than the popup.
@@ -344,9 +346,10 @@ Partial Public Class controlboard
 	
 	Private Sub controlboard_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Me.Width = Picture1.Width
-		' Height is the picture plus the bottom line plus 100 twips. That is about 7 pixels at 96
-		' DPI, where one pixel is 15 twips.
-		Me.Height = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Picture1.Height) + VB6.PixelsToTwipsY(bottom_Info.Height) + 100)
+		' The client area is the picture plus the bottom line plus 100 twips. That is about 7 pixels
+		' at 96 DPI, where one pixel is 15 twips. The frame is added, so a caption bar (Mono draws
+		' one on this MDI child) does not hide the bottom line.
+		Me.Height = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Picture1.Height) + VB6.PixelsToTwipsY(bottom_Info.Height) + 100) + Me.Height - Me.ClientSize.Height
 		' Centres the board horizontally on MainForm. A MainForm 1280 wide and a board 1024 wide
 		' give Left 128.
 		Me.Left = VB6.TwipsToPixelsX(((VB6.PixelsToTwipsX(MainForm.Width) - VB6.PixelsToTwipsX(Me.Width)) / 2))

@@ -359,10 +359,10 @@ Partial Class deaer_L_CTRL
         Me.Label13.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label13.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label13.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label13.Location = New System.Drawing.Point(214, 204)
+        Me.Label13.Location = New System.Drawing.Point(214, 205)
         Me.Label13.Name = "Label13"
         Me.Label13.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label13.Size = New System.Drawing.Size(43, 15)
+        Me.Label13.Size = New System.Drawing.Size(43, 16)
         Me.Label13.TabIndex = 41
         Me.Label13.Text = "DA"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -376,7 +376,7 @@ Partial Class deaer_L_CTRL
         Me.Label12.Location = New System.Drawing.Point(214, 177)
         Me.Label12.Name = "Label12"
         Me.Label12.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label12.Size = New System.Drawing.Size(43, 25)
+        Me.Label12.Size = New System.Drawing.Size(43, 28)
         Me.Label12.TabIndex = 40
         Me.Label12.Text = "Steam Drum"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -403,10 +403,10 @@ Partial Class deaer_L_CTRL
         Me.Label11.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label11.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label11.Location = New System.Drawing.Point(8, 184)
+        Me.Label11.Location = New System.Drawing.Point(8, 182)
         Me.Label11.Name = "Label11"
         Me.Label11.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label11.Size = New System.Drawing.Size(87, 13)
+        Me.Label11.Size = New System.Drawing.Size(92, 16)
         Me.Label11.TabIndex = 38
         Me.Label11.Text = "DA Flow Valve"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -433,10 +433,10 @@ Partial Class deaer_L_CTRL
         Me.Label10.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label10.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label10.Location = New System.Drawing.Point(8, 96)
+        Me.Label10.Location = New System.Drawing.Point(8, 89)
         Me.Label10.Name = "Label10"
         Me.Label10.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label10.Size = New System.Drawing.Size(87, 23)
+        Me.Label10.Size = New System.Drawing.Size(87, 33)
         Me.Label10.TabIndex = 6
         Me.Label10.Text = "DA Level Control"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -509,7 +509,7 @@ Partial Class deaer_L_CTRL
         Me._Label1_10.Location = New System.Drawing.Point(6, 2)
         Me._Label1_10.Name = "_Label1_10"
         Me._Label1_10.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_10.Size = New System.Drawing.Size(188, 13)
+        Me._Label1_10.Size = New System.Drawing.Size(188, 16)
         Me._Label1_10.TabIndex = 27
         Me._Label1_10.Text = "CONDENSATE PUMPS"
         Me._Label1_10.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -539,7 +539,7 @@ Partial Class deaer_L_CTRL
         Me._Label2_1.Location = New System.Drawing.Point(320, 164)
         Me._Label2_1.Name = "_Label2_1"
         Me._Label2_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label2_1.Size = New System.Drawing.Size(89, 25)
+        Me._Label2_1.Size = New System.Drawing.Size(89, 28)
         Me._Label2_1.TabIndex = 29
         Me._Label2_1.Text = "CONDENSATE FLOW"
         Me._Label2_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -643,7 +643,7 @@ Partial Class deaer_L_CTRL
         Me.Label8.Location = New System.Drawing.Point(122, 172)
         Me.Label8.Name = "Label8"
         Me.Label8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label8.Size = New System.Drawing.Size(75, 27)
+        Me.Label8.Size = New System.Drawing.Size(75, 33)
         Me.Label8.TabIndex = 22
         Me.Label8.Text = "HOTWELL LEVEL"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -656,7 +656,7 @@ Partial Class deaer_L_CTRL
         Me._Label1_9.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_9.ForeColor = System.Drawing.Color.Red
         Me.Label1.SetIndex(Me._Label1_9, CType(9, Short))
-        Me._Label1_9.Location = New System.Drawing.Point(130, 200)
+        Me._Label1_9.Location = New System.Drawing.Point(130, 205)
         Me._Label1_9.Name = "_Label1_9"
         Me._Label1_9.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._Label1_9.Size = New System.Drawing.Size(58, 17)
@@ -702,10 +702,10 @@ Partial Class deaer_L_CTRL
         Me.Label7.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label7.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label7.Location = New System.Drawing.Point(216, 164)
+        Me.Label7.Location = New System.Drawing.Point(216, 161)
         Me.Label7.Name = "Label7"
         Me.Label7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label7.Size = New System.Drawing.Size(97, 11)
+        Me.Label7.Size = New System.Drawing.Size(97, 16)
         Me.Label7.TabIndex = 18
         Me.Label7.Text = "CONDUCTIVITY"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -767,7 +767,7 @@ Partial Class deaer_L_CTRL
         Me.Label6.Location = New System.Drawing.Point(218, 144)
         Me.Label6.Name = "Label6"
         Me.Label6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label6.Size = New System.Drawing.Size(185, 13)
+        Me.Label6.Size = New System.Drawing.Size(185, 16)
         Me.Label6.TabIndex = 14
         Me.Label6.Text = "IN              OUT             REGENERATE"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -813,7 +813,7 @@ Partial Class deaer_L_CTRL
         Me.Label5.Location = New System.Drawing.Point(222, 90)
         Me.Label5.Name = "Label5"
         Me.Label5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label5.Size = New System.Drawing.Size(89, 13)
+        Me.Label5.Size = New System.Drawing.Size(89, 14)
         Me.Label5.TabIndex = 13
         Me.Label5.Text = "POLISHER -2"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -828,7 +828,7 @@ Partial Class deaer_L_CTRL
         Me._Label4_0.Location = New System.Drawing.Point(218, 64)
         Me._Label4_0.Name = "_Label4_0"
         Me._Label4_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_0.Size = New System.Drawing.Size(185, 13)
+        Me._Label4_0.Size = New System.Drawing.Size(185, 16)
         Me._Label4_0.TabIndex = 12
         Me._Label4_0.Text = "IN              OUT             REGENERATE"
         Me._Label4_0.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -898,7 +898,7 @@ Partial Class deaer_L_CTRL
         Me.Label3.Location = New System.Drawing.Point(222, 10)
         Me.Label3.Name = "Label3"
         Me.Label3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label3.Size = New System.Drawing.Size(89, 13)
+        Me.Label3.Size = New System.Drawing.Size(89, 14)
         Me.Label3.TabIndex = 11
         Me.Label3.Text = "POLISHER -1"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -972,10 +972,10 @@ Partial Class deaer_L_CTRL
         Me.Label31.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label31.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label31.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label31.Location = New System.Drawing.Point(110, 96)
+        Me.Label31.Location = New System.Drawing.Point(110, 94)
         Me.Label31.Name = "Label31"
         Me.Label31.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label31.Size = New System.Drawing.Size(89, 13)
+        Me.Label31.Size = New System.Drawing.Size(89, 16)
         Me.Label31.TabIndex = 7
         Me.Label31.Text = "DA DRAIN VLV"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -989,7 +989,7 @@ Partial Class deaer_L_CTRL
         Me.Label32.Location = New System.Drawing.Point(8, 144)
         Me.Label32.Name = "Label32"
         Me.Label32.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label32.Size = New System.Drawing.Size(87, 13)
+        Me.Label32.Size = New System.Drawing.Size(100, 16)
         Me.Label32.TabIndex = 8
         Me.Label32.Text = "DA Lvl Setpoint"
         Me.Label32.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -1003,7 +1003,7 @@ Partial Class deaer_L_CTRL
         Me.Label33.Location = New System.Drawing.Point(122, 136)
         Me.Label33.Name = "Label33"
         Me.Label33.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label33.Size = New System.Drawing.Size(77, 15)
+        Me.Label33.Size = New System.Drawing.Size(77, 16)
         Me.Label33.TabIndex = 9
         Me.Label33.Text = "DA LEVEL"
         Me.Label33.TextAlign = System.Drawing.ContentAlignment.TopCenter

@@ -104,7 +104,7 @@ Partial Class Drain_ctrl
         'Check1
         '
         Me.Check1.Text = "Auto"
-        Me.Check1.Location = New System.Drawing.Point(4, 72)
+        Me.Check1.Location = New System.Drawing.Point(93, 46)
         Me.Check1.Name = "Check1"
         Me.Check1.Size = New System.Drawing.Size(86, 20)
         '

@@ -540,7 +540,6 @@ Partial Class model_timer
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.Window
-        Me.ClientSize = New System.Drawing.Size(227, 62)
         Me.ControlBox = False
         Me.Controls.Add(Me.Command1)
         Me.Controls.Add(Me.MCIWnd1)
@@ -574,6 +573,7 @@ Partial Class model_timer
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "hh:mm:ss"
+        Me.ClientSize = New System.Drawing.Size(227, 62)
         Me.MainMenu1.ResumeLayout(False)
         Me.MainMenu1.PerformLayout()
         CType(Me.MCIWnd1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -249,7 +249,7 @@ Partial Class controlboard
         Me.lblPolisherDifferential.ForeColor = System.Drawing.Color.Red
         Me.lblPolisherDifferential.Location = New System.Drawing.Point(925, 715)
         Me.lblPolisherDifferential.Name = "lblPolisherDifferential"
-        Me.lblPolisherDifferential.Size = New System.Drawing.Size(36, 17)
+        Me.lblPolisherDifferential.Size = New System.Drawing.Size(48, 17)
         Me.lblPolisherDifferential.TabIndex = 84
         Me.lblPolisherDifferential.Tag = resources.GetString("lblPolisherDifferential.Tag")
         Me.lblPolisherDifferential.Text = "100%"
@@ -261,7 +261,7 @@ Partial Class controlboard
         Me.lblCondConductivity.ForeColor = System.Drawing.Color.Red
         Me.lblCondConductivity.Location = New System.Drawing.Point(922, 632)
         Me.lblCondConductivity.Name = "lblCondConductivity"
-        Me.lblCondConductivity.Size = New System.Drawing.Size(36, 17)
+        Me.lblCondConductivity.Size = New System.Drawing.Size(44, 17)
         Me.lblCondConductivity.TabIndex = 83
         Me.lblCondConductivity.Tag = resources.GetString("lblCondConductivity.Tag")
         Me.lblCondConductivity.Text = "100%"
@@ -333,7 +333,7 @@ Partial Class controlboard
         Me.lblHEPABypass.ForeColor = System.Drawing.Color.Red
         Me.lblHEPABypass.Location = New System.Drawing.Point(916, 291)
         Me.lblHEPABypass.Name = "lblHEPABypass"
-        Me.lblHEPABypass.Size = New System.Drawing.Size(36, 17)
+        Me.lblHEPABypass.Size = New System.Drawing.Size(40, 17)
         Me.lblHEPABypass.TabIndex = 77
         Me.lblHEPABypass.Tag = resources.GetString("lblHEPABypass.Tag")
         Me.lblHEPABypass.Text = "100%"
@@ -393,7 +393,7 @@ Partial Class controlboard
         Me.lblFeedwaterPressure.ForeColor = System.Drawing.Color.Red
         Me.lblFeedwaterPressure.Location = New System.Drawing.Point(792, 156)
         Me.lblFeedwaterPressure.Name = "lblFeedwaterPressure"
-        Me.lblFeedwaterPressure.Size = New System.Drawing.Size(36, 17)
+        Me.lblFeedwaterPressure.Size = New System.Drawing.Size(48, 17)
         Me.lblFeedwaterPressure.TabIndex = 72
         Me.lblFeedwaterPressure.Tag = resources.GetString("lblFeedwaterPressure.Tag")
         Me.lblFeedwaterPressure.Text = "100%"
@@ -417,7 +417,7 @@ Partial Class controlboard
         Me.lblCondensatePump2.ForeColor = System.Drawing.Color.Red
         Me.lblCondensatePump2.Location = New System.Drawing.Point(652, 712)
         Me.lblCondensatePump2.Name = "lblCondensatePump2"
-        Me.lblCondensatePump2.Size = New System.Drawing.Size(36, 17)
+        Me.lblCondensatePump2.Size = New System.Drawing.Size(48, 17)
         Me.lblCondensatePump2.TabIndex = 70
         Me.lblCondensatePump2.Tag = resources.GetString("lblCondensatePump2.Tag")
         Me.lblCondensatePump2.Text = "100%"
@@ -429,7 +429,7 @@ Partial Class controlboard
         Me.lblCondensatePump1.ForeColor = System.Drawing.Color.Red
         Me.lblCondensatePump1.Location = New System.Drawing.Point(652, 670)
         Me.lblCondensatePump1.Name = "lblCondensatePump1"
-        Me.lblCondensatePump1.Size = New System.Drawing.Size(36, 17)
+        Me.lblCondensatePump1.Size = New System.Drawing.Size(48, 17)
         Me.lblCondensatePump1.TabIndex = 69
         Me.lblCondensatePump1.Tag = resources.GetString("lblCondensatePump1.Tag")
         Me.lblCondensatePump1.Text = "100%"
@@ -441,7 +441,7 @@ Partial Class controlboard
         Me.lblCondensateTank2.ForeColor = System.Drawing.Color.Red
         Me.lblCondensateTank2.Location = New System.Drawing.Point(652, 628)
         Me.lblCondensateTank2.Name = "lblCondensateTank2"
-        Me.lblCondensateTank2.Size = New System.Drawing.Size(36, 17)
+        Me.lblCondensateTank2.Size = New System.Drawing.Size(44, 17)
         Me.lblCondensateTank2.TabIndex = 68
         Me.lblCondensateTank2.Tag = resources.GetString("lblCondensateTank2.Tag")
         Me.lblCondensateTank2.Text = "100%"
@@ -453,7 +453,7 @@ Partial Class controlboard
         Me.lblCondensateTank1.ForeColor = System.Drawing.Color.Red
         Me.lblCondensateTank1.Location = New System.Drawing.Point(652, 585)
         Me.lblCondensateTank1.Name = "lblCondensateTank1"
-        Me.lblCondensateTank1.Size = New System.Drawing.Size(36, 17)
+        Me.lblCondensateTank1.Size = New System.Drawing.Size(44, 17)
         Me.lblCondensateTank1.TabIndex = 67
         Me.lblCondensateTank1.Tag = resources.GetString("lblCondensateTank1.Tag")
         Me.lblCondensateTank1.Text = "100%"
@@ -489,7 +489,7 @@ Partial Class controlboard
         Me.lblCircWaterFlow.ForeColor = System.Drawing.Color.Red
         Me.lblCircWaterFlow.Location = New System.Drawing.Point(524, 532)
         Me.lblCircWaterFlow.Name = "lblCircWaterFlow"
-        Me.lblCircWaterFlow.Size = New System.Drawing.Size(36, 17)
+        Me.lblCircWaterFlow.Size = New System.Drawing.Size(56, 17)
         Me.lblCircWaterFlow.TabIndex = 64
         Me.lblCircWaterFlow.Tag = resources.GetString("lblCircWaterFlow.Tag")
         Me.lblCircWaterFlow.Text = "100%"
@@ -525,7 +525,7 @@ Partial Class controlboard
         Me.lblSteamSeal.ForeColor = System.Drawing.Color.Red
         Me.lblSteamSeal.Location = New System.Drawing.Point(588, 276)
         Me.lblSteamSeal.Name = "lblSteamSeal"
-        Me.lblSteamSeal.Size = New System.Drawing.Size(36, 17)
+        Me.lblSteamSeal.Size = New System.Drawing.Size(48, 17)
         Me.lblSteamSeal.TabIndex = 61
         Me.lblSteamSeal.Tag = resources.GetString("lblSteamSeal.Tag")
         Me.lblSteamSeal.Text = "100%"
@@ -609,7 +609,7 @@ Partial Class controlboard
         Me.lblDASetpoint.ForeColor = System.Drawing.Color.Red
         Me.lblDASetpoint.Location = New System.Drawing.Point(480, 370)
         Me.lblDASetpoint.Name = "lblDASetpoint"
-        Me.lblDASetpoint.Size = New System.Drawing.Size(36, 17)
+        Me.lblDASetpoint.Size = New System.Drawing.Size(40, 17)
         Me.lblDASetpoint.TabIndex = 54
         Me.lblDASetpoint.Tag = resources.GetString("lblDASetpoint.Tag")
         Me.lblDASetpoint.Text = "100%"
@@ -645,7 +645,7 @@ Partial Class controlboard
         Me.lblTurbPresSet.ForeColor = System.Drawing.Color.Red
         Me.lblTurbPresSet.Location = New System.Drawing.Point(480, 226)
         Me.lblTurbPresSet.Name = "lblTurbPresSet"
-        Me.lblTurbPresSet.Size = New System.Drawing.Size(36, 17)
+        Me.lblTurbPresSet.Size = New System.Drawing.Size(48, 17)
         Me.lblTurbPresSet.TabIndex = 51
         Me.lblTurbPresSet.Tag = resources.GetString("lblTurbPresSet.Tag")
         Me.lblTurbPresSet.Text = "100%"
@@ -873,7 +873,7 @@ Partial Class controlboard
         Me.lblLoop2Flow.ForeColor = System.Drawing.Color.Red
         Me.lblLoop2Flow.Location = New System.Drawing.Point(67, 583)
         Me.lblLoop2Flow.Name = "lblLoop2Flow"
-        Me.lblLoop2Flow.Size = New System.Drawing.Size(36, 17)
+        Me.lblLoop2Flow.Size = New System.Drawing.Size(44, 17)
         Me.lblLoop2Flow.TabIndex = 32
         Me.lblLoop2Flow.Tag = resources.GetString("lblLoop2Flow.Tag")
         Me.lblLoop2Flow.Text = "100%"
@@ -897,7 +897,7 @@ Partial Class controlboard
         Me.lblLoop1Flow.ForeColor = System.Drawing.Color.Red
         Me.lblLoop1Flow.Location = New System.Drawing.Point(67, 390)
         Me.lblLoop1Flow.Name = "lblLoop1Flow"
-        Me.lblLoop1Flow.Size = New System.Drawing.Size(36, 17)
+        Me.lblLoop1Flow.Size = New System.Drawing.Size(44, 17)
         Me.lblLoop1Flow.TabIndex = 30
         Me.lblLoop1Flow.Tag = resources.GetString("lblLoop1Flow.Tag")
         Me.lblLoop1Flow.Text = "100%"
