@@ -764,10 +764,10 @@ Partial Class deaer_L_CTRL
         Me.Label6.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label6.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Label6.Location = New System.Drawing.Point(218, 144)
+        Me.Label6.Location = New System.Drawing.Point(188, 144)
         Me.Label6.Name = "Label6"
         Me.Label6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label6.Size = New System.Drawing.Size(185, 16)
+        Me.Label6.Size = New System.Drawing.Size(229, 16)
         Me.Label6.TabIndex = 14
         Me.Label6.Text = "IN              OUT             REGENERATE"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -825,10 +825,10 @@ Partial Class deaer_L_CTRL
         Me._Label4_0.Font = New System.Drawing.Font("Corbel", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label4_0.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.Label4.SetIndex(Me._Label4_0, CType(0, Short))
-        Me._Label4_0.Location = New System.Drawing.Point(218, 64)
+        Me._Label4_0.Location = New System.Drawing.Point(188, 64)
         Me._Label4_0.Name = "_Label4_0"
         Me._Label4_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label4_0.Size = New System.Drawing.Size(185, 16)
+        Me._Label4_0.Size = New System.Drawing.Size(229, 16)
         Me._Label4_0.TabIndex = 12
         Me._Label4_0.Text = "IN              OUT             REGENERATE"
         Me._Label4_0.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -1003,7 +1003,7 @@ Partial Class deaer_L_CTRL
         Me.Label33.Location = New System.Drawing.Point(122, 136)
         Me.Label33.Name = "Label33"
         Me.Label33.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label33.Size = New System.Drawing.Size(77, 16)
+        Me.Label33.Size = New System.Drawing.Size(66, 16)
         Me.Label33.TabIndex = 9
         Me.Label33.Text = "DA LEVEL"
         Me.Label33.TextAlign = System.Drawing.ContentAlignment.TopCenter
