@@ -33,8 +33,9 @@ Partial Public Class controlboard
 	End Sub
 	Private Sub Image1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image1.MouseMove
 		' Mono delivers MouseMove while DoDragDrop runs (until the drop or cancel), so the flag is
-		' cleared before the drag starts and each press starts at most one drag.
-		If mouseDownFlag Then mouseDownFlag = False : Image1.DoDragDrop(Image1.Image, System.Windows.Forms.DragDropEffects.All)
+		' cleared before the drag starts and each press starts at most one drag. A click leaves the flag
+		' set; a later move with no button held starts none (under Mono it would run to the next click).
+		If mouseDownFlag And eventArgs.Button <> System.Windows.Forms.MouseButtons.None Then mouseDownFlag = False : Image1.DoDragDrop(Image1.Image, System.Windows.Forms.DragDropEffects.All)
 		mouseDownFlag = False
 	End Sub
 	
