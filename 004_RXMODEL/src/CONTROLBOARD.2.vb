@@ -45,16 +45,20 @@ Partial Public Class controlboard
 		eventArgs.Effect = System.Windows.Forms.DragDropEffects.All
 	End Sub
 	
+	Private helpCursor As System.Windows.Forms.Cursor
 	Private Sub Image1_GiveFeedback(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.GiveFeedbackEventArgs) Handles Image1.GiveFeedback
 		' Turning off the default cursors is what lets the cursor set below stay in place during
 		' the drag.
 		eventArgs.UseDefaultCursors = False
 		
 		' Image1.Image must be a Bitmap, otherwise CType throws here. The drag cursor is made from
-		' this picture.
-		Dim bitMap As Bitmap = CType(Image1.Image, Bitmap)
-		Dim myIcon As Icon = Icon.FromHandle(bitMap.GetHicon)
-		System.Windows.Forms.Cursor.Current = New System.Windows.Forms.Cursor(myIcon.Handle)
+		' this picture, once: feedback comes many times a drag.
+		If helpCursor Is Nothing Then
+			Dim bitMap As Bitmap = CType(Image1.Image, Bitmap)
+			Dim myIcon As Icon = Icon.FromHandle(bitMap.GetHicon)
+			helpCursor = New System.Windows.Forms.Cursor(myIcon.Handle)
+		End If
+		System.Windows.Forms.Cursor.Current = helpCursor
 	End Sub
 	
 	

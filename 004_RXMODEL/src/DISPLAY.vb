@@ -110,9 +110,9 @@ Module DISPLAY
             XDOT_value = GETYS(N, XD, XM, LY1(0), LY2(0))
 
             GETPEN(IND(0))
-            MainForm.TrendsStatic.TREND_PEN(N - 1).X1 = VB6.TwipsToPixelsX(ytop_value - IND(N - 1) + 1)
-            MainForm.TrendsStatic.TREND_PEN(N - 1).X2 = VB6.TwipsToPixelsX(ytop_value - IND(N - 1) + 1)
-            Dim p As Pen = New Pen(Color.White)
+            MainForm.TrendsStatic.TREND_PEN(N - 1).X1 = ytop_value - IND(N - 1) + 1
+            MainForm.TrendsStatic.TREND_PEN(N - 1).X2 = ytop_value - IND(N - 1) + 1
+            Dim p As Pen = New Pen(ColorTranslator.FromOle(IC))
             Dim g As System.Drawing.Graphics = MainForm.TrendsStatic.Picture1.CreateGraphics()
 
             For J As Short = 1 To ITSH
@@ -140,7 +140,8 @@ Module DISPLAY
                 End If
 
             Next
-
+            p.Dispose()
+            g.Dispose()
 
         Next
 
@@ -220,9 +221,12 @@ Module DISPLAY
             End If
         Next
         ' Columns 0 to 5 are always repainted gray after the scan.
+        Dim grayPen As New Pen(Color.Gray, 1)
         For NTPT = 0 To 5
-            g.DrawLine(New Pen(Color.Gray, 1), NTPT, 0, NTPT, bit2.Height)
+            g.DrawLine(grayPen, NTPT, 0, NTPT, bit2.Height)
         Next
+        grayPen.Dispose()
+        g.Dispose()
     End Sub
 
     Sub UpdateFromOld(ByRef bit As Bitmap, ByVal bitOriginal As Bitmap)
@@ -319,6 +323,7 @@ Module DISPLAY
             End If
 
             Dim g2 As Graphics = Graphics.FromImage(bit3)
+            g2.Dispose()
 
         Catch ex As Exception
 
@@ -339,17 +344,22 @@ Module DISPLAY
 
             g.DrawLine(P, X2, Y3, X1, dY)
         Next
+        g.Dispose()
         UpdateFromOld(bit2, bit)
+        bit.Dispose()
         DrawBorder(Color.Red, bit2)
 
 
         Try
             With MainForm.TrendsStatic.Picture1
+                ' The picture replaced is released once the new one is shown.
+                Dim shown As Image = .Image
                 If .InvokeRequired Then
                     .Invoke(Sub(b As Bitmap) .Image = b, bit2)
                 Else
                     .Image = bit2
                 End If
+                shown.Dispose()
             End With
         Catch ex As Exception
 
@@ -357,6 +367,7 @@ Module DISPLAY
 
         Try
             With MainForm.TrendsStatic.Picture2
+                Dim shown As Image = .BackgroundImage
                 If .InvokeRequired Then
                     ' Only this branch colours the top strip before assigning it.
                     .Invoke(New UpdateTop(AddressOf ColorTopBorder), bit3, bit2, P)
@@ -364,10 +375,12 @@ Module DISPLAY
                 Else
                     .BackgroundImage = bit3
                 End If
+                shown.Dispose()
             End With
         Catch ex As Exception
 
         End Try
+        P.Dispose()
 
 
     End Sub
@@ -486,8 +499,10 @@ Module DISPLAY
                 G.DrawLine(p, New Point(X2, Y3), New Point(X1, dY2))
 
             Next
+            p.Dispose()
 
         Next
+        G.Dispose()
         MainForm.TrendsStatic.Picture1.Image = ParentD3
 
     End Sub

@@ -138,6 +138,7 @@ Friend Class GETFILE
 		Exit Sub
 		
 save_err: 
+		FileClose()
 		msg = "ERROR saving game file " & FIL_IMAGE & LS_EOL
 		msg = msg & "Choose OK to continue."
 		k3 = MsgBox(msg, MsgBoxStyle.Information, "File Message")

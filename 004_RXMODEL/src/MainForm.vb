@@ -972,6 +972,7 @@ data_exc_pt_lbl:
         Exit Sub
 
 invalid_help_exe:
+        CBStatic.Cursor = System.Windows.Forms.Cursors.Default
 
     End Sub
     Private Sub HEPA_it_1_Click()
@@ -1114,7 +1115,8 @@ invalid_help_exe:
 
             If CBStatic.trend_select.WindowState = FormWindowState.Minimized Then 'is minimized, be restored 'DVB-3709
                 CBStatic.trend_select.Close()
-                VB6.ShowForm(trend_select, VB6.FormShowConstants.Modeless)
+                CBStatic.trend_select = New trend_select
+                VB6.ShowForm(CBStatic.trend_select, VB6.FormShowConstants.Modeless)
                 CBStatic.trend_select.WindowState = FormWindowState.Normal
                 CBStatic.trend_select.Size = New System.Drawing.Size(235, 463)
                 CBStatic.trend_select.Location = New System.Drawing.Point(300, 300)
@@ -1397,6 +1399,7 @@ bad_save_exit:
 
 bad_save_exit:
 
+            FileClose()
             malfp = "ERROR saving game file " & ICfile & brk
             malfp = malfp & "Choose OK to continue."
 

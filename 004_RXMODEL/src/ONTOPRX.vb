@@ -60,7 +60,7 @@ Module ONTOPRX
 	End Sub
 	
 	Sub move_to_top(ByRef formused As System.Windows.Forms.Form)
-		SetWindowPos(formused.Handle.ToInt32, 0, 0, 0, 0, 0, HWND_TOPMOST)
+		SetWindowPos(formused.Handle.ToInt32, HWND_TOP, 0, 0, 0, 0, FLAGS)
 		
 	End Sub
 End Module

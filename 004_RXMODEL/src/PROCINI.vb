@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Module PROCINI
-	Public Declare Function LoadLibrary Lib "Kernel32"  Alias "LoadLibrary"(ByVal lpLibFileName As String) As Short
+	Public Declare Function LoadLibrary Lib "Kernel32"  Alias "LoadLibraryA"(ByVal lpLibFileName As String) As Integer
     Public Declare Function GetModuleFileName Lib "Kernel32"  Alias "GetModuleFileNameA"(ByVal hModule As Integer, ByVal lpFileName As String, ByVal nSize As Integer) As Integer
 	Public Declare Function GetModuleUsage Lib "Kernel32"  Alias "GetModuleUsage"(ByVal hModule As Short) As Integer
 	Public Declare Sub FreeLibrary Lib "Kernel32" (ByVal hLibModule As Short)
@@ -126,8 +126,8 @@ file_error:
         On Error GoTo bad_directory
         ' Looks first under chrnobyl\ini relative to the current directory, then in the Windows
         ' directory, and returns "" when neither holds the file. The name Dir reports must equal
-        ' fname in upper case.
-        If Dir(TEMPDIR) = UCase(fname) Then
+        ' fname, letter case aside.
+        If UCase(Dir(TEMPDIR)) = UCase(fname) Then
             get_ini_filename = TEMPDIR
         Else
             GoTo bad_directory
@@ -139,7 +139,7 @@ file_error:
 bad_directory: 
         TEMPDIR = WINDOWS_LOCATION & "\" & fname
         On Error GoTo can_not_find_it
-		If Dir(TEMPDIR) = UCase(fname) Then
+		If UCase(Dir(TEMPDIR)) = UCase(fname) Then
             get_ini_filename = TEMPDIR
 		Else
 			GoTo can_not_find_it
@@ -196,9 +196,9 @@ can_not_find_it:
         CARRIER = InStr(1, LPBUFFER.Value, "\", 1)
         If CARRIER > 0 And CARRIER < 4 Then
             LCNTR = CARRIER + 1
-            AVI_DIR = Mid(LPBUFFER.Value, (LCNTR) + 2, Math.Max(0, lengthstr - CARRIER - 2))
+            AVI_DIR = Mid(LPBUFFER.Value, (LCNTR), Math.Max(0, lengthstr - CARRIER))
         Else
-            AVI_DIR = LPBUFFER.Value
+            AVI_DIR = Mid(LPBUFFER.Value, 1, Math.Max(0, lengthstr))
         End If
         AVI_PATH = DATA_DRIVE & "\" & AVI_DIR
 
@@ -253,8 +253,8 @@ can_not_find_it:
         End If
     End Sub
 
-    Function load_fortran_dll() As Short
-        Dim x, y, HNDL As Short
+    Function load_fortran_dll() As Integer
+        Dim x, y, HNDL As Integer
         ' dll_filename must hold the library name before this call. Afterwards it holds the module
         ' path, cut to the length GetModuleFileName reports.
         x = LoadLibrary(dll_filename.Value)

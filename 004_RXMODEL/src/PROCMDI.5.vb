@@ -55,7 +55,7 @@ Partial Module PROCMDI
                     MainForm.CBStatic.RX_CONTROL.Image2.Item(0).Image = MainForm.CBStatic.RX_CONTROL.Image1.Item(0).Image
                     MainForm.CBStatic.RX_CONTROL.Image2.Item(1).Image = MainForm.CBStatic.RX_CONTROL.Image1.Item(1).Image
                 End If
-                MainForm.CBStatic.RX_CONTROL.Label13.Text = "ERROR"
+                MainForm.CBStatic.RX_CONTROL.Label13.Text = "ON"
             Case Else
                 If Not MainForm.CBStatic.RX_CONTROL.Image2.Item(0).Image.Equals(MainForm.CBStatic.RX_CONTROL.Image1.Item(2).Image) Then
                     MainForm.CBStatic.RX_CONTROL.Image2.Item(0).Image = MainForm.CBStatic.RX_CONTROL.Image1.Item(2).Image

@@ -169,17 +169,17 @@ Partial Module PROCMDI
 				MainForm.CBStatic.ALARMS.Picture1(1).Visible = False
 			End If
 			'put picture icon in form icon if minimized
-			'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-			MainForm.CBStatic.ALARMS.Picture1(1).Visible = False
-			'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-			MainForm.CBStatic.ALARMS.Picture1(0).Visible = False
 			'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS.WindowState. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			If MainForm.CBStatic.ALARMS.WindowState = System.Windows.Forms.FormWindowState.Minimized Then
+				'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
+				MainForm.CBStatic.ALARMS.Picture1(1).Visible = False
+				'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
+				MainForm.CBStatic.ALARMS.Picture1(0).Visible = False
 				'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 				If aly_vol And ALARM_VOL <> 0 Then
 					'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS.Image1().Image. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS.Icon. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-					If Not MainForm.CBStatic.ALARMS.Icon.Equals(MainForm.CBStatic.ALARMS.Image1(1).Image) Then
+					If Not MainForm.CBStatic.ALARMS.Tag Is MainForm.CBStatic.ALARMS.Image1(1).Image Then
 						' This is reached only while the form is minimized, aly_vol is still -1
 						' and ALARM_VOL is nonzero. In that case Image1(1) becomes the form icon.
 						Dim X As Bitmap
@@ -193,6 +193,7 @@ Partial Module PROCMDI
 							Dim Y As IntPtr = X.GetHicon
 							'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS.Icon. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 							MainForm.CBStatic.ALARMS.Icon = System.Drawing.Icon.FromHandle(Y)
+							MainForm.CBStatic.ALARMS.Tag = MainForm.CBStatic.ALARMS.Image1(1).Image
 							' Clearing Y only drops the local copy. The form's Icon still refers
 							' to the handle created by GetHicon, and Icon.FromHandle does not take
 							' ownership of it.
@@ -205,7 +206,7 @@ Partial Module PROCMDI
 				Else
 					'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS.Image1().Image. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 					'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS.Icon. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-					If Not MainForm.CBStatic.ALARMS.Icon.Equals(MainForm.CBStatic.ALARMS.Image1(0).Image) Then
+					If Not MainForm.CBStatic.ALARMS.Tag Is MainForm.CBStatic.ALARMS.Image1(0).Image Then
 						' Otherwise Image1(0) becomes the form icon, with the same handle rules as
 						' above.
 						Dim fm As Bitmap
@@ -215,6 +216,7 @@ Partial Module PROCMDI
 							Dim hic As IntPtr = fm.GetHicon
 							'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.ALARMS.Icon. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 							MainForm.CBStatic.ALARMS.Icon = System.Drawing.Icon.FromHandle(hic)
+							MainForm.CBStatic.ALARMS.Tag = MainForm.CBStatic.ALARMS.Image1(0).Image
 							' As above, this clears only the local variable; the handle stays with
 							' the form's Icon.
 							hic = IntPtr.Zero

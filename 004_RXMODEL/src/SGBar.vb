@@ -54,14 +54,14 @@ Public Class SGBar
         MyBase.OnPaint(e)
 
         ' With a transparent BackColor, the parent's background is repainted here. The parent's
-        ' image is sampled at this control's position, so the bar appears to sit on it. This needs
-        ' a Parent.
+        ' image, tiled, is sampled at this control's position, so the bar appears to sit on it.
+        ' This needs a Parent.
         If (BackColor.A = 0) Then
             If (Parent.BackgroundImage Is Nothing) Then
                 e.Graphics.Clear(Parent.BackColor)
             Else
-                Dim texture As TextureBrush = New TextureBrush(Parent.BackgroundImage, _
-                     New Rectangle(Left, Top, Width, Height))
+                Dim texture As TextureBrush = New TextureBrush(Parent.BackgroundImage)
+                texture.TranslateTransform(-Left, -Top)
                 e.Graphics.FillRectangle(texture, 0, 0, Width, Height)
                 texture.Dispose()
             End If
@@ -181,6 +181,7 @@ Public Class SGBar
                 End If
 
                 e.Graphics.FillRectangle(b, x, y, w, h)
+                b.Dispose()
             End If
         End If
 
@@ -216,7 +217,8 @@ Public Class SGBar
                         sv = spread * Width
                         e.Graphics.DrawLine(Pens.Black, sv, tt1, sv, tt2)
                     Case SGBar.BarOrientation.Vertical
-                        sv = spread * Height
+                        ' Measured from the bottom, where a vertical bar grows from Min.
+                        sv = (1 - spread) * Height
                         e.Graphics.DrawLine(Pens.Black, tt1, sv, tt2, sv)
 
                 End Select

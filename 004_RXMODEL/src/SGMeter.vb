@@ -85,7 +85,9 @@ Public Class SGMeter
         ' Color equality compares the named state as well as ARGB, so only Color.Transparent
         ' itself skips a part; a zero-alpha colour made with FromArgb is still drawn, invisibly.
         If pFaceColor <> Color.Transparent Then
-            e.Graphics.FillEllipse(New SolidBrush(pFaceColor), r)
+            Dim faceBrush As New SolidBrush(pFaceColor)
+            e.Graphics.FillEllipse(faceBrush, r)
+            faceBrush.Dispose()
         End If
 
         If borderPen.Color <> Color.Transparent Then
@@ -100,11 +102,12 @@ Public Class SGMeter
         ' When Coeff is positive the angle falls as the value rises, so the needle turns clockwise
         ' on screen. With the defaults, Coeff is (220 + 360 - 320) / 100 = 2.6: value 0 sits at
         ' 220 degrees, 50 at 90 (straight up) and 100 at -40, wrapped to 320. When StartAngle
-        ' exceeds StopAngle, Coeff is negative and the angle grows with the value.
+        ' exceeds StopAngle, the scale runs clockwise straight from one to the other: 320 to 220
+        ' gives Coeff 1, so 100 sits at 220.
         If pStartAngle > pStopAngle Then
             ' Max equal to Min divides by zero; with Single this gives infinity or NaN, not an
             ' exception.
-            Coeff = (pStopAngle - pStartAngle) / (pMax - pMin)
+            Coeff = (pStartAngle - pStopAngle) / (pMax - pMin)
         Else
             Coeff = (pStartAngle + 360 - pStopAngle) / (pMax - pMin)
         End If
@@ -309,14 +312,18 @@ Public Class SGMeter
             Dim r1 As Single = L * pHub1Size
             X = W - r1 / 2
             Y = H - r1 / 2
-            e.Graphics.FillEllipse(New SolidBrush(pHub1Color), New Rectangle(CInt(X), CInt(Y), CInt(r1), CInt(r1)))
+            Dim hubBrush As New SolidBrush(pHub1Color)
+            e.Graphics.FillEllipse(hubBrush, New Rectangle(CInt(X), CInt(Y), CInt(r1), CInt(r1)))
+            hubBrush.Dispose()
         End If
 
         If pHub2Color <> Color.Transparent And pHub2Size > 0 Then
             Dim r2 As Single = L * pHub2Size
             X = W - r2 / 2
             Y = H - r2 / 2
-            e.Graphics.FillEllipse(New SolidBrush(pHub2Color), New Rectangle(CInt(X), CInt(Y), CInt(r2), CInt(r2)))
+            Dim hubBrush As New SolidBrush(pHub2Color)
+            e.Graphics.FillEllipse(hubBrush, New Rectangle(CInt(X), CInt(Y), CInt(r2), CInt(r2)))
+            hubBrush.Dispose()
         End If
 
 

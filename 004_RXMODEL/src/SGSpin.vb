@@ -7,8 +7,8 @@ Partial Public Class SGSpin
     ''' </summary>
     Private vRepeatMilliseconds As Integer = 0
     ''' <summary>
-    ''' Callbacks run on thread-pool threads, so SpinUp and SpinDown handlers may run off the UI
-    ''' thread.
+    ''' Callbacks run on thread-pool threads; they hand SpinUp and SpinDown to the UI thread, where
+    ''' the handlers run.
     ''' </summary>
     Private vTimer As System.Threading.Timer = Nothing
     Dim imgTA As Image = My.Resources.sbTopActive
@@ -57,11 +57,11 @@ Partial Public Class SGSpin
         ArrowDown.Image = imgBI
     End Sub
     Private Sub TriggerUp(ByVal stateInfo As Object)
-        OnSpinUp(New EventArgs)
+        BeginInvoke(New Action(Of EventArgs)(AddressOf OnSpinUp), New EventArgs)
 
     End Sub
     Private Sub TriggerDown(ByVal stateInfo As Object)
-        OnSpinDown(New EventArgs)
+        BeginInvoke(New Action(Of EventArgs)(AddressOf OnSpinDown), New EventArgs)
     End Sub
 
 
@@ -74,6 +74,7 @@ Partial Public Class SGSpin
         ArrowDown.Location = New Drawing.Point(0, 1 + (Me.Height \ 33) + (Me.Height \ 2))
         Dim Screen As Graphics = Graphics.FromImage(Me.BackgroundImage)
         Screen.Clear(Color.Black)
+        Screen.Dispose()
     End Sub
 
     Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -83,6 +84,7 @@ Partial Public Class SGSpin
         ArrowDown.Location = New Drawing.Point(0, 1 + (Me.Height \ 33) + (Me.Height \ 2))
         Dim Screen As Graphics = Graphics.FromImage(Me.BackgroundImage)
         Screen.Clear(Color.Black)
+        Screen.Dispose()
 
     End Sub
 
@@ -115,6 +117,7 @@ Partial Public Class SGSpin
     Public Sub RecolorMe(ByVal col As Color)
         Dim Screen As Graphics = Graphics.FromImage(Me.BackgroundImage)
         Screen.Clear(col)
+        Screen.Dispose()
         Dim imgUp As New Bitmap(Me.ArrowUp.Image)
         For i As Integer = 0 To imgUp.Width - 1
             For j As Integer = 0 To imgUp.Height - 1

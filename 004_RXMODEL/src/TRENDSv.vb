@@ -63,6 +63,6 @@ Friend Class TRENDSv
                 MainForm.CBStatic.trend_select.Location = New System.Drawing.Point(300, 300)
             End If
         End If
-        trend_select.Left = Me.Width
+        MainForm.CBStatic.trend_select.Left = Me.Width
 	End Sub
 End Class

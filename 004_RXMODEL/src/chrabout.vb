@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Module CHRABOUT
-	Declare Sub ShellAbout Lib "Shell.dll" Alias "ShellAbout" (ByVal hwindowner As Short, ByVal lpszAppName As String, ByVal lpszMoreInfo As String, ByVal hIcon As Short)
+	Declare Sub ShellAbout Lib "shell32.dll" Alias "ShellAboutA" (ByVal hwindowner As Integer, ByVal lpszAppName As String, ByVal lpszMoreInfo As String, ByVal hIcon As Integer)
 	
 	Public Sub showabout(ByRef frm_me As System.Windows.Forms.Form)
 		Dim info As String
@@ -23,8 +23,7 @@ Module CHRABOUT
             title = title_2_use
         End If
 
-        ' CShort raises OverflowException when a handle lies outside the Short range.
-        ShellAbout(CShort(form_2_use.Handle.ToInt32()), title, info, CShort(form_2_use.Icon.Handle.ToInt32()))
+        ShellAbout(form_2_use.Handle.ToInt32(), title, info, form_2_use.Icon.Handle.ToInt32())
 
 	End Sub
 

@@ -1,10 +1,12 @@
 /*
  * Stand-in for Windows' user32 SetWindowPos, built as libuser32.so beside the program with Xlib.
  * The program calls it to keep a window above the others (HWND_TOPMOST, -1) or to release that
- * (HWND_NOT_TOPMOST, -2). Under Mono's X11 driver a form's handle is its client window, whose
- * parent is the form's top-level window: that window gets or loses the window manager's
- * _NET_WM_STATE_ABOVE, or, with no window manager, is raised. Any other handle (an MDI child's)
- * and any other insert-after value change nothing. It reports success, as before.
+ * (HWND_NOT_TOPMOST, -2), and to bring a window to the top of its siblings (HWND_TOP, 0, without
+ * SWP_NOZORDER). Under Mono's X11 driver a form's handle is its client window, whose parent is
+ * the form's own window (top-level, or an MDI child's): HWND_TOP raises that window; for the
+ * other two a top-level window gets or loses the window manager's _NET_WM_STATE_ABOVE, or, with
+ * no window manager, is raised. Any other handle (an MDI child's) and any other insert-after
+ * value change nothing. It reports success, as before.
  */
 #include <X11/Xlib.h>
 #include <X11/Xatom.h>
@@ -19,12 +21,17 @@ int SetWindowPos(int hwnd, int after, int x, int y, int cx, int cy, int flags)
     unsigned long count = 0, rest;
     unsigned char *data = NULL;
     XWindowAttributes attr;
-    (void)x; (void)y; (void)cx; (void)cy; (void)flags;
-    if ((after != -1 && after != -2) || (!d && !(d = XOpenDisplay(NULL))))
+    (void)x; (void)y; (void)cx; (void)cy;
+    if ((after != -1 && after != -2 && (after != 0 || (flags & 4))) || (!d && !(d = XOpenDisplay(NULL))))
         return 1;
     if (!XQueryTree(d, (Window)hwnd, &root, &top, &kids, &n))
         return 1;
     if (kids) XFree(kids);
+    if (after == 0) {
+        XRaiseWindow(d, top);
+        XFlush(d);
+        return 1;
+    }
     if (!XQueryTree(d, top, &root, &parent, &kids, &n))
         return 1;
     if (kids) XFree(kids);

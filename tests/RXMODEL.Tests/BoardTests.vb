@@ -70,17 +70,45 @@ Public Class BoardTests
         help.Close()
         Plant.Raise(Panel(0), drag, "OnDragDrop") ' no drag from the icon: no help
         Assert.AreEqual(0, Application.OpenForms.OfType(Of RXMODEL.show_help).Count())
+        Dim tag As Object = Panel(18).Tag
+        Panel(18).Tag = "Trends: short" ' a text narrower than the popup's 500 pixels gets two lines
+        Plant.Raise(board.Image1, drag, "OnDragOver")
+        Plant.Raise(Panel(18), drag, "OnDragDrop")
+        Panel(18).Tag = tag
+        help = Application.OpenForms.OfType(Of RXMODEL.show_help).Single()
+        Assert.AreEqual(2 * help.Label1.Font.Height, help.ClientSize.Height)
+        help.Close()
     End Sub
 
     <Test>
-    Public Sub ARightClickSendsTheBoardBack()
+    Public Sub ARightClickSendsTheBoardBackAndALeftPressBringsItToTheTop()
         Dim board As RXMODEL.controlboard = Plant.Board()
         board.BringToFront()
         Plant.Click(Panel(9), MouseButtons.Right)
         Assert.AreEqual(0, RXMODEL.GLOBALRX.deaer_pc_loaded)
         Dim windows As Control.ControlCollection = Plant.Main().Controls.OfType(Of MdiClient)().Single().Controls
         Assert.AreEqual(windows.Count - 1, windows.GetChildIndex(board))
+        Plant.Click(Panel(9)) ' the window it opens lies above the board
+        Assert.IsFalse(OnTopOfItsSiblings(board))
+        Plant.Raise(board.Picture1, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0), "OnMouseDown")
+        Assert.IsTrue(OnTopOfItsSiblings(board))
+        Plant.Click(Panel(9))
     End Sub
+
+    ' Under Mono a form's handle is its client window; the window above it is the form's own, and
+    ' the last of its parent's children is the topmost.
+    Private Shared Function OnTopOfItsSiblings(ByVal f As Form) As Boolean
+        Dim d As IntPtr = XOpenDisplay(IntPtr.Zero), root, frame, parent, kids As IntPtr, n As Integer
+        XQueryTree(d, f.Handle, root, frame, kids, n)
+        XQueryTree(d, frame, root, parent, kids, n)
+        XQueryTree(d, parent, root, root, kids, n)
+        OnTopOfItsSiblings = Runtime.InteropServices.Marshal.ReadIntPtr(kids, (n - 1) * IntPtr.Size) = frame
+        XCloseDisplay(d)
+    End Function
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XQueryTree Lib "libX11.so.6" (ByVal d As IntPtr, ByVal w As IntPtr, ByRef root As IntPtr, ByRef parent As IntPtr, ByRef kids As IntPtr, ByRef n As Integer) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal d As IntPtr) As Integer
 
     <Test>
     Public Sub TheAcknowledgeButtonSilencesTheAlarms()

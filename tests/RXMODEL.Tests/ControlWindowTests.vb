@@ -49,6 +49,15 @@ Public Class ControlWindowTests
         Assert.AreEqual(pressureSet + 0.005F, t(Plant.H + DAR + 8), 0.0001)
         Assert.AreEqual({"MAN", "REGEN", RXMODEL.UNITSMDI.LEVLOUT1(setpoint + 0.5F)}, {w.Label2(0).Text, w.Label1(5).Text, w.Label1(2).Text})
         Assert.AreEqual(Drawing.ColorTranslator.FromOle(QBColor(12)), w.Label4(5).ForeColor)
+        Dim threads As New List(Of Integer)
+        AddHandler w.Spin1.SpinUp, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        w.Spin1.RepeatsInMilliseconds = 20 ' a held arrow repeats, each spin on the window's thread
+        Dim arrow As Control = w.Spin1.Controls.Cast(Of Control).Single(Function(c) c.Name = "ArrowUp")
+        Plant.Raise(arrow, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0), "OnMouseDown")
+        Plant.Pump(200)
+        Plant.Raise(arrow, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0), "OnMouseUp")
+        Assert.IsNotEmpty(threads)
+        Assert.AreEqual({Threading.Thread.CurrentThread.ManagedThreadId}, threads.Distinct().ToArray())
         w.Command1(1).PerformClick()
         w.Close()
     End Sub

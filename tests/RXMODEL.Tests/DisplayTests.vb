@@ -6,7 +6,7 @@ Option Explicit On
 <TestFixture, Order(8)>
 Public Class DisplayTests
     ' Value blocks of the engine's table (its header lists them).
-    Private Const SPT As Integer = 65, ROD As Integer = 128, DRM As Integer = 448, BYS As Integer = 456, FED As Integer = 464
+    Private Const SPT As Integer = 65, AUT As Integer = 77, ROD As Integer = 128, DRM As Integer = 448, BYS As Integer = 456, FED As Integer = 464
     Private Const TRB As Integer = 512, DAR As Integer = 640, CND As Integer = 736, HEPA As Integer = 832, ECC As Integer = 848
     Private Const SDP As Integer = 1056, CIRF As Integer = 1094
 
@@ -35,7 +35,7 @@ Public Class DisplayTests
 
     <Test>
     Public Sub ReactorWindows()
-        t(ROD + 7) = 0.123F : t(SPT) = 0.456F : t(CIRF) = 1234
+        t(ROD + 7) = 0.123F : t(SPT) = 0.456F : t(CIRF) = 1234 : t(AUT + 1) = 1
         Plant.Load(t)
         board.REACT_ROD = Open(Of RXMODEL.REACT_ROD)()
         board.RX_CONTROL = Open(Of RXMODEL.RX_CONTROL)()
@@ -46,6 +46,7 @@ Public Class DisplayTests
         RXMODEL.PROCMDI.disp_rx_control()
         Assert.AreEqual({"12.3%", "45.6%", RXMODEL.UNITSMDI.FLOWOUT1(1234)}, {board.REACT_ROD.Label1(7).Text, board.RX_CONTROL.Label4.Text, board.maincp1.Label10.Text})
         Assert.AreEqual("9773.3", board.maincp1.Label10.Text)
+        Assert.AreEqual("ON", board.RX_CONTROL.Label13.Text) ' automatic control on
         board.REACT_ROD.Close() : board.RX_CONTROL.Close() : board.maincp1.Close()
     End Sub
 
@@ -106,6 +107,33 @@ Public Class DisplayTests
         Assert.AreEqual({"39.6", "237.6", "316.8"}, {board.ECC_CONTROL.Label1(0).Text, board.SD_COOLING.Label1(0).Text, board.HEPA_FLTR.Label4(1).Text})
         board.ECC_CONTROL.Close() : board.SD_COOLING.Close() : board.HEPA_FLTR.Close()
     End Sub
+
+    ' The turbine speed window's gauges: a vertical bar's ticks stand at their values counted from
+    ' its bottom, a transparent bar shows its window's tiled picture wherever it sits, and a dial
+    ' turning from 320 to 220 degrees ends at 220.
+    <Test>
+    Public Sub TurbineSpeedGaugesDrawTheirScales()
+        board.turbine_s_ctrl = Open(Of RXMODEL.turbine_s_ctrl)()
+        Dim w As RXMODEL.turbine_s_ctrl = board.turbine_s_ctrl
+        RXMODEL.PROCMDI.disp_turb_sc()
+        Dim bar As RXMODEL.SGBar = w._Gauge1_2
+        bar.Min = 0 : bar.Max = 100 : bar.Value = 0 : bar.TickDelta = 30
+        Assert.AreEqual({Drawing.Color.Black.ToArgb(), Drawing.Color.Gray.ToArgb()}, {Drawn(bar).GetPixel(12, 84).ToArgb(), Drawn(bar).GetPixel(12, 36).ToArgb()})
+        Dim tile As New Drawing.Bitmap(10, 10)
+        Drawing.Graphics.FromImage(tile).Clear(Drawing.Color.Green)
+        bar.Parent.BackgroundImage = tile
+        bar.BackColor = Drawing.Color.Transparent : bar.TickDelta = 0
+        Assert.AreEqual(Drawing.Color.Green.ToArgb(), Drawn(bar).GetPixel(12, 60).ToArgb())
+        Dim dial As RXMODEL.SGMeter = w._Gauge2_0
+        dial.StartAngle = 320 : dial.StopAngle = 220 : dial.Value = dial.Max : dial.NeedleColor = Drawing.Color.Red
+        Assert.AreEqual(Drawing.Color.Red.ToArgb(), Drawn(dial).GetPixel(60 - 15, 60 + 13).ToArgb())
+        w.Close()
+    End Sub
+
+    Private Shared Function Drawn(ByVal c As System.Windows.Forms.Control) As Drawing.Bitmap
+        Drawn = New Drawing.Bitmap(c.Width, c.Height)
+        c.DrawToBitmap(Drawn, New Drawing.Rectangle(0, 0, c.Width, c.Height))
+    End Function
 
     ' Under Mono a Label draws no text unless it is at least its font's height plus one pixel tall:
     ' every label that a routine writes a value into, or lights as a lamp, is that tall.

@@ -49,6 +49,18 @@ Public Class IniTests
     Public Sub TheSettingsFileIsFoundUnderChrnobylIni()
         Settings("")
         Assert.AreEqual("chrnobyl\ini\CHRNOBYL.ini", RXMODEL.PROCINI.get_ini_filename("CHRNOBYL.ini"))
+        Dim ini As String = IO.Path.Combine(folder, "chrnobyl", "ini")
+        IO.File.Move(IO.Path.Combine(ini, "CHRNOBYL.INI"), IO.Path.Combine(ini, "CHRNOBYL.ini")) ' as the caller names it
+        Assert.AreEqual("chrnobyl\ini\CHRNOBYL.ini", RXMODEL.PROCINI.get_ini_filename("CHRNOBYL.ini"))
+    End Sub
+
+    <Test>
+    Public Sub TheClipFolderIsReadWithoutItsDrive()
+        For Each c In New Dictionary(Of String, String) From {{"D:\CLIPS\RX", "CLIPS\RX"}, {"CLIPS", "CLIPS"}}
+            Settings("[DIRECTORIES]" & vbLf & "AVI FILES=" & c.Key & vbLf)
+            RXMODEL.PROCINI.GetDriveStrings()
+            Assert.AreEqual("Chernobyl\Chernobyl CD\" & c.Value, RXMODEL.GLOBALRX.AVI_PATH, c.Key)
+        Next
     End Sub
 
     <Test>

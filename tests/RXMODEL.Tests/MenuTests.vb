@@ -12,6 +12,10 @@ Public Class MenuTests
         Dim main As RXMODEL.MainForm = Plant.Main()
         main.select_it.PerformClick()
         Assert.AreNotEqual(0, RXMODEL.GLOBALRX.TREND_SELECT_LOADED)
+        main.CBStatic.trend_select.WindowState = FormWindowState.Minimized
+        main.select_it.PerformClick() ' a minimized selection window opens anew
+        Assert.IsTrue(main.CBStatic.trend_select.Visible)
+        Assert.AreEqual(FormWindowState.Normal, main.CBStatic.trend_select.WindowState)
         main.alarm_it.PerformClick()
         Assert.AreEqual(FormWindowState.Normal, main.CBStatic.ALARMS.WindowState)
         main.major_it.PerformClick()
@@ -22,6 +26,9 @@ Public Class MenuTests
         Assert.AreNotEqual(0, RXMODEL.GLOBALRX.trendsv_loaded)
         Assert.IsTrue(main.CBStatic.STrends.Visible)
         Assert.AreEqual(350, RXMODEL.DISPLAY.ytop_value) ' the trend picture's width
+        Dim shown As Drawing.Image = RXMODEL.MainForm.TrendsStatic.Picture1.Image
+        RXMODEL.DISPLAY.DO_TRENDSV1()
+        Assert.Throws(Of ArgumentException)(Function() shown.Width) ' the picture replaced is released
         main.CBStatic.STrends.Close()
         main.SoonerStyleTrendsToolStripMenuItem.PerformClick()
         Assert.IsTrue(main.CBStatic.STrends.Visible)
@@ -40,6 +47,7 @@ Public Class MenuTests
         Assert.AreEqual(Drawing.ColorTranslator.FromOle(QBColor(12)), alarms.Label1(line).ForeColor)
         StringAssert.StartsWith("MAX LIST =  20", alarms.Label2.Text)
         StringAssert.StartsWith("ALARMS IN = ", alarms.Label3.Text)
+        Assert.IsTrue(alarms.Picture1(1).Visible) ' the sounding alarm's picture
         main.CBStatic.Command1.PerformClick() ' acknowledge
         Plant.Second()
         Assert.AreEqual(Drawing.ColorTranslator.FromOle(QBColor(14)), alarms.Label1(line).ForeColor)
@@ -48,6 +56,11 @@ Public Class MenuTests
         Plant.Load(t)
         Plant.Second()
         Assert.IsFalse(Enumerable.Range(0, 20).Any(Function(i) alarms.Label1(i).Text.StartsWith("DRUM LEVEL LOW")))
+        alarms.WindowState = FormWindowState.Minimized ' the state goes into its icon, made once
+        Plant.Second()
+        Dim icon As Drawing.Icon = alarms.Icon
+        Plant.Second()
+        Assert.AreSame(icon, alarms.Icon)
     End Sub
 
     <Test>
