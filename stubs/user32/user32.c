@@ -5,8 +5,8 @@
  * SWP_NOZORDER). Under Mono's X11 driver a form's handle is its client window, whose parent is
  * the form's own window (top-level, or an MDI child's): HWND_TOP raises that window; for the
  * other two a top-level window gets or loses the window manager's _NET_WM_STATE_ABOVE, or, with
- * no window manager, is raised. Any other handle (an MDI child's) and any other insert-after
- * value change nothing. It reports success, as before.
+ * no window manager, is raised, and an MDI child's handle changes nothing. Any other insert-after
+ * value changes nothing. It reports success, as before.
  */
 #include <X11/Xlib.h>
 #include <X11/Xatom.h>

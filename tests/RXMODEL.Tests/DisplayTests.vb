@@ -118,7 +118,8 @@ Public Class DisplayTests
         RXMODEL.PROCMDI.disp_turb_sc()
         Dim bar As RXMODEL.SGBar = w._Gauge1_2
         bar.Min = 0 : bar.Max = 100 : bar.Value = 0 : bar.TickDelta = 30
-        Assert.AreEqual({Drawing.Color.Black.ToArgb(), Drawing.Color.Gray.ToArgb()}, {Drawn(bar).GetPixel(12, 84).ToArgb(), Drawn(bar).GetPixel(12, 36).ToArgb()})
+        Dim ticks As Drawing.Bitmap = Drawn(bar)
+        Assert.AreEqual({Drawing.Color.Black.ToArgb(), Drawing.Color.Gray.ToArgb()}, {ticks.GetPixel(12, 84).ToArgb(), ticks.GetPixel(12, 36).ToArgb()})
         Dim tile As New Drawing.Bitmap(10, 10)
         Drawing.Graphics.FromImage(tile).Clear(Drawing.Color.Green)
         bar.Parent.BackgroundImage = tile
