@@ -262,7 +262,7 @@ namespace AxGaugeLib
 
         [DispIdAttribute(11)]
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [ComAliasName("StdType.IPictureDisp")]
+        [ComAliasName("stdole.IPictureDisp")]
         public virtual System.Drawing.Image Picture
         {
             get
@@ -282,8 +282,8 @@ namespace AxGaugeLib
                     throw new AxHost.InvalidActiveXStateException("Picture", AxHost.ActiveXInvokeKind.PropertySet);
                 }
                 // The reverse conversion. The cast relies on GetIPictureFromPicture returning an
-                // object that implements StdType.IPictureDisp.
-                this.ocx.Picture = ((StdType.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
+                // object that implements stdole.IPictureDisp.
+                this.ocx.Picture = ((stdole.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
             }
         }
 
@@ -419,7 +419,7 @@ namespace AxGaugeLib
 
         [DispIdAttribute(13)]
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [ComAliasName("StdType.IPictureDisp")]
+        [ComAliasName("stdole.IPictureDisp")]
         public virtual System.Drawing.Image MouseIcon
         {
             get
@@ -438,7 +438,7 @@ namespace AxGaugeLib
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertySet);
                 }
                 // Same Image-to-IPictureDisp conversion as Picture.
-                this.ocx.MouseIcon = ((StdType.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
+                this.ocx.MouseIcon = ((stdole.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
             }
         }
 
