@@ -14,8 +14,8 @@ namespace Spin
     [ComImport()]
     [Guid("B16553C0-06DB-101B-85B2-0000C009BE81")]
     [ComSourceInterfaces("Spin.ISpinCtrlEvents\0\0")]
-    [TypeLibType((System.Int16)38)]
-    [ClassInterface((System.Int16)0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)]
+    [ClassInterface(ClassInterfaceType.None)]
     public partial class SpinButtonClass : ISpinCtrl, SpinButton, ISpinCtrlEvents_Event
     {
         /// <summary>
@@ -27,14 +27,14 @@ namespace Spin
 
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        [TypeLibFunc((System.Int16)64)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void AboutBox();
     }
 
     [ComImport()]
     [Guid("B16553C1-06DB-101B-85B2-0000C009BE81")]
-    [InterfaceType((System.Int16)2)]
-    [TypeLibType((System.Int16)144)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FNonExtensible)]
     public interface ISpinCtrl
     {
         /// <summary>
@@ -48,13 +48,13 @@ namespace Spin
 
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        [TypeLibFunc((System.Int16)64)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void AboutBox();
     }
 
     [ComImport()]
     [Guid("B16553C2-06DB-101B-85B2-0000C009BE81")]
-    [InterfaceType((System.Int16)2)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface ISpinCtrlEvents
     {
         /// <summary>
@@ -111,7 +111,7 @@ namespace Spin
         }
     }
 
-    [TypeLibType((System.Int16)16)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public enum OutriderOrientationConstants
     {
         /// <summary>
@@ -153,7 +153,7 @@ namespace Spin
         spnCustom = 99,
     }
 
-    [TypeLibType((System.Int16)16)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public enum enumMousePointerConstants
     {
         _Default = 0,
