@@ -33,13 +33,13 @@ namespace Spin {
         private void Init()
         {
             IConnectionPoint pCP = null;
-            Guid guid = new System.Guid(new byte[] { 0xC2, 0x53, 0x65, 0xB1, 0xDB, 0x06, 0x1B, 0x10, 0x85, 0xB2, 0x00, 0x00, 0xC0, 0x09, 0xBE, 0x81 });
+            Guid guid = typeof(ISpinCtrlEvents).GUID;
 
             // Find the requested Connection Point
             m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
             // FindConnectionPoint throws on a failed lookup, so m_ConnectionPoint stays null and
             // the next add retries Init.
-            m_ConnectionPoint = (IConnectionPoint)pCP;
+            m_ConnectionPoint = pCP;
 
             // Create event helper table
             m_aEventSinkHelpers = new System.Collections.ArrayList();
