@@ -8,7 +8,7 @@ namespace GaugeLib
     /// with this CLSID, so the GUID must match the installed control exactly. The event interface
     /// name in ComSourceInterfaces is given as a double-null-terminated list.
     /// </summary>
-    [ComImport, Guid("7A080CC5-26E2-101B-AEBD-04021C009402"), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("GaugeLib._DGaugeEvents\0\0"), TypeLibType((short) 0x26)]
+    [ComImport, Guid("7A080CC5-26E2-101B-AEBD-04021C009402"), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("GaugeLib._DGaugeEvents\0\0"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)]
     public class GaugeClass : _DGauge, Gauge, _DGaugeEvents_Event
     {
         /// <summary>
@@ -23,7 +23,7 @@ namespace GaugeLib
         /// matching the declaration on _DGauge.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        [DispId(-552), TypeLibFunc((short) 0x40)]
+        [DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void AboutBox();
         [DispId(2)]
         public virtual extern short InnerTop { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
@@ -200,7 +200,7 @@ namespace GaugeLib
     /// Declaration order is not value order: vertical is 1 and semicircle is 2. Code that relies on
     /// the numbers must use the assigned values.
     /// </summary>
-    [TypeLibType(0x10)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public enum EnumStyleConstants
     {
         _Horiz = 0,
@@ -209,7 +209,7 @@ namespace GaugeLib
         _Full = 3,
     }
 
-    [TypeLibType(0x10)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public enum enumMousePointerConstants
     {
         /// <summary>
@@ -239,11 +239,11 @@ namespace GaugeLib
     /// Dispatch-only interface, so every call goes through IDispatch by DispId, and the ids must
     /// stay equal to those in GaugeClass.
     /// </summary>
-    [ComImport, Guid("7A080CC6-26E2-101B-AEBD-04021C009402"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(0x90)]
+    [ComImport, Guid("7A080CC6-26E2-101B-AEBD-04021C009402"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FNonExtensible)]
     public interface _DGauge
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        [DispId(-552), TypeLibFunc((short)0x40)]
+        [DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void AboutBox();
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [DispId(-550)]
@@ -296,7 +296,7 @@ namespace GaugeLib
     /// <summary>
     /// The managed events of _DGaugeEvents, as a caller of the class attaches them.
     /// </summary>
-    [ComVisible(false), TypeLibType((short) 0x10)]
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface _DGaugeEvents_Event
     {
         event _DGaugeEvents_ChangeEventHandler Change;
