@@ -1,5 +1,5 @@
 #!/bin/sh
-# Builds every part (the libraries 001-003, the stand-ins, RXMODEL and the tests) into bin/ and
+# Builds every part (the three interop libraries, the stand-ins, RXMODEL and the tests) into bin/ and
 # runs the tests with mono under a virtual display.
 set -e
 cd "$(dirname "$0")"

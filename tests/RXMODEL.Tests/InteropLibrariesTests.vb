@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Runtime.InteropServices.ComTypes
 
-' The interop libraries 001-003: their controls can't be hosted here, so the tests drive the
+' The interop libraries: their controls can't be hosted here, so the tests drive the
 ' event paths that connect a control to its listeners.
 <TestFixture, Order(2)>
 Public Class InteropLibrariesTests
