@@ -30,25 +30,24 @@ Module PROCINI
         Dim crlf As String
 		CONFIRM_FILE = 1
 		
-		Dim dummy As Object
+		Dim dir_ok As Object
 		Dim savefnam As String
 		Dim Reply As Short
-		Dim ccrrrr As Short
 		Dim message As Object
 		
-		crlf = Chr(13) + Chr(10)
+		crlf = vbCrLf
 		
         savefnam = fname
 		On Error GoTo file_error
-		dummy = 1
+		dir_ok = 1
 		' Dir returns only the bare file name, or "" when nothing matches, hence the copy in
 		' savefnam.
 		fname = Dir(fname)
 		On Error GoTo 0
 		
-		' The error handler sets dummy to 0 and resumes here, so any Dir failure ends with 2 after
+		' The error handler sets dir_ok to 0 and resumes here, so any Dir failure ends with 2 after
 		' the Disk Error box.
-		If dummy <> 1 Then
+		If dir_ok <> 1 Then
 			CONFIRM_FILE = 2
 			Exit Function
 		End If
@@ -99,8 +98,8 @@ Module PROCINI
 file_error: 
         'an error occured in attempt to open a nonexistant file for output
 		CONFIRM_FILE = 0
-        dummy = 0
-        ccrrrr = MsgBox("Disk Error", MsgBoxStyle.Information, "Error # " & Str(Err.Number))
+        dir_ok = 0
+        MsgBox("Disk Error", MsgBoxStyle.Information, "Error # " & Str(Err.Number))
         'any error is treated as a cancel of operation with this file
         Resume Next
 	End Function
@@ -114,12 +113,10 @@ file_error:
 		Dim WINDOWS_LOCATION As String
 		Dim TEMPDIR As String
 		Dim LOC_CNTR As Integer
-		Dim I As Integer
 
         ' The return is the path length without the terminating null, used to cut off the rest of
         ' the 256-character buffer.
-        I = GetWindowsDirectory(Windows_dir.Value, 256)
-		LOC_CNTR = I
+        LOC_CNTR = GetWindowsDirectory(Windows_dir.Value, 256)
 		
         WINDOWS_LOCATION = Mid(Windows_dir.Value, 1, LOC_CNTR)
         TEMPDIR = "chrnobyl\ini\" & fname
@@ -155,11 +152,10 @@ can_not_find_it:
 	End Function
 
     Sub GetDriveStrings()
-        Dim CDR_ROM As String
-        Dim CARRIER As Short
+        Dim UNITS_NAME As String
+        Dim SLASH_POS As Short
         Dim DIR_PATH As String
-        Dim DRIVE_PAT As String
-        Dim LCNTR As Integer
+        Dim DEFAULT_STRING As String
         Dim LPBUFFER As New Microsoft.VisualBasic.Compatibility.VB6.FixedLengthString(80)
         Dim file_name As String
         Dim lengthstr As Integer
@@ -169,7 +165,7 @@ can_not_find_it:
 
         file_name_ini = get_ini_filename("CHRNOBYL.ini")
         file_name = file_name_ini
-        DRIVE_PAT = ""
+        DEFAULT_STRING = ""
 
         ' DRIVES, RUN FILES, SAVED FILES and ICD FILES are not read from the file; the paths below
         ' are fixed.
@@ -190,20 +186,19 @@ can_not_find_it:
         ENTRY = "AVI FILES"
         ' The returned count excludes the padding of the 80-character buffer, which is why the
         ' lengths below use it rather than Len.
-        lengthstr = GetPrivateProfileString(SECTION, ENTRY, DRIVE_PAT, LPBUFFER.Value, Len(LPBUFFER.Value), file_name)
+        lengthstr = GetPrivateProfileString(SECTION, ENTRY, DEFAULT_STRING, LPBUFFER.Value, Len(LPBUFFER.Value), file_name)
 
         ' A backslash among the first three characters is taken as a drive prefix to strip.
-        CARRIER = InStr(1, LPBUFFER.Value, "\", 1)
-        If CARRIER > 0 And CARRIER < 4 Then
-            LCNTR = CARRIER + 1
-            AVI_DIR = Mid(LPBUFFER.Value, (LCNTR), Math.Max(0, lengthstr - CARRIER))
+        SLASH_POS = InStr(1, LPBUFFER.Value, "\", 1)
+        If SLASH_POS > 0 And SLASH_POS < 4 Then
+            AVI_DIR = Mid(LPBUFFER.Value, SLASH_POS + 1, Math.Max(0, lengthstr - SLASH_POS))
         Else
             AVI_DIR = Mid(LPBUFFER.Value, 1, Math.Max(0, lengthstr))
         End If
         AVI_PATH = DATA_DRIVE & "\" & AVI_DIR
 
         ENTRY = "SOUND FILES"
-        lengthstr = GetPrivateProfileString(SECTION, ENTRY, DRIVE_PAT, LPBUFFER.Value, Len(LPBUFFER.Value), file_name)
+        lengthstr = GetPrivateProfileString(SECTION, ENTRY, DEFAULT_STRING, LPBUFFER.Value, Len(LPBUFFER.Value), file_name)
         ' Drops a three-character drive prefix. For example, "D:\SOUND" has length 8 and gives
         ' "SOUND"; three characters or fewer leave SOUND_PATH empty.
         If lengthstr > 3 Then
@@ -219,17 +214,17 @@ can_not_find_it:
         ' error on assignment.
         AVI_VOL = GetPrivateProfileInt(SECTION, ENTRY, [DEFAULT], file_name)
 
-        DRIVE_PAT = "AMERICAN"
+        DEFAULT_STRING = "AMERICAN"
         ENTRY = "DISPLAY UNITS"
-        lengthstr = GetPrivateProfileString(SECTION, ENTRY, DRIVE_PAT, LPBUFFER.Value, Len(LPBUFFER.Value), file_name)
-        CDR_ROM = UCase(Mid(LPBUFFER.Value, 1, Math.Max(0, lengthstr)))
+        lengthstr = GetPrivateProfileString(SECTION, ENTRY, DEFAULT_STRING, LPBUFFER.Value, Len(LPBUFFER.Value), file_name)
+        UNITS_NAME = UCase(Mid(LPBUFFER.Value, 1, Math.Max(0, lengthstr)))
         
         ' METRIC is tested first, so a value naming both is metric, and a value naming neither is
         ' metric too. Only AMERICAN without METRIC, or the missing-key default, gives 1.
-        If InStr(1, CDR_ROM, "METRIC") Then
+        If InStr(1, UNITS_NAME, "METRIC") Then
             UNITS_INI = 0
         Else
-            If (InStr(1, CDR_ROM, "AMERICAN")) Then
+            If (InStr(1, UNITS_NAME, "AMERICAN")) Then
                 UNITS_INI = 1
             Else
                 UNITS_INI = 0
@@ -254,11 +249,10 @@ can_not_find_it:
     End Sub
 
     Function load_fortran_dll() As Integer
-        Dim x, y, HNDL As Integer
+        Dim y, HNDL As Integer
         ' dll_filename must hold the library name before this call. Afterwards it holds the module
         ' path, cut to the length GetModuleFileName reports.
-        x = LoadLibrary(dll_filename.Value)
-        HNDL = x
+        HNDL = LoadLibrary(dll_filename.Value)
         y = GetModuleFileName(HNDL, dll_filename.Value, 128)
         dll_filename.Value = Mid(dll_filename.Value, 1, y)
         load_fortran_dll = HNDL
