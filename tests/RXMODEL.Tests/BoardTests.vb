@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 
-' Job 4, the control board, and job 5, the control windows it opens.
+' The control board, and the control windows it opens.
 <TestFixture, Order(1)>
 Public Class BoardTests
 

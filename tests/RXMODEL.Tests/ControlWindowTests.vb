@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 
-' Job 5: the controls of the condenser (cndsr_v) and deaerator level (deaer_L_CTRL) windows change
+' The controls of the condenser (cndsr_v) and deaerator level (deaer_L_CTRL) windows change
 ' the plant, and the windows show the change.
 <TestFixture, Order(4)>
 Public Class ControlWindowTests

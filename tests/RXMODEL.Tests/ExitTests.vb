@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 
-' Job 10: closing the main window asks first. Yes ends the program, so this runs last.
+' Closing the main window asks first. Yes ends the program, so this runs last.
 <TestFixture, Order(1000)>
 Public Class ExitTests
 

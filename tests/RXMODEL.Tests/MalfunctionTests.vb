@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 
-' Job 12: the repair offer that a broken pump brings up when the operator starts it, and its two
+' The repair offer that a broken pump brings up when the operator starts it, and its two
 ' choices.
 <TestFixture, Order(4)>
 Public Class MalfunctionTests

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 
-' Jobs 6-9: the Displays, Schematics, Window and Help menus of the main window.
+' The Displays, Schematics, Window and Help menus of the main window.
 <TestFixture, Order(3)>
 Public Class MenuTests
 

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Reflection
 
-' Job 11: save and restore of the plant state. The File menu stays hidden (the purchase check,
+' Save and restore of the plant state. The File menu stays hidden (the purchase check,
 ' blnPaidVersion False, stays in force), so the tests call its handlers.
 <TestFixture, Order(5)>
 Public Class SaveRestoreTests

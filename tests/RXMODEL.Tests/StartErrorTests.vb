@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 
-' Job 1's error paths and command line: a missing or wrong-size data file ends start-up with its
+' Start-up's error paths and command line: a missing or wrong-size data file ends start-up with its
 ' message; /S starts without the file. Ending start-up closes every window, so these run last.
 <TestFixture, Order(1001)>
 Public Class StartErrorTests

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 
-' Job 1, start-up, and job 2, the main loop.
+' Start-up and the main loop.
 <TestFixture, Order(0)>
 Public Class StartTests
 

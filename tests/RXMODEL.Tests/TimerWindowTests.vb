@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Job 3: the model timer window.
+' The model timer window.
 <TestFixture, Order(6)>
 Public Class TimerWindowTests
 
