@@ -227,7 +227,7 @@ Partial Module PROCMDI
 		ElseIf MainForm.CBStatic.feedHTR_0.IsDisposed Then
             MainForm.CBStatic.feedHTR_0 = New feedHTR_0()
         End If
-        VB6.ShowForm(MainForm.CBStatic.feedHTR_0, 0, Nothing)
+        VB6.ShowForm(MainForm.CBStatic.feedHTR_0, VB6.FormShowConstants.Modeless, Nothing)
         MainForm.CBStatic.feedHTR_0.WindowState = System.Windows.Forms.FormWindowState.Normal
         MainForm.CBStatic.feedHTR_0.Size = New System.Drawing.Size(282, 292)
     End Sub
@@ -237,7 +237,7 @@ Partial Module PROCMDI
         ElseIf MainForm.CBStatic.feedsys_0.IsDisposed Then
             MainForm.CBStatic.feedsys_0 = New feedsys_0()
         End If
-        VB6.ShowForm(MainForm.CBStatic.feedsys_0, 0, Nothing)
+        VB6.ShowForm(MainForm.CBStatic.feedsys_0, VB6.FormShowConstants.Modeless, Nothing)
         MainForm.CBStatic.feedsys_0.WindowState = System.Windows.Forms.FormWindowState.Normal
         MainForm.CBStatic.feedsys_0.Size = New System.Drawing.Size(279, 292)
     End Sub
@@ -279,7 +279,7 @@ Partial Module PROCMDI
         ElseIf MainForm.CBStatic.major_sum.IsDisposed Then
             MainForm.CBStatic.major_sum = New major_sum()
         End If
-        VB6.ShowForm(MainForm.CBStatic.major_sum, 0, Nothing)
+        VB6.ShowForm(MainForm.CBStatic.major_sum, VB6.FormShowConstants.Modeless, Nothing)
         MainForm.CBStatic.major_sum.WindowState = System.Windows.Forms.FormWindowState.Normal
         MainForm.CBStatic.major_sum.Size = New System.Drawing.Size(341, 206)
     End Sub
@@ -290,7 +290,7 @@ Partial Module PROCMDI
     Public Sub BALANCE_UP()
         
         Dim frm As New BALANCE_SHEET
-        VB6.ShowForm(frm, 0, Nothing)
+        VB6.ShowForm(frm, VB6.FormShowConstants.Modeless, Nothing)
         frm.WindowState = System.Windows.Forms.FormWindowState.Normal
         frm.Size = New System.Drawing.Size(655, 518)
     End Sub
@@ -300,7 +300,7 @@ Partial Module PROCMDI
         ElseIf MainForm.CBStatic.reactr_0.IsDisposed Then
             MainForm.CBStatic.reactr_0 = New reactr_0()
         End If
-        VB6.ShowForm(MainForm.CBStatic.reactr_0, 0, Nothing)
+        VB6.ShowForm(MainForm.CBStatic.reactr_0, VB6.FormShowConstants.Modeless, Nothing)
         MainForm.CBStatic.reactr_0.WindowState = System.Windows.Forms.FormWindowState.Normal
         MainForm.CBStatic.reactr_0.Size = New System.Drawing.Size(281, 293)
     End Sub
@@ -314,7 +314,7 @@ Partial Module PROCMDI
 		ElseIf MainForm.CBStatic.GETFILE.IsDisposed Then
             MainForm.CBStatic.GETFILE = New GETFILE()
         End If
-        VB6.ShowForm(MainForm.CBStatic.GETFILE, 0, Nothing)
+        VB6.ShowForm(MainForm.CBStatic.GETFILE, VB6.FormShowConstants.Modeless, Nothing)
         MainForm.CBStatic.GETFILE.WindowState = System.Windows.Forms.FormWindowState.Normal
         MainForm.CBStatic.GETFILE.Size = New System.Drawing.Size(458, 310)
         MainForm.CBStatic.GETFILE.cmdRest_Save.Text = "&Restore"
@@ -326,7 +326,7 @@ Partial Module PROCMDI
 		ElseIf MainForm.CBStatic.GETFILE.IsDisposed Then
             MainForm.CBStatic.GETFILE = New GETFILE()
         End If
-        VB6.ShowForm(MainForm.CBStatic.GETFILE, 0, Nothing)
+        VB6.ShowForm(MainForm.CBStatic.GETFILE, VB6.FormShowConstants.Modeless, Nothing)
         MainForm.CBStatic.GETFILE.WindowState = System.Windows.Forms.FormWindowState.Normal
         MainForm.CBStatic.GETFILE.Size = New System.Drawing.Size(458, 310)
         MainForm.CBStatic.GETFILE.cmdRest_Save.Text = "&Save"
@@ -338,7 +338,7 @@ Partial Module PROCMDI
 		ElseIf MainForm.CBStatic.SCEMAT_0.IsDisposed Then
             MainForm.CBStatic.SCEMAT_0 = New SCEMAT_0()
         End If
-        VB6.ShowForm(MainForm.CBStatic.SCEMAT_0, 0, Nothing)
+        VB6.ShowForm(MainForm.CBStatic.SCEMAT_0, VB6.FormShowConstants.Modeless, Nothing)
         MainForm.CBStatic.SCEMAT_0.WindowState = System.Windows.Forms.FormWindowState.Normal
         MainForm.CBStatic.SCEMAT_0.Size = New System.Drawing.Size(655, 488)
     End Sub

@@ -44,9 +44,9 @@ Partial Module PROCMDI
 			'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.DEAER_0. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			MainForm.CBStatic.DEAER_0 = New DEAER_0
 		End If
-		' ShowForm with 0 shows the form modeless. WindowState and Size are set after it on every
+		' ShowForm shows the form modeless. WindowState and Size are set after it on every
 		' call, so a minimized window is restored and any user resizing is reset to 207 by 237.
-		VB6.ShowForm(MainForm.CBStatic.DEAER_0, 0, Nothing)
+		VB6.ShowForm(MainForm.CBStatic.DEAER_0, VB6.FormShowConstants.Modeless, Nothing)
 			'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.DEAER_0. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			MainForm.CBStatic.DEAER_0.WindowState = System.Windows.Forms.FormWindowState.Normal
 			'UPGRADE_WARNING: Couldn't resolve default property of object MainForm.CBStatic.DEAER_0. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'

@@ -42,7 +42,7 @@ Friend Class TRENDSv
 
         If Not TREND_SELECT_LOADED Then
             MainForm.CBStatic.trend_select = New trend_select()
-            VB6.Support.ShowForm(MainForm.CBStatic.trend_select, 0, Nothing)
+            VB6.Support.ShowForm(MainForm.CBStatic.trend_select, VB6.FormShowConstants.Modeless, Nothing)
             MainForm.CBStatic.trend_select.WindowState = FormWindowState.Normal
             MainForm.CBStatic.trend_select.Size = New System.Drawing.Size(235, 463)
 
@@ -55,7 +55,7 @@ Friend Class TRENDSv
             If MainForm.CBStatic.trend_select.WindowState = FormWindowState.Minimized Then
                 MainForm.CBStatic.trend_select.Close()
                 MainForm.CBStatic.trend_select = New trend_select()
-                VB6.Support.ShowForm(MainForm.CBStatic.trend_select, 0, Nothing)
+                VB6.Support.ShowForm(MainForm.CBStatic.trend_select, VB6.FormShowConstants.Modeless, Nothing)
                 MainForm.CBStatic.trend_select.WindowState = FormWindowState.Normal
 
                 MainForm.CBStatic.trend_select.Size = New System.Drawing.Size(235, 463)

@@ -102,7 +102,7 @@ Partial Public Class controlboard
 			' text area's height below the title bar. The board has the same frame as the popup,
 			' and is tall enough to measure it.
 			Dim placed As System.Drawing.Rectangle = SHStatic.Bounds
-			VB6.ShowForm(SHStatic, 0, Nothing)
+			VB6.ShowForm(SHStatic, VB6.FormShowConstants.Modeless, Nothing)
 			SHStatic.BringToFront()
 			SHStatic.WindowState = System.Windows.Forms.FormWindowState.Normal
 			SHStatic.Bounds = placed
@@ -161,7 +161,7 @@ Partial Public Class controlboard
 					' on the panel of an open window closes it.
 					If Not react_rod_loaded Then
 						REACT_ROD = New REACT_ROD
-						VB6.ShowForm(Me.REACT_ROD, 0, Nothing)
+						VB6.ShowForm(Me.REACT_ROD, VB6.FormShowConstants.Modeless, Nothing)
 						' WindowState goes to Normal before the fixed Size is applied, so the size
 						' takes effect on the window as shown.
 						Me.REACT_ROD.WindowState = System.Windows.Forms.FormWindowState.Normal
@@ -172,7 +172,7 @@ Partial Public Class controlboard
 				Case 1
 					If Not rx_control_loaded Then
 						RX_CONTROL = New RX_CONTROL
-						VB6.ShowForm(Me.RX_CONTROL, 0, Nothing)
+						VB6.ShowForm(Me.RX_CONTROL, VB6.FormShowConstants.Modeless, Nothing)
 						Me.RX_CONTROL.WindowState = System.Windows.Forms.FormWindowState.Normal
 						RX_CONTROL.Size = New System.Drawing.Size(276, 314)
 					Else
@@ -181,7 +181,7 @@ Partial Public Class controlboard
 				Case 2
 					If Not maincp1_loaded Then
 						maincp1 = New maincp1
-						VB6.ShowForm(Me.maincp1, 0, Nothing)
+						VB6.ShowForm(Me.maincp1, VB6.FormShowConstants.Modeless, Nothing)
 						Me.maincp1.WindowState = System.Windows.Forms.FormWindowState.Normal
 						maincp1.Size = New System.Drawing.Size(220, 270)
 					Else
@@ -190,7 +190,7 @@ Partial Public Class controlboard
 				Case 3
 					If Not maincp2_loaded Then
 						maincp2 = New maincp2
-						VB6.ShowForm(Me.maincp2, 0, Nothing)
+						VB6.ShowForm(Me.maincp2, VB6.FormShowConstants.Modeless, Nothing)
 						Me.maincp2.WindowState = System.Windows.Forms.FormWindowState.Normal
 						maincp2.Size = New System.Drawing.Size(220, 269)
 					Else
@@ -199,7 +199,7 @@ Partial Public Class controlboard
 				Case 4
 					If Not ecc_control_loaded Then
 						ECC_CONTROL = New ECC_CONTROL
-						VB6.ShowForm(Me.ECC_CONTROL, 0, Nothing)
+						VB6.ShowForm(Me.ECC_CONTROL, VB6.FormShowConstants.Modeless, Nothing)
 						Me.ECC_CONTROL.WindowState = System.Windows.Forms.FormWindowState.Normal
 						ECC_CONTROL.Size = New System.Drawing.Size(265, 380)
 					Else
@@ -208,7 +208,7 @@ Partial Public Class controlboard
 				Case 6
 					If Not drain_ctrl_loaded Then
 						Drain_ctrl = New Drain_ctrl
-						VB6.ShowForm(Me.Drain_ctrl, 0, Nothing)
+						VB6.ShowForm(Me.Drain_ctrl, VB6.FormShowConstants.Modeless, Nothing)
 						Me.Drain_ctrl.WindowState = System.Windows.Forms.FormWindowState.Normal
 						Drain_ctrl.Size = New System.Drawing.Size(225, 109)
 					Else
@@ -218,7 +218,7 @@ Partial Public Class controlboard
 				Case 7
 					If Not sd_cooling_loaded Then
 						SD_COOLING = New SD_COOLING
-						VB6.ShowForm(Me.SD_COOLING, 0, Nothing)
+						VB6.ShowForm(Me.SD_COOLING, VB6.FormShowConstants.Modeless, Nothing)
 						Me.SD_COOLING.WindowState = System.Windows.Forms.FormWindowState.Normal
 						SD_COOLING.Size = New System.Drawing.Size(386, 246)
 					Else
@@ -227,7 +227,7 @@ Partial Public Class controlboard
 				Case 8
 					If Not turb_sc_loaded Then
 						Me.turbine_s_ctrl = New turbine_s_ctrl
-						VB6.ShowForm(Me.turbine_s_ctrl, 0, Nothing)
+						VB6.ShowForm(Me.turbine_s_ctrl, VB6.FormShowConstants.Modeless, Nothing)
 						Me.turbine_s_ctrl.WindowState = System.Windows.Forms.FormWindowState.Normal
 						turbine_s_ctrl.Size = New System.Drawing.Size(454, 347)
 					Else
@@ -236,7 +236,7 @@ Partial Public Class controlboard
 				Case 9
 					If Not deaer_pc_loaded Then
 						deaer_P_CTRL = New deaer_P_CTRL
-						VB6.ShowForm(Me.deaer_P_CTRL, 0, Nothing)
+						VB6.ShowForm(Me.deaer_P_CTRL, VB6.FormShowConstants.Modeless, Nothing)
 						Me.deaer_P_CTRL.WindowState = System.Windows.Forms.FormWindowState.Normal
 						deaer_P_CTRL.Size = New System.Drawing.Size(266, 145)
 					Else
@@ -245,7 +245,7 @@ Partial Public Class controlboard
 				Case 10
 					If Not CNDSR_v_loaded Then
 						cndsr_v = New cndsr_v
-						VB6.ShowForm(Me.cndsr_v, 0, Nothing)
+						VB6.ShowForm(Me.cndsr_v, VB6.FormShowConstants.Modeless, Nothing)
 						Me.cndsr_v.WindowState = System.Windows.Forms.FormWindowState.Normal
 						cndsr_v.Size = New System.Drawing.Size(215, 139)
 					Else
@@ -254,7 +254,7 @@ Partial Public Class controlboard
 				Case 11
 					If Not bypass_0_loaded Then
 						bypass_0 = New bypass_0
-						VB6.ShowForm(Me.bypass_0, 0, Nothing)
+						VB6.ShowForm(Me.bypass_0, VB6.FormShowConstants.Modeless, Nothing)
 						Me.bypass_0.WindowState = System.Windows.Forms.FormWindowState.Normal
 						bypass_0.Size = New System.Drawing.Size(197, 123)
 					Else
@@ -263,7 +263,7 @@ Partial Public Class controlboard
 				Case 12
 					If Not turb_aux_loaded Then
 						turb_aux = New turb_aux
-						VB6.ShowForm(Me.turb_aux, 0, Nothing)
+						VB6.ShowForm(Me.turb_aux, VB6.FormShowConstants.Modeless, Nothing)
 						Me.turb_aux.WindowState = System.Windows.Forms.FormWindowState.Normal
 						turb_aux.Size = New System.Drawing.Size(193, 246)
 					Else
@@ -272,7 +272,7 @@ Partial Public Class controlboard
 				Case 13
 					If Not HOTW_LEVEL_CTRL_LOADED Then
 						HOTW_LEVEL_CTRL = New HOTW_LEVEL_CTRL
-						VB6.ShowForm(Me.HOTW_LEVEL_CTRL, 0, Nothing)
+						VB6.ShowForm(Me.HOTW_LEVEL_CTRL, VB6.FormShowConstants.Modeless, Nothing)
 						Me.HOTW_LEVEL_CTRL.WindowState = System.Windows.Forms.FormWindowState.Normal
 						HOTW_LEVEL_CTRL.Size = New System.Drawing.Size(368, 115)
 					Else
@@ -289,7 +289,7 @@ Partial Public Class controlboard
 				Case 15
 					If Not COND_MAKEUP_LOADED Then
 						COND_MAKEUP = New COND_MAKEUP
-						VB6.ShowForm(Me.COND_MAKEUP, 0, Nothing)
+						VB6.ShowForm(Me.COND_MAKEUP, VB6.FormShowConstants.Modeless, Nothing)
 						Me.COND_MAKEUP.WindowState = System.Windows.Forms.FormWindowState.Normal
 						COND_MAKEUP.Size = New System.Drawing.Size(233, 195)
 					Else
@@ -299,7 +299,7 @@ Partial Public Class controlboard
 				Case 16
 					If Not feed_pmp_loaded Then
 						feed_pmp = New feed_pmp
-						VB6.ShowForm(Me.feed_pmp, 0, Nothing)
+						VB6.ShowForm(Me.feed_pmp, VB6.FormShowConstants.Modeless, Nothing)
 						Me.feed_pmp.WindowState = System.Windows.Forms.FormWindowState.Normal
 						feed_pmp.Size = New System.Drawing.Size(247, 506)
 					Else
@@ -308,7 +308,7 @@ Partial Public Class controlboard
 				Case 17
 					If Not HEPA_FLTR_LOADED Then
 						HEPA_FLTR = New HEPA_FLTR
-						VB6.ShowForm(Me.HEPA_FLTR, 0, Nothing)
+						VB6.ShowForm(Me.HEPA_FLTR, VB6.FormShowConstants.Modeless, Nothing)
 						Me.HEPA_FLTR.WindowState = System.Windows.Forms.FormWindowState.Normal
 						HEPA_FLTR.Size = New System.Drawing.Size(244, 177)
 					Else
@@ -325,7 +325,7 @@ Partial Public Class controlboard
 				Case 21
 					If Not deaer_lc_loaded Then
 						deaer_L_CTRL = New deaer_L_CTRL
-						VB6.ShowForm(Me.deaer_L_CTRL, 0, Nothing)
+						VB6.ShowForm(Me.deaer_L_CTRL, VB6.FormShowConstants.Modeless, Nothing)
 						Me.deaer_L_CTRL.WindowState = System.Windows.Forms.FormWindowState.Normal
 						deaer_L_CTRL.Size = New System.Drawing.Size(431, 265)
 					Else

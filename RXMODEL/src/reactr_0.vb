@@ -54,7 +54,7 @@ Partial Friend Class reactr_0
 		' Each click builds a new instance, so repeated clicks open separate control loop windows.
 		Dim cp1 As maincp1
 		cp1 = New RXMODEL.maincp1
-		Microsoft.VisualBasic.Compatibility.VB6.Support.ShowForm(cp1, 0, Nothing)
+		Microsoft.VisualBasic.Compatibility.VB6.Support.ShowForm(cp1, Microsoft.VisualBasic.Compatibility.VB6.FormShowConstants.Modeless, Nothing)
 		' Setting Normal after showing makes the window open restored, whatever state its own
 		' design gives it.
 		cp1.WindowState = System.Windows.Forms.FormWindowState.Normal
@@ -64,7 +64,7 @@ Partial Friend Class reactr_0
 	Private Sub loop2_it_Click()
 		Dim cp2 As maincp2
 		cp2 = New RXMODEL.maincp2
-		Microsoft.VisualBasic.Compatibility.VB6.Support.ShowForm(cp2, 0, Nothing)
+		Microsoft.VisualBasic.Compatibility.VB6.Support.ShowForm(cp2, Microsoft.VisualBasic.Compatibility.VB6.FormShowConstants.Modeless, Nothing)
 		cp2.WindowState = System.Windows.Forms.FormWindowState.Normal
 	End Sub
     
