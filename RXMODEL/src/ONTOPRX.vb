@@ -49,8 +49,7 @@ Module ONTOPRX
 		
 	End Sub
 	Sub setfocus_to_me(ByRef formused As System.Windows.Forms.Form)
-		Dim junk As Short
-        junk = SetFocus(formused.Handle.ToInt32)
+        SetFocus(formused.Handle.ToInt32)
 	End Sub
 	
 	Sub move_to_bottom(ByRef formused As System.Windows.Forms.Form) 'not used

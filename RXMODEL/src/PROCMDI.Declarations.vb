@@ -197,7 +197,7 @@ End Sub
 ''' </summary>
 Function check_4_malf(ByRef j As Short, ByRef frm As Form) As Short
     Dim i As Short
-    Dim lenx As Short
+    Dim cost As Short
     If GLOBALRX.PLAY_TXT_AFTER_AVI = 0 Then
         GLOBALRX.THIS_MAL = j
 
@@ -205,7 +205,7 @@ Function check_4_malf(ByRef j As Short, ByRef frm As Form) As Short
         ' Only state 1 opens the repair offer, and only while fo_report_loaded is not set.
         If i = 1 And Not GLOBALRX.fo_report_loaded Then
             GLOBALRX.malfnum = j
-            lenx = GETMAL(GLOBALRX.malfnum, 1)
+            cost = GETMAL(GLOBALRX.malfnum, 1)
             ' Anchors the report at the vertical middle of frm in twips. At 15 twips per pixel,
             ' MainForm.Top 100, frm.Top 50 and frm.Height 200 give 1500 + 750 + 1500 = 3750.
             GLOBALRX.yy_report = VB6.PixelsToTwipsY(MainForm.Top) + VB6.PixelsToTwipsY(frm.Top) + VB6.PixelsToTwipsY(frm.Height) / 2
@@ -214,7 +214,7 @@ Function check_4_malf(ByRef j As Short, ByRef frm As Form) As Short
 
             Dim repairReport As New FO_Report
             VB6.ShowForm(repairReport, VB6.FormShowConstants.Modeless)
-            repairReport.Label1(1).Text = "$ " & VB6.Format(lenx, "####")
+            repairReport.Label1(1).Text = "$ " & VB6.Format(cost, "####")
             repairReport.Label1(0).Text = "This piece of equipment cannot be operated until it has been repaired"
             repairReport.Label2.Text = "Repair it now"
             repairReport.Label3.Text = "Ignore it for now"
@@ -226,14 +226,14 @@ Function check_4_malf(ByRef j As Short, ByRef frm As Form) As Short
 
         ' The contractor price is the stored repair cost times ten, held in a Short. A stored cost
         ' above 3276 raises an overflow error here; a cost of 1234 shows as "$ 12340".
-        lenx = GETMAL(GLOBALRX.PLAY_TXT_AFTER_AVI, 1) * 10.0
+        cost = GETMAL(GLOBALRX.PLAY_TXT_AFTER_AVI, 1) * 10.0
         ' Centres a 4400 by 2400 twip area on the primary screen. A 1080-pixel-high screen is
         ' 16200 twips, so the top is (16200 - 2400) / 2 = 6900.
         GLOBALRX.yy_report = Int(VB6.PixelsToTwipsY(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height) - 2400) / 2
         GLOBALRX.xx_report = Int(VB6.PixelsToTwipsX(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width) - 4400) / 2
         Dim contractorReport As New FO_Report
         VB6.ShowForm(contractorReport, VB6.FormShowConstants.Modeless)
-        contractorReport.Label1(1).Text = "$ " & VB6.Format(lenx, "#####")
+        contractorReport.Label1(1).Text = "$ " & VB6.Format(cost, "#####")
         contractorReport.Label1(0).Text = "There is an equipment malfunction. An expensive contractor can troubleshoot and repair it, or you can find the problem and repair it yourself for much less money.  What would you like to do?"
         contractorReport.Label2.Text = "Let the contractor repair it"
         contractorReport.Label3.Text = "Find problem and repair it yourself"

@@ -62,7 +62,6 @@ Partial Module PROCMDI
 		' FixedLengthString keeps Value padded to 35 characters, so assigning "" gives 35 spaces.
 		' Each alarm label therefore receives the full padded width.
 		Dim lp As New VB6.FixedLengthString(35)
-		Dim icon As String
 		' J changes meaning: the colour state in the first branch, the -2 index while the list is
 		' drawn, then the colour state again.
 		Dim J As Short
@@ -80,8 +79,7 @@ Partial Module PROCMDI
 			End If
 			If ALARM_VOL = 1 Then
 				If Not ALARM_SILENCE Then
-					icon = "play"
-					ControlSoundPlayback(0, icon, alarm_filename)
+					ControlSoundPlayback(0, "play", alarm_filename)
 				End If
 				' ALARM_VOL moves to 2 even when ALARM_SILENCE is set, so lifting the silence
 				' later does not replay this alarm. The sound starts again only on a pass where
@@ -144,8 +142,7 @@ Partial Module PROCMDI
 			End If
 			If ALARM_VOL = 1 Then
 				If Not ALARM_SILENCE Then
-					icon = "play"
-					ControlSoundPlayback(0, icon, alarm_filename)
+					ControlSoundPlayback(0, "play", alarm_filename)
 				End If
 				' Same rule as in the first branch: ALARM_VOL reaches 2 whether or not the sound
 				' was played.
@@ -237,7 +234,6 @@ Partial Module PROCMDI
 	Sub disp_budget_change()
 		Dim X As Single
 		Dim I As Short
-		Dim status As Short
 		For I = 0 To 4
 			' X is passed ByRef, so it is reset on each pass; whatever value the DLL leaves in it
 			' would otherwise become the next call's input.
@@ -245,7 +241,7 @@ Partial Module PROCMDI
 			'UPGRADE_WARNING: Couldn't resolve default property of object budget_change.Label1(). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			'UPGRADE_WARNING: Lower bound of collection budget_change.Label1 has changed from 1 to 0. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="0F1C9BE2-17BC-4527-BA54-8D996BA06F07"'
 			MainForm.CBStatic.budget_change.Label1(I).Text = VB6.Format(CHNGET(X, I + 1), "$####0.0")
-			status = GETPAR(3)
+			GETPAR(3)
 		Next 
 	End Sub
 	

@@ -5,9 +5,8 @@ Module CHRABOUT
 	
 	Public Sub showabout(ByRef frm_me As System.Windows.Forms.Form)
 		Dim info As String
-        Dim ua As String
 
-		info = "Application : " & "Chernobyl Reactor Simulator" & Chr(13)
+		info = "Application : " & "Chernobyl Reactor Simulator" & vbCr
 		info = info & "Copyright " & Chr(169) & "1997 - all rights reserved"
 
         WinAboutPage(frm_me, info, "")
