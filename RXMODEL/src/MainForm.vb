@@ -133,7 +133,7 @@ Friend Class MainForm
         Dim intCnt As Integer 'count of passed data
         Dim sngOffPwr As Single 'power to get MAX Off-Line
         Dim strDataFile As String 'initial data file to read
-        Dim lngI, i As Integer
+        Dim i As Integer
         Dim malfp As Object
 
         Dim brk As String = vbCrLf
@@ -322,7 +322,7 @@ Friend Class MainForm
         ' units setting is applied.
         If GLOBALRX.ic_Dword_count > 0 Then
 
-            lngI = SET_IC_DATA(GLOBALRX.game_data(0), GLOBALRX.ic_Dword_count) 'set the program with info
+            SET_IC_DATA(GLOBALRX.game_data(0), GLOBALRX.ic_Dword_count) 'set the program with info
             UNITSMDI.SET_UNITS(PROCINI.UNITS_INI)
 
         End If
@@ -390,7 +390,7 @@ data_exc_pt_lbl:
         malfp = malfp & "Initial data file " & strFileName & " not found or invalid format" & brk & brk
         malfp = malfp & "Check Directory - ' Files\ic_data '." & brk & brk
         malfp = malfp & "Program will now terminate !"
-        intJ = MsgBox(malfp, MsgBoxStyle.Information, "Initialization Error Message")
+        MsgBox(malfp, MsgBoxStyle.Information, "Initialization Error Message")
         GLOBALRX.ALL_OVER_NOW = 1
         Me.Close()
 
@@ -460,7 +460,6 @@ data_exc_pt_lbl:
 
         Static SAVE_VOL As Short
         Dim ICfileName As String
-        Dim iRetVal As Short
 
         SAVE_VOL = GLOBALRX.ALARM_VOL
 
@@ -472,7 +471,7 @@ data_exc_pt_lbl:
 
                 ICfileName = RUNTIME_DRIVE & "\" & GLOBALRX.RUNTIME_PATH 'DVB-3975
                 ICfileName = ICfileName & "\ICSELECT.exe " & VB.Command ' DVB-3995 return cmd line to init file load
-                iRetVal = WinExec(ICfileName, SW_SHOWNORMAL)
+                WinExec(ICfileName, SW_SHOWNORMAL)
 
             End If
 
@@ -489,7 +488,6 @@ data_exc_pt_lbl:
 
     Private Sub air_eject_it_Click()
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
 
         Dim brk As String = vbCrLf
@@ -504,7 +502,7 @@ data_exc_pt_lbl:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & " to repair a Steam Air Ejector."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
 
@@ -547,7 +545,6 @@ data_exc_pt_lbl:
     End Sub
     Private Sub cond_l_it_Click()
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
         Dim brk As Object
 
@@ -558,7 +555,7 @@ data_exc_pt_lbl:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & "to repair the Condenser Tubes at this time."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
     End Sub
@@ -702,7 +699,6 @@ data_exc_pt_lbl:
     End Sub
     Private Sub Deisel_it_Click()
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
         Dim brk As String = vbCrLf
 
@@ -713,7 +709,7 @@ data_exc_pt_lbl:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & " to repair the Diesel ECC Pump."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
     End Sub
@@ -736,7 +732,6 @@ data_exc_pt_lbl:
     End Sub
     Private Sub Diesel_it_Click()
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
         Dim brk As String = vbCrLf
         iRetVal = SETMAL(73, 0)
@@ -746,7 +741,7 @@ data_exc_pt_lbl:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & " to repair the Diesel ECC Pump."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
     End Sub
@@ -792,7 +787,6 @@ data_exc_pt_lbl:
     End Sub
     Private Sub fuel_clean_it_Click()
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
 
         Dim brk As String = vbCrLf
@@ -816,7 +810,7 @@ data_exc_pt_lbl:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & "to clean up all the dropped fuel in core."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
 
         End If
@@ -827,11 +821,9 @@ data_exc_pt_lbl:
 
         Dim i As Short
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
         Dim brk As String
         Dim k As Short
-        Dim SETDSP As Short
         Dim VALU As Single
 
         brk = vbCrLf
@@ -848,8 +840,7 @@ data_exc_pt_lbl:
                 If ecc_seals(k, i) > 0 Then
 
                     VALU = 0.0
-                    SETDSP = 1
-                    iRetVal = SETECC(VALU, SETDSP, k, i)
+                    iRetVal = SETECC(VALU, 1, k, i)
 
                     If iRetVal < 0 Then
 
@@ -857,7 +848,7 @@ data_exc_pt_lbl:
                         malfp = malfp & brk & "You do not have enough money in the budget"
                         malfp = malfp & brk & "to replace a Ruptured Fuel Channel."
 
-                        iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+                        MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
                     End If
 
@@ -872,8 +863,7 @@ data_exc_pt_lbl:
         ' With no positive entry, SETECC is called once for channel (0,0), and the memo speaks of
         ' inspecting as well as replacing.
         VALU = 0.0
-        SETDSP = 1
-        iRetVal = SETECC(VALU, SETDSP, 0, 0)
+        iRetVal = SETECC(VALU, 1, 0, 0)
 
         If iRetVal < 0 Then
 
@@ -881,7 +871,7 @@ data_exc_pt_lbl:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & "to inspect or replace Ruptured Fuel Channels."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
 
         End If
@@ -978,7 +968,6 @@ invalid_help_exe:
     Private Sub HEPA_it_1_Click()
 
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
 
         Dim brk As String = vbCrLf
@@ -993,7 +982,7 @@ invalid_help_exe:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & "to replace a HEPA Filter at this time."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
 
@@ -1027,14 +1016,12 @@ invalid_help_exe:
     End Sub
     Private Sub Rupt_it_Click()
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
 
         Dim brk As String = vbCrLf
 
         Dim VALU As Single = 0.0
-        Dim SETDSP As Short = 6
-        iRetVal = SETCND(VALU, SETDSP)
+        iRetVal = SETCND(VALU, 6)
 
         If iRetVal < 0 Then
 
@@ -1042,7 +1029,7 @@ invalid_help_exe:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & " to replace a Condenser Rupture Disk."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
     End Sub
@@ -1053,13 +1040,11 @@ invalid_help_exe:
     End Sub
     Private Sub SD_hx_it_1_Click()
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
 
         Dim brk As String = vbCrLf
         Dim VALU As Single = 0.0
-        Dim SETDSP As Short = 7
-        iRetVal = SETCND(VALU, SETDSP)
+        iRetVal = SETCND(VALU, 7)
 
         If iRetVal < 0 Then
 
@@ -1067,21 +1052,19 @@ invalid_help_exe:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & "to replace a Heat Exchanger."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
     End Sub
     Private Sub SD_hx_it_2_Click()
 
         Dim iRetVal As Short
-        Dim iAnswer As Short
         Dim malfp As Object
 
         Dim brk As String = vbCrLf
 
         Dim VALU As Single = 0.0
-        Dim SETDSP As Short = 8
-        iRetVal = SETCND(VALU, SETDSP)
+        iRetVal = SETCND(VALU, 8)
 
         If iRetVal < 0 Then
 
@@ -1089,7 +1072,7 @@ invalid_help_exe:
             malfp = malfp & brk & "You do not have enough money in the budget"
             malfp = malfp & brk & "to replace a Heat Exchanger."
 
-            iAnswer = MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
+            MsgBox(malfp, MsgBoxStyle.Information, "Budget Office Memo")
 
         End If
     End Sub
@@ -1212,8 +1195,7 @@ invalid_help_exe:
 
             Dim ICfile As String
             Dim intFileHnd As Integer
-            Dim lngTotalGriddle As Integer
-            Dim intrtrn_1 As Short
+            Dim lngDataCount As Integer
             Dim intrtrn_2 As Integer
             Dim lngI As Integer
             Dim malfp As Object 'initial data info
@@ -1243,20 +1225,20 @@ invalid_help_exe:
             ' size, ends the handler with nothing loaded and no message.
             If intrtrn_2 = 1 Then
 
-                lngTotalGriddle = GET_DATA_CNT(4)
+                lngDataCount = GET_DATA_CNT(4)
 
                 ' From here a runtime error jumps to bad_save_exit, which names the file and
                 ' redraws trends if they were on.
                 On Error GoTo bad_save_exit
 
-                If FileLen(ICfile) = (lngTotalGriddle * 4) Then
+                If FileLen(ICfile) = (lngDataCount * 4) Then
 
                     intFileHnd = FreeFile()
                     FileOpen(intFileHnd, ICfile, OpenMode.Binary)
                     FileGet(intFileHnd, GLOBALRX.game_data(0), 1)
 
 
-                    For lngI = 1 To lngTotalGriddle
+                    For lngI = 1 To lngDataCount
 
                         If Not EOF(intFileHnd) Then
 
@@ -1267,26 +1249,23 @@ invalid_help_exe:
 
                     FileClose()
 
-                    intrtrn_1 = SET_IC_DATA(GLOBALRX.game_data(0), lngTotalGriddle)
+                    SET_IC_DATA(GLOBALRX.game_data(0), lngDataCount)
                     ' The title gets the part after the last backslash, so C:\runs\test.ICD gives
                     ' "Chernobyl RBMK Reactor Unit 3 <test.ICD>".
                     GLOBALRX.Window_title = "Chernobyl RBMK Reactor Unit 3 <" & restore_dlg.FileName.Substring(restore_dlg.FileName.LastIndexOf("\"c) + 1) & ">"
                     UNITSMDI.INIT_UNITS()
 
-                    intrtrn_2 = 1 'DVB-3822
                     ' Client number and RAN_ALLOW come from restored model parameters 1 and 2, so
                     ' they follow the file rather than the command line.
-                    GLOBALRX.Who_r_you = PROCMDI.GETPAR(intrtrn_2) 'DVB-3822
-                    intrtrn_2 = 2 'DVB-3822
-                    GLOBALRX.RAN_ALLOW = PROCMDI.GETPAR(intrtrn_2) 'DVB-3822
+                    GLOBALRX.Who_r_you = PROCMDI.GETPAR(1) 'DVB-3822
+                    GLOBALRX.RAN_ALLOW = PROCMDI.GETPAR(2) 'DVB-3822
 
                     DISPLAY.do_model_timer_menu(GLOBALRX.RANDOM_SET, GLOBALRX.DISABLE_AVI_PLAYBACK)
 
                     DISPLAY.DISPLAY_TRENDSV(0)
 
                     ' Same alarm reset as at startup, followed by ack_alarms.
-                    intrtrn_2 = 20
-                    PROCMDI.ALARST(intrtrn_2, 1)
+                    PROCMDI.ALARST(20, 1)
                     PROCMDI.ack_alarms() 'DVB-4116
 
                 End If
@@ -1299,7 +1278,7 @@ bad_save_exit:
             malfp = "ERROR restoring game file " & ICfile & brk
             malfp = malfp & "Choose OK to continue."
 
-            intrtrn_1 = MsgBox(malfp, MsgBoxStyle.Information, "File Message")
+            MsgBox(malfp, MsgBoxStyle.Information, "File Message")
 
             If tr_STATE Then
 
@@ -1320,8 +1299,8 @@ bad_save_exit:
 
             Dim ICfile As String
             Dim intFileHnd As Integer
-            Dim lngTotalGriddle As Integer
-            Dim intrtrn(1) As Short
+            Dim lngDataCount As Integer
+            Dim intrtrn As Short
             Dim lngI As Integer
             Dim arrFileExt As List(Of String)
             Dim malfp As Object 'initial data info
@@ -1350,13 +1329,13 @@ bad_save_exit:
             End If
 
             ' Only a result of 1 writes anything; other results end the handler with no message.
-            intrtrn(1) = CONFIRM_FILE(ICfile, 1)
+            intrtrn = CONFIRM_FILE(ICfile, 1)
 
-            If intrtrn(1) = 1 Then
+            If intrtrn = 1 Then
 
-                lngTotalGriddle = GET_DATA_CNT(4)
+                lngDataCount = GET_DATA_CNT(4)
                 ' Pulls the current model state into game_data before it is written.
-                intrtrn(0) = RET_IC_DATA(GLOBALRX.game_data(0), lngTotalGriddle)
+                RET_IC_DATA(GLOBALRX.game_data(0), lngDataCount)
 
                 On Error GoTo bad_save_exit
 
@@ -1366,10 +1345,10 @@ bad_save_exit:
                 ' on from there.
                 FilePut(intFileHnd, GLOBALRX.game_data(0), 1)
 
-                ' Index 0 was written above, so this loop brings the total to lngTotalGriddle
+                ' Index 0 was written above, so this loop brings the total to lngDataCount
                 ' values. With 1000 values the file is 4000 bytes, the exact length that restore
                 ' and startup demand.
-                For lngI = 1 To lngTotalGriddle - 1
+                For lngI = 1 To lngDataCount - 1
 
                     FilePut(intFileHnd, GLOBALRX.game_data(lngI))
 
@@ -1403,7 +1382,7 @@ bad_save_exit:
             malfp = "ERROR saving game file " & ICfile & brk
             malfp = malfp & "Choose OK to continue."
 
-            intrtrn(0) = MsgBox(malfp, MsgBoxStyle.Information, "File Message")
+            MsgBox(malfp, MsgBoxStyle.Information, "File Message")
 
             If tr_STATE Then
 
