@@ -209,11 +209,9 @@ Friend Class model_timer
 
     Dim TIMES(3) As Short
     Private Sub add_budget_Click()
-        Dim x As Single
-        Dim I As Short
         ' Single holds 120000 exactly. The same amount goes to slots 0 and 2.
-        x = 120000 : I = 0 : COSTST(x, I)
-        x = 120000 : I = 2 : COSTST(x, I)
+        COSTST(120000, 0)
+        COSTST(120000, 2)
     End Sub
     ''' <summary>
     ''' With ControlBox and MinimizeBox turned off in the designer, this button is the only way to
