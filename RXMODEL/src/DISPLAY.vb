@@ -187,26 +187,26 @@ Module DISPLAY
     Sub ColorTopBorder(ByRef bit2 As Bitmap, ByVal bit As Bitmap, ByVal P As Pen)
         Dim g As Graphics = Graphics.FromImage(bit2)
         Dim NTPT As Integer = 5
-        Dim colRed As Color
-        Dim colWhite As Color
-        Dim colgray As Color
+        Dim colAbove As Color
+        Dim colAbove2 As Color
+        Dim colBelow As Color
         ' The bound is fixed at loop entry. Adding 1 inside the loop skips the column after each
         ' 3-wide coloured line.
         For NTPT = 5 To bit.Width - 6
-            colRed = bit.GetPixel(Math.Max(0, NTPT - 1), 5)
-            colWhite = bit.GetPixel(Math.Max(0, NTPT - 2), 5)
-            colgray = bit.GetPixel(Math.Min(bit.Width - 1, NTPT), 5)
-            Dim colgray2 As Color = bit.GetPixel(Math.Min(bit.Width - 1, NTPT), 6)
-            Dim colGray3 As Color = bit.GetPixel(Math.Max(0, NTPT - 2), 6)
+            colAbove = bit.GetPixel(Math.Max(0, NTPT - 1), 5)
+            colAbove2 = bit.GetPixel(Math.Max(0, NTPT - 2), 5)
+            colBelow = bit.GetPixel(Math.Min(bit.Width - 1, NTPT), 5)
+            Dim colBelow2 As Color = bit.GetPixel(Math.Min(bit.Width - 1, NTPT), 6)
+            Dim colAbove2Below As Color = bit.GetPixel(Math.Max(0, NTPT - 2), 6)
             Dim colblack As Color = Color.FromArgb(255, 0, 0, 0)
             ' Row 5 and row 6 of the trend bitmap decide whether this column takes the left
             ' neighbour's colour or falls back to gray.
-            If colRed <> colblack And colWhite <> colblack And colgray = colblack And colgray2 = colblack Then
-                P.Color = colRed
-            ElseIf colRed <> colblack And colgray <> colblack And colWhite = colblack And colGray3 = colblack Then
-                P.Color = colRed
-            ElseIf colRed <> colblack And colWhite = colblack And colgray = colblack Then
-                P.Color = colRed
+            If colAbove <> colblack And colAbove2 <> colblack And colBelow = colblack And colBelow2 = colblack Then
+                P.Color = colAbove
+            ElseIf colAbove <> colblack And colBelow <> colblack And colAbove2 = colblack And colAbove2Below = colblack Then
+                P.Color = colAbove
+            ElseIf colAbove <> colblack And colAbove2 = colblack And colBelow = colblack Then
+                P.Color = colAbove
             Else
                 P.Color = Color.Gray
             End If
@@ -322,8 +322,6 @@ Module DISPLAY
                 bit3 = New Bitmap(MainForm.TrendsStatic.Picture2.BackgroundImage)
             End If
 
-            Dim g2 As Graphics = Graphics.FromImage(bit3)
-            g2.Dispose()
 
         Catch ex As Exception
 
@@ -470,11 +468,11 @@ Module DISPLAY
             GRAFIT()
         End If
 
-        Dim ParentD3 As Bitmap
+        Dim trendCopy As Bitmap
         ' Drawing happens on a copy that is assigned back at the end. Picture1 must already hold
         ' an image.
-        ParentD3 = New Bitmap(MainForm.TrendsStatic.Picture1.Image)
-        Dim G As Graphics = Graphics.FromImage(ParentD3)
+        trendCopy = New Bitmap(MainForm.TrendsStatic.Picture1.Image)
+        Dim G As Graphics = Graphics.FromImage(trendCopy)
         For X = 1 To 10
 
             XDOT_value = GETYS(X, XD, XM, LY1(0), LY2(0))
@@ -482,7 +480,7 @@ Module DISPLAY
             IC = GETPCL(X)
             IC = GETRGB(IC)
             c = ColorTranslator.FromOle(IC)
-            ClearColorFromTrends(c, Color.Black, ParentD3)
+            ClearColorFromTrends(c, Color.Black, trendCopy)
             Dim p As Pen = New Pen(ColorTranslator.FromOle(IC))
             Dim ITSH As Short
 
@@ -503,7 +501,7 @@ Module DISPLAY
 
         Next
         G.Dispose()
-        MainForm.TrendsStatic.Picture1.Image = ParentD3
+        MainForm.TrendsStatic.Picture1.Image = trendCopy
 
     End Sub
 
