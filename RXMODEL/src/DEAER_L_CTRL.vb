@@ -56,7 +56,7 @@ Friend Class deaer_L_CTRL
         'for training. The user is supposed to check
         'alarm console during training
 
-        SETDAR(CSng(Index), CShort(1))
+        SETDAR(CSng(Index), 1)
         If Index = 1 Then
             'Clear flag to play AVI and see if call_trouble has occurred
             PLAY_TXT_AFTER_AVI = False
@@ -75,7 +75,6 @@ Friend Class deaer_L_CTRL
 
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
         Dim Index As Short = Command2.GetIndex(eventSender)
-        Dim key As String
         Dim malf_id As Short
         Dim wrk, flag As Short
 
@@ -105,7 +104,6 @@ Friend Class deaer_L_CTRL
             End If
         Else
 
-            key = Command2(Index).Tag
             Command2(Index).Tag = ""
         End If
 
@@ -119,21 +117,18 @@ Friend Class deaer_L_CTRL
 
 
     Private Sub Command3_Click(ByRef index As Short)
-        Dim wrk As Short
         ' Even indexes send 1 and odd indexes send 0. Each pair of indexes maps to one item,
         ' starting at 2.
-        wrk = PROCMDI.SETCND((1 - (index Mod 2)), CInt(2 + Int(index / 2)))
+        PROCMDI.SETCND((1 - (index Mod 2)), 2 + Int(index / 2))
     End Sub
 
     Private Sub Command4_Click(ByRef index As Short)
-        Dim wrk As Short
-        wrk = PROCMDI.SETCND((1 - (index Mod 2)), CInt(0))
+        PROCMDI.SETCND((1 - (index Mod 2)), 0)
     End Sub
 
     Private Sub Command5_Click(ByRef index As Short)
-        Dim wrk As Short
         ' Unlike Command4, odd indexes send 1 here.
-        wrk = PROCMDI.SETCND((index Mod 2), CInt(1))
+        PROCMDI.SETCND((index Mod 2), 1)
     End Sub
 
     Private Sub daer_it_Click()
@@ -163,13 +158,8 @@ Friend Class deaer_L_CTRL
     End Sub
 
     Private Sub Image2_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image2.MouseDown
-        Dim Index As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
-
         Dim ndx, wrk, i As Short
-        Dim col, ret As Short
+        Dim col As Short
         Dim V As Single
         '------Draws a gray box around either IN, OUT, or REGEN (col)
         '------and groups the buttons together by row (wrk)
@@ -193,15 +183,15 @@ Friend Class deaer_L_CTRL
         If col = 0 Then
             'Value for IN
             V = 100
-            ret = IXCLST(V, i)
+            IXCLST(V, i)
         ElseIf col = 1 Then
             'Value for OUT
             V = 0
-            ret = IXCLST(V, i)
+            IXCLST(V, i)
         Else
             'Value for REGENERATE
             V = -15
-            ret = IXCLST(V, i)
+            IXCLST(V, i)
         End If
     End Sub
 
@@ -210,49 +200,47 @@ Friend Class deaer_L_CTRL
         System.Windows.Forms.Application.DoEvents()
 
         ' Each spin click moves slot 8 by a fixed 0.005 step. Spin1 moves slot 15 by 0.02.
-        SETDAR(-0.005, CShort(8))
+        SETDAR(-0.005, 8)
     End Sub
 
     Private Sub Spin2_SpinUp() Handles Spin2.SpinUp
         System.Windows.Forms.Application.DoEvents()
 
-        SETDAR(0.005, CShort(8))
+        SETDAR(0.005, 8)
     End Sub
 
     Private Sub Spin1_SpinDown() Handles Spin1.SpinDown
         System.Windows.Forms.Application.DoEvents()
 
-        SETDAR(-0.02, CShort(15))
+        SETDAR(-0.02, 15)
     End Sub
 
     Private Sub Spin1_SpinUp() Handles Spin1.SpinUp
         System.Windows.Forms.Application.DoEvents()
 
-        SETDAR(0.02, CShort(15))
+        SETDAR(0.02, 15)
     End Sub
     Private Sub Spin3_SpinDown() Handles Spin3.SpinDown
-        Dim wrk As Short
         Dim x As Single
 
         System.Windows.Forms.Application.DoEvents()
 
         ' GETDAR fills x through its ByRef argument. The new value is based on slot 1 but written
         ' to slot 3, so a reading of 40 is written back as 40.5.
-        wrk = GETDAR(x, CShort(1))
+        GETDAR(x, 1)
         x = x - 0.5
-        SETDAR(x, CShort(3))
+        SETDAR(x, 3)
 
     End Sub
 
     Private Sub Spin3_SpinUp() Handles Spin3.SpinUp
-        Dim wrk As Short
         Dim x As Single
 
         System.Windows.Forms.Application.DoEvents()
 
-        wrk = GETDAR(x, CShort(1))
+        GETDAR(x, 1)
         x = x + 0.5
-        SETDAR(x, CShort(3))
+        SETDAR(x, 3)
 
     End Sub
 
@@ -263,32 +251,24 @@ Friend Class deaer_L_CTRL
 
 
     Private Sub restore_it_Click()
-        Dim flag As Short
-
         PROCMDI.rest_f()
 
     End Sub
 
 
     Private Sub save_it_Click()
-        Dim flag As Short
-
         PROCMDI.save_f()
 
     End Sub
 
 
     Private Sub tile_h_it_Click()
-        Dim flag As Short
-
         MainForm.LayoutMdi(System.Windows.Forms.MdiLayout.TileHorizontal)
 
     End Sub
 
 
     Private Sub tile_v_it_Click()
-        Dim flag As Short
-
         MainForm.LayoutMdi(System.Windows.Forms.MdiLayout.TileVertical)
 
     End Sub
@@ -301,8 +281,6 @@ Friend Class deaer_L_CTRL
 
 
     Private Sub turbine_it_Click()
-        Dim flag As Short
-
         PROCMDI.turbine_up()
 
     End Sub

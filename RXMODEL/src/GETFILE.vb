@@ -52,7 +52,7 @@ Friend Class GETFILE
         Else
             If trendsv_loaded Then MainForm.TrendsStatic.Close()
         End If
-		LS_EOL = Chr(13) & Chr(10)
+		LS_EOL = vbCrLf
 		
 		FIL_IMAGE = filList.Path & "\" & txtSearchSpec.Text
 		' The mode comes from the button caption, which must match exactly, including the

@@ -118,7 +118,7 @@ Public Class SDISPLAY
         Dim unitNames As New Compatibility.VB6.FixedLengthString(25, "")
         Dim unitUnits As New Compatibility.VB6.FixedLengthString(25, "")
         Dim strNewline As String
-        strNewline = Chr(13) + Chr(10)
+        strNewline = vbCrLf
 
         ' Set the text and color of all of the labels.
 
