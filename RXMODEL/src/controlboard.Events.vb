@@ -76,18 +76,18 @@ Partial Public Class controlboard
 			' at screen (600, 400) with MainForm at (100, 50) gives Left 500 and Top 300.
 			SHStatic.Top = VB.Int(eventArgs.Y) - 50 - MainForm.Bounds.Y
 			SHStatic.Left = VB.Int(eventArgs.X) - MainForm.Bounds.X
-			Dim temp_size As System.Drawing.Size = TextRenderer.MeasureText(eventSender.Tag, SHStatic.Label1.Font)
+			Dim textSize As System.Drawing.Size = TextRenderer.MeasureText(eventSender.Tag, SHStatic.Label1.Font)
 			SHStatic.Label1.Text = eventSender.Tag
 			' Width is capped at 500 pixels. The text area holds two lines, or for a wider text one
 			' line per full 500 pixels plus two spare lines: width 1200 and line height 16 give
 			' (2 + 2) * 16 = 64. A line is the font's line spacing, which can be more than the
 			' measured text height.
-			Dim t As Integer = Math.Min(temp_size.Width, 500)
-			Dim t1 As Integer = 2 * SHStatic.Label1.Font.Height
-			If temp_size.Width > 500 Then
-				t1 = ((temp_size.Width \ 500) + 2) * SHStatic.Label1.Font.Height
+			Dim popupWidth As Integer = Math.Min(textSize.Width, 500)
+			Dim textHeight As Integer = 2 * SHStatic.Label1.Font.Height
+			If textSize.Width > 500 Then
+				textHeight = ((textSize.Width \ 500) + 2) * SHStatic.Label1.Font.Height
 			End If
-			SHStatic.Size = New System.Drawing.Size(t, t1)
+			SHStatic.Size = New System.Drawing.Size(popupWidth, textHeight)
 			
 			' Keeps the popup inside the board's right and bottom edges. The left and top edges
 			' are not clamped.
@@ -106,7 +106,7 @@ Partial Public Class controlboard
 			SHStatic.BringToFront()
 			SHStatic.WindowState = System.Windows.Forms.FormWindowState.Normal
 			SHStatic.Bounds = placed
-			SHStatic.Height = t1 + Me.Height - Me.ClientSize.Height
+			SHStatic.Height = textHeight + Me.Height - Me.ClientSize.Height
 			SHStatic.Label1.Top = 0
 			SHStatic.Label1.Left = 0
 			' Caps the label 15 pixels narrower than the popup.
@@ -134,11 +134,6 @@ Partial Public Class controlboard
 		' MouseButtons.Left is &H100000 and Right is &H200000, so integer division turns them into
 		' the VB6 codes 1 and 2. Middle (&H400000) gives 4 and matches neither branch below.
 		Dim Button As Short = eventArgs.Button \ &H100000
-		' Shift, Control and Alt are &H10000, &H20000 and &H40000, so this gives the VB6 mask 1, 2
-		' or 4; for example, Shift+Ctrl gives 3.
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim x As Single = VB6.PixelsToTwipsX(eventArgs.X)
-		Dim y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 		
 		Dim monitorIndex As Integer
 		Dim senderName As String
@@ -402,10 +397,6 @@ Partial Public Class controlboard
 	End Sub
 	
 	Private Sub Label2_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseDown
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim x As Single = VB6.PixelsToTwipsX(eventArgs.X)
-		Dim y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 		Label1.Visible = True
 	End Sub
 	
@@ -438,13 +429,13 @@ Partial Public Class controlboard
 	''' Shares its name with the EventArgs handler at the end of the class, and both handle these
 	''' four labels.
 	''' </summary>
-	Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblNeutronRate.Click, lblNeutronFlux.Click, lblThermalPower.Click, lblRemainingFuel.Click
+	Private Sub lblNeutronRate_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblNeutronRate.Click, lblNeutronFlux.Click, lblThermalPower.Click, lblRemainingFuel.Click
 		' Passes the panel picture as sender, so a label opens the same window as its panel, with
 		' the button taken from e.
 		click1_MouseDown(_click1_1, e)
 	End Sub
 	
-	Private Sub lblLoop1Loop1Flow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLoop1Flow.Click, lblLoop1Void.Click
+	Private Sub lblLoop1Flow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLoop1Flow.Click, lblLoop1Void.Click
 		' e is declared EventArgs but click1_MouseDown takes MouseEventArgs. With Option Strict
 		' Off the conversion happens at run time, and it holds because a mouse click on a label
 		' raises Click with MouseEventArgs. The same applies to the label handlers below.
@@ -511,7 +502,7 @@ Partial Public Class controlboard
 		click1_MouseDown(_click1_21, e)
 	End Sub
 	
-	Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNeutronRate.Click, lblNeutronFlux.Click, lblThermalPower.Click, lblRemainingFuel.Click
+	Private Sub lblNeutronRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNeutronRate.Click, lblNeutronFlux.Click, lblThermalPower.Click, lblRemainingFuel.Click
 	End Sub
 	
 End Class
