@@ -186,17 +186,17 @@ Public Class SGBar
         End If
 
         If (ticDelta > 0 And ticStop > ticStart) Then
-            Dim tt1 As Integer, tt2 As Integer
+            Dim tickFrom As Integer, tickTo As Integer
             Select Case drawOrientation
                 Case SGBar.BarOrientation.Horizontal
                     ' TickStart and TickStop are fractions of the cross size, clamped to 0..1. For
                     ' example, 0 and 0.5 on a 16-pixel-high bar give ticks from y 0 to 8.
-                    tt1 = Height * ticStart
-                    tt2 = Height * ticStop
+                    tickFrom = Height * ticStart
+                    tickTo = Height * ticStop
 
                 Case SGBar.BarOrientation.Vertical
-                    tt1 = Width * ticStart
-                    tt2 = Width * ticStop
+                    tickFrom = Width * ticStart
+                    tickTo = Width * ticStop
 
             End Select
 
@@ -215,11 +215,11 @@ Public Class SGBar
                     Case SGBar.BarOrientation.Horizontal
 
                         sv = spread * Width
-                        e.Graphics.DrawLine(Pens.Black, sv, tt1, sv, tt2)
+                        e.Graphics.DrawLine(Pens.Black, sv, tickFrom, sv, tickTo)
                     Case SGBar.BarOrientation.Vertical
                         ' Measured from the bottom, where a vertical bar grows from Min.
                         sv = (1 - spread) * Height
-                        e.Graphics.DrawLine(Pens.Black, tt1, sv, tt2, sv)
+                        e.Graphics.DrawLine(Pens.Black, tickFrom, sv, tickTo, sv)
 
                 End Select
             Next i

@@ -254,11 +254,11 @@ Public Class SGMeter
         ' Draw the units text
         If pText <> "" Then
             Dim B As SolidBrush = New SolidBrush(Me.ForeColor)
-            Dim codex As SizeF = e.Graphics.MeasureString(pText, Me.Font)
-            X = W - codex.Width / 2
+            Dim textSize As SizeF = e.Graphics.MeasureString(pText, Me.Font)
+            X = W - textSize.Width / 2
             ' The caption is centred on the control's horizontal centre with its bottom at 89% of
             ' Height, not of the dial size L.
-            Y = CSng(Me.Height * 0.89 - codex.Height)
+            Y = CSng(Me.Height * 0.89 - textSize.Height)
             e.Graphics.DrawString(pText, Me.Font, B, X, Y)
             B.Dispose()
         End If

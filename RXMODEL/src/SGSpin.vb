@@ -72,9 +72,9 @@ Partial Public Class SGSpin
         ArrowUp.Location = New Drawing.Point(0, 0)
         ArrowDown.Size = New Drawing.Size(Me.Width, (Me.Height \ 33) + (Me.Height \ 2))
         ArrowDown.Location = New Drawing.Point(0, 1 + (Me.Height \ 33) + (Me.Height \ 2))
-        Dim Screen As Graphics = Graphics.FromImage(Me.BackgroundImage)
-        Screen.Clear(Color.Black)
-        Screen.Dispose()
+        Dim g As Graphics = Graphics.FromImage(Me.BackgroundImage)
+        g.Clear(Color.Black)
+        g.Dispose()
     End Sub
 
     Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -82,9 +82,9 @@ Partial Public Class SGSpin
         ArrowUp.Location = New Drawing.Point(0, 0)
         ArrowDown.Size = New Drawing.Size(Me.Width, (Me.Height \ 33) + (Me.Height \ 2))
         ArrowDown.Location = New Drawing.Point(0, 1 + (Me.Height \ 33) + (Me.Height \ 2))
-        Dim Screen As Graphics = Graphics.FromImage(Me.BackgroundImage)
-        Screen.Clear(Color.Black)
-        Screen.Dispose()
+        Dim g As Graphics = Graphics.FromImage(Me.BackgroundImage)
+        g.Clear(Color.Black)
+        g.Dispose()
 
     End Sub
 
@@ -115,9 +115,9 @@ Partial Public Class SGSpin
     ''' again.
     ''' </summary>
     Public Sub RecolorMe(ByVal col As Color)
-        Dim Screen As Graphics = Graphics.FromImage(Me.BackgroundImage)
-        Screen.Clear(col)
-        Screen.Dispose()
+        Dim g As Graphics = Graphics.FromImage(Me.BackgroundImage)
+        g.Clear(col)
+        g.Dispose()
         Dim imgUp As New Bitmap(Me.ArrowUp.Image)
         For i As Integer = 0 To imgUp.Width - 1
             For j As Integer = 0 To imgUp.Height - 1
