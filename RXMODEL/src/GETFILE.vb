@@ -31,7 +31,6 @@ Friend Class GETFILE
 
 		Dim I As Short
 		Dim J As Integer
-		Dim K As Integer
 		Dim M As Integer
 		Dim LS_EOL As String
 		Dim FIL_IMAGE As String
@@ -42,7 +41,6 @@ Friend Class GETFILE
 		Dim PROMPT As String
 		Dim FILE_LENGTH As Integer
 		Dim msg As Object
-		Dim k3 As Short
 		' The plot flag is read before the trend windows close, so trends can be reopened after a
 		' save or an error.
 		SAVE_PLT_FLAG = GETPLT
@@ -64,7 +62,7 @@ Friend Class GETFILE
 			If J = 1 Then
 				I = 4
 				J = GET_DATA_CNT(I)
-				K = RET_IC_DATA(game_data(0), J)
+				RET_IC_DATA(game_data(0), J)
 				' From here on, file errors show the save message and reopen trends if they were
 				' plotting.
 				On Error GoTo save_err
@@ -114,7 +112,7 @@ Friend Class GETFILE
 					Next M
                     FileClose()
 					
-					K = SET_IC_DATA(game_data(0), J)
+					SET_IC_DATA(game_data(0), J)
 					
 					Window_title = "Chernobyl RBMK Reactor Unit 3 <" & txtSearchSpec.Text & ">"
 					txtSearchSpec.Text = "*.ICD"
@@ -141,14 +139,14 @@ save_err:
 		FileClose()
 		msg = "ERROR saving game file " & FIL_IMAGE & LS_EOL
 		msg = msg & "Choose OK to continue."
-		k3 = MsgBox(msg, MsgBoxStyle.Information, "File Message")
+		MsgBox(msg, MsgBoxStyle.Information, "File Message")
 		If SAVE_PLT_FLAG Then Call DISPLAY.DISPLAY_TRENDSV((0))
 		Exit Sub
 		
 rest_err: 
 		msg = "ERROR restoring game file " & FIL_IMAGE & LS_EOL
 		msg = msg & "Choose OK to continue."
-		k3 = MsgBox(msg, MsgBoxStyle.Information, "File Message")
+		MsgBox(msg, MsgBoxStyle.Information, "File Message")
 		If SAVE_PLT_FLAG Then Call DISPLAY.DISPLAY_TRENDSV((0))
 		Exit Sub
 	End Sub
@@ -193,32 +191,28 @@ DriveErr:
 	End Sub
 	Private Sub GETFILE_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
-		Dim I As String
+		Dim saved_dir As String
 		Dim dir_ok As Object
-		Dim startup As Object
 		
-		I = RUNTIME_DRIVE & "\" & SAVED_PATH
+		saved_dir = RUNTIME_DRIVE & "\" & SAVED_PATH
 		On Error GoTo path_err
 		' If the saved path cannot be probed, it is emptied and loading carries on.
-		dir_ok = Dir(I, 0)
+		dir_ok = Dir(saved_dir, 0)
 		On Error GoTo 0
 		
-		dirList.Path = I
+		dirList.Path = saved_dir
 		filList.Pattern = "*.ICD"
 		txtSearchSpec.Text = filList.Pattern
-		startup = True
 		pause_model_timer = -1
 		Exit Sub
 path_err: 
-		I = ""
+		saved_dir = ""
 		Resume Next
 	End Sub
 	
 	
 	Private Sub GETFILE_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
-        Dim startup As Object
-        startup = False
         ' The model timer is resumed here, so every way of closing the form ends the pause.
         pause_model_timer = 0
 
